@@ -1,0 +1,54 @@
+Partial Class Form15_監査
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RadioButton34 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton35 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton41 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton42 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton43 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton44 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton45 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton46 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton47 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton48 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton49 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton50 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton51 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton52 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton53 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton54 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton55 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton56 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton57 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton58 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton59 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton60 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox15 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton61 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton62 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton63 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton64 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton65 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox16 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton66 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton67 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton68 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton69 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton70 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox17 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton71 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton72 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton73 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton74 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton75 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox19 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton81 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton82 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton83 As System.Windows.Forms.RadioButton
+End Class
