@@ -240,7 +240,7 @@ Partial Public Class Form15_監査
     ''' <summary>
     ''' Restores the comments, the rating and the checklist from the shared values.
     ''' </summary>
-    Private Sub Form15_監査_Load(sender As Object, e As EventArgs)
+    Private Sub Form15_監査_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         RichTextBox5.Text = 感想stF15
         ' All five rating buttons are cleared first. A stored score outside 1 to 5, such as 0 for
         ' a section never rated, then leaves no rating selected instead of keeping an earlier

@@ -83,7 +83,7 @@ Public Class Form2_目次
                 MessageBox.Show("記載者氏名が登録されていません。", "通知")
                 起動mode = 1
                 Ffg = False
-            ElseIf 記載者st = "Noting" Then
+            ElseIf 記載者st = "Nothing" Then
                 MessageBox.Show("記載者氏名が登録されていません。", "通知")
                 起動mode = 1
                 Ffg = False
@@ -96,7 +96,7 @@ Public Class Form2_目次
                 MessageBox.Show("記載者メールアドレスが登録されていません。", "通知")
                 起動mode = 1
                 Ffg = False
-            ElseIf Mailst = "Noting" Then
+            ElseIf Mailst = "Nothing" Then
                 MessageBox.Show("記載者メールアドレスが登録されていません。", "通知")
                 起動mode = 1
                 Ffg = False
@@ -341,7 +341,7 @@ Public Class Form2_目次
     End Sub
 
     Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
-        Form22_About.Show()
+        Form17_About.Show()
         Close()
     End Sub
 

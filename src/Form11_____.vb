@@ -1,0 +1,3 @@
+Public Class Form11_事業組立
+    Inherits System.Windows.Forms.Form
+End Class

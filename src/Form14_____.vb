@@ -1,0 +1,3 @@
+Public Class Form14_内外評価
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class Form16_評価
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class Form18_LM
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class Form4_ビジョンミッション
+    Inherits System.Windows.Forms.Form
+End Class

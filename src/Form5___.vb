@@ -1,0 +1,3 @@
+Public Class Form5_事業
+    Inherits System.Windows.Forms.Form
+End Class

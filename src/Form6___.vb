@@ -1,0 +1,3 @@
+Public Class Form6_権能
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class Form7_規定
+    Inherits System.Windows.Forms.Form
+End Class

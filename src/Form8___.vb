@@ -1,0 +1,39 @@
+Public Class Form8_組織
+    Inherits System.Windows.Forms.Form
+    Friend WithEvents CheckBox1 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox4 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox5 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox6 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox7 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox8 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox9 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox10 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox11 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox12 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox13 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox14 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox15 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox16 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox17 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox18 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox19 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox20 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox21 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox22 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox23 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox24 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox25 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox26 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox27 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox28 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox29 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox30 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox31 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox32 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox33 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox34 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox35 As New System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox36 As New System.Windows.Forms.CheckBox
+End Class
