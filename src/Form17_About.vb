@@ -17,7 +17,7 @@ Public Class Form17_About
             '既に起動していなければ起動する
             If bAlreadyStarted = False Then
                 Process1.StartInfo.Arguments =
-                     "C:\Loupe2015\Work\LoupeData\ReadMe.doc"
+                     パス変換("C:\Loupe2015\Work\LoupeData\ReadMe.doc")
                 Process1.StartInfo.FileName = "winword.exe"
                 Dim Ret As Boolean
                 ' If winword.exe cannot be started, Start throws Win32Exception. It is folded into
@@ -44,7 +44,7 @@ Public Class Form17_About
 
             If bAlreadyStarted = False Then
                 Process1.StartInfo.Arguments =
-                     "C:\Loupe2015\Work\LoupeData\マネジメント.doc"
+                     パス変換("C:\Loupe2015\Work\LoupeData\マネジメント.doc")
                 Process1.StartInfo.FileName = "winword.exe"
                 Dim Ret As Boolean
                 Try
@@ -70,7 +70,7 @@ Public Class Form17_About
                 ' This path has a space before ".doc", so it is wrapped in quotes to reach Word as
                 ' one argument. The other two paths have no spaces.
                 Process1.StartInfo.Arguments =
-                     """C:\Loupe2015\Work\LoupeData\ドラッカーマネジメント .doc"""
+                     """" & パス変換("C:\Loupe2015\Work\LoupeData\ドラッカーマネジメント .doc") & """"
                 Process1.StartInfo.FileName = "winword.exe"
                 Dim Ret As Boolean
                 Try

@@ -6,7 +6,7 @@ Public Class Form1_表紙
     ''' Folder of backed-up files. Button16 lists it and recreates it when missing, and Button5
     ''' deletes it with everything inside.
     ''' </summary>
-    Dim 保存場所 As String = "C:\Loupe2015\Work\BackUp\Lost"
+    Dim 保存場所 As String = パス変換("C:\Loupe2015\Work\BackUp\Lost")
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         保存モード = False
@@ -17,23 +17,23 @@ Public Class Form1_表紙
         '   保存フォルダーがない場合、作成する
         '==========================================================================
         Try
-            If Not System.IO.Directory.Exists("C:\Loupe2015") Then
+            If Not System.IO.Directory.Exists(パス変換("C:\Loupe2015")) Then
                 'フォルダ作成
-                System.IO.Directory.CreateDirectory("C:\Loupe2015")
+                System.IO.Directory.CreateDirectory(パス変換("C:\Loupe2015"))
             End If
-            If Not System.IO.Directory.Exists("C:\Loupe2015\LoupeData") Then
+            If Not System.IO.Directory.Exists(パス変換("C:\Loupe2015\LoupeData")) Then
                 'フォルダ作成
-                System.IO.Directory.CreateDirectory("C:\Loupe2015\LoupeData")
+                System.IO.Directory.CreateDirectory(パス変換("C:\Loupe2015\LoupeData"))
             End If
             ' The work copy is removed first so the copy below starts empty and mirrors LoupeData.
-            If System.IO.Directory.Exists("C:\Loupe2015\Work\LoupeData") Then
+            If System.IO.Directory.Exists(パス変換("C:\Loupe2015\Work\LoupeData")) Then
                 'フォルダ削除
-                System.IO.Directory.Delete("C:\Loupe2015\Work\LoupeData", True)
+                System.IO.Directory.Delete(パス変換("C:\Loupe2015\Work\LoupeData"), True)
             End If
             Me.Cursor = Cursors.WaitCursor
             ' If the user cancels the copy dialog, no exception is raised, so the work copy can be
             ' left partial.
-            My.Computer.FileSystem.CopyDirectory("C:\Loupe2015\LoupeData", "C:\Loupe2015\Work\LoupeData", _
+            My.Computer.FileSystem.CopyDirectory(パス変換("C:\Loupe2015\LoupeData"), パス変換("C:\Loupe2015\Work\LoupeData"), _
                 FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
             Me.Cursor = Cursors.Default
 

@@ -1249,7 +1249,7 @@ Public Class Form20_損益
     Private Sub Button7_Click(sender As System.Object, e As System.EventArgs) Handles Button7.Click
         ' SetCurrentDirectory below changes the working directory for the whole process and throws
         ' if this folder does not exist.
-        Dim path As String = "C:\Loupe2015\MyData\Print"
+        Dim path As String = パス変換("C:\Loupe2015\MyData\Print")
         Dim Lineid As String
         Dim itemData(1) As String
         'ファイル取得先フォルダ初期値を設定

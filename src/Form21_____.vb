@@ -421,24 +421,24 @@ sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellMous
     Private Sub データ開く()
         Dim 開くファイル名 As String = ""
         Try
-            If Not Directory.Exists("C:\Loupe2015\LoupeData\Work\Kanrihi") Then
-                Directory.CreateDirectory("C:\Loupe2015\Work\Kanrihi")
+            If Not Directory.Exists(パス変換("C:\Loupe2015\LoupeData\Work\Kanrihi")) Then
+                Directory.CreateDirectory(パス変換("C:\Loupe2015\Work\Kanrihi"))
             End If
-            If Not File.Exists("C:\Loupe2015\LoupeData\Data\管理部門.TXT") Then
+            If Not File.Exists(パス変換("C:\Loupe2015\LoupeData\Data\管理部門.TXT")) Then
                 MessageBox.Show("[管理部門.TXT] ファイルが存在しません。")
-            ElseIf File.Exists("C:\Loupe2015\LoupeData\Data\管理部門.TXT") Then
+            ElseIf File.Exists(パス変換("C:\Loupe2015\LoupeData\Data\管理部門.TXT")) Then
                 ' The work copy is made only while the work file is missing. After that, files in
                 ' the data folder are not copied over it again.
-                If Not File.Exists("C:\Loupe2015\Work\Kanrihi\管理部門.TXT") Then
-                    Dim strPath As String = "C:\Loupe2015\LoupeData\Data"
+                If Not File.Exists(パス変換("C:\Loupe2015\Work\Kanrihi\管理部門.TXT")) Then
+                    Dim strPath As String = パス変換("C:\Loupe2015\LoupeData\Data")
                     Dim strArray As String() = Directory.GetFiles(strPath)
                     For Each strFile As String In strArray
-                        CopyDirectory("C:\Loupe2015\LoupeData\Data\", "C:\Loupe2015\Work\Kanrihi\", True)
+                        CopyDirectory(パス変換("C:\Loupe2015\LoupeData\Data\"), パス変換("C:\Loupe2015\Work\Kanrihi\"), True)
                     Next
                 End If
             End If
             ' Opening works from the Work folder, while saving sets the Data folder as current.
-            Directory.SetCurrentDirectory("C:\Loupe2015\Work\Kanrihi")    '  読込・保存ディレクトリ指定
+            Directory.SetCurrentDirectory(パス変換("C:\Loupe2015\Work\Kanrihi"))    '  読込・保存ディレクトリ指定
             OpenFileDialog1.Filter = "テキスト(*.TXT)|*.TXT|すべてのファイル(*.*)|*.*" '拡張子を指定
             OpenFileDialog1.DefaultExt = "TXT" '拡張子を設定
             If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
@@ -528,7 +528,7 @@ sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellMous
     Private Sub データ保存()
         Dim 保存ファイル名 As String = ""
         Try
-            Directory.SetCurrentDirectory("C:\Loupe2015\LoupeData\Data")    '  読込・保存ディレクトリ指定
+            Directory.SetCurrentDirectory(パス変換("C:\Loupe2015\LoupeData\Data"))    '  読込・保存ディレクトリ指定
             SaveFileDialog1.Filter = "テキスト(*.TXT)|*.TXT|すべてのファイル(*.*)|*.*" '拡張子を指定
             SaveFileDialog1.DefaultExt = "TXT"                                     '拡張子を設定
             If SaveFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then

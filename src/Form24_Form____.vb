@@ -1079,7 +1079,7 @@ Public Class Form24_Form印刷保存
             '前景を描画
             MyBase.InvokePaint(PictureBox1, pevent)
             '画像ファイルに保存する
-            canvas.Save("C:\Loupe2015\MyData\Print\組織" & i.ToString & ".jpg")
+            canvas.Save(パス変換("C:\Loupe2015\MyData\Print\組織" & i.ToString & ".jpg"))
             'リソースを解放する
             g.Dispose()
             ' Each page's bitmap and Graphics are released inside the loop, so at most one page's

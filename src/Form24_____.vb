@@ -1844,7 +1844,7 @@ Public Class Form24_フォーム
             PictureBox1.BackColor = System.Drawing.Color.White  ' 背景色を白に変更する
             ' The folder is fixed. If it does not exist, Save throws, and the Catch shows the
             ' message.
-            f = "C:\Loupe2015\MyData\Print\" & nn & ".bmp"
+            f = パス変換("C:\Loupe2015\MyData\Print\" & nn & ".bmp")
             Dim bmp As New System.Drawing.Bitmap(sz1, sz2)  ' ビットマップ作成する
             ' DrawToBitmap makes the PictureBox paint itself, so the Paint handler draws the
             ' current page into bmp. The size taken from PictureBox1 is the height last set by a

@@ -90,7 +90,7 @@ Public Class Form25_NPO印刷
             '前景を描画する
             Me.InvokePaint(PictureBox1, pea)
             '後始末
-            bmp.Save("C:\Loupe2015\MyData\Print\組織" + i.ToString + ".jpg")
+            bmp.Save(パス変換("C:\Loupe2015\MyData\Print\組織" + i.ToString + ".jpg"))
             ' The Graphics draws on bmp, so it is released before the bitmap it wraps.
             g.Dispose()
             bmp.Dispose()

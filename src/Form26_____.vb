@@ -97,7 +97,7 @@ Public Class Form26_評価印刷
             Call Me.InvokePaint(PictureBox1, e)
             ' Page i is written as 外部評価内部評価i.jpg; for example, page 3 becomes 外部評価内部評価3.jpg. The
             ' folder must already exist, because nothing here creates it.
-            bmp.Save("C:\Loupe2015\MyData\Print\外部評価内部評価" + i.ToString + ".jpg")
+            bmp.Save(パス変換("C:\Loupe2015\MyData\Print\外部評価内部評価" + i.ToString + ".jpg"))
             'リソースを解放する
             g.Dispose()
             bmp.Dispose()

@@ -918,7 +918,7 @@ Public Class Form26_フォーム評価
             ' The background is switched to white only for the capture and set back to Aquamarine
             ' afterwards, so the saved image has a white background.
             PictureBox1.BackColor = Color.White
-            Dim fname As String = "C:\Loupe2015\MyData\Print\" + filename + ".bmp"
+            Dim fname As String = パス変換("C:\Loupe2015\MyData\Print\" + filename + ".bmp")
             ' Create a Bitmap.
             Dim bmp As Bitmap = New Bitmap(w, h)
             ' Draw the PictureBox on the Bitmap.

@@ -140,7 +140,7 @@ Public Class Form27_会計業務監査
             Me.InvokePaint(PictureBox1, pe)
             ' The folder must already exist, because Bitmap.Save does not create it. Files are
             ' named 外部評価内部評価1.jpg to 外部評価内部評価5.jpg and replace earlier files of the same name.
-            bmp.Save("C:\Loupe2015\MyData\Print\外部評価内部評価" + i.ToString + ".jpg")
+            bmp.Save(パス変換("C:\Loupe2015\MyData\Print\外部評価内部評価" + i.ToString + ".jpg"))
             ' The Graphics is disposed before the Bitmap it draws on.
             g.Dispose()
             bmp.Dispose()

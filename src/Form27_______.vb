@@ -1088,7 +1088,7 @@ Public Class Form27_フォーム監査
             ' The background is white only while the picture is captured, and is set back to Plum
             ' after saving, so the image has a white page instead of the screen colour.
             PictureBox1.BackColor = Color.White
-            Dim s As String = "C:\Loupe2015\MyData\Print\" + 画像名 + ".bmp"
+            Dim s As String = パス変換("C:\Loupe2015\MyData\Print\" + 画像名 + ".bmp")
             Dim b As New Bitmap(w, h)
             PictureBox1.DrawToBitmap(b, New Rectangle(0, 0, w, h))
             b.Save(s)

@@ -50,8 +50,8 @@ Public Class Form2_目次
         TextBox3.Text = 所属st
         Dim Ffg As Boolean = True
 
-        Dim Dpath As String = "C:\Loupe2015\MyData"
-        Dim Dpath2 As String = "C:\Loupe2015\Work"
+        Dim Dpath As String = パス変換("C:\Loupe2015\MyData")
+        Dim Dpath2 As String = パス変換("C:\Loupe2015\Work")
         ' Both working folders are created here so later saves and loads find them in place.
         If Not System.IO.Directory.Exists(Dpath) Then
             System.IO.Directory.CreateDirectory(Dpath)
@@ -146,7 +146,7 @@ Public Class Form2_目次
             Width = 800
             Height = 555
 
-            Dim Rpath As String = "C:\Loupe2015\Work\SaveData"
+            Dim Rpath As String = パス変換("C:\Loupe2015\Work\SaveData")
 
             ' A newly created folder has no files to list, so the user is sent back to the cover
             ' form.
@@ -388,7 +388,7 @@ Public Class Form2_目次
             Exit Sub
         End If
 
-        復帰ファイル = sel.Replace("C:\Loupe2015\Work\SaveData\", "")
+        復帰ファイル = sel.Replace(パス変換("C:\Loupe2015\Work\SaveData\"), "")
         読込Fg = True
         Cursor = Cursors.WaitCursor
         データ読込()

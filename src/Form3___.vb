@@ -31,11 +31,11 @@ Public Class Form3_定款
         Try
             If MessageBox.Show("定款 絶対的記載事項" & vbLf & "定款に記載がなければ定款が無効となる記載事項です。" & vbLf & "定款絶対的記載事項.doc をひらきますか？", "通知", MessageBoxButtons.OKCancel) = Windows.Forms.DialogResult.OK Then
                 ' Only when this returns False is Word started directly with the same path.
-                bln = ファイル起動("C:\Loupe2015\Work\LoupeData\定款絶対的記載事項.doc")
+                bln = ファイル起動(パス変換("C:\Loupe2015\Work\LoupeData\定款絶対的記載事項.doc"))
                 If bln = False Then
                     ' The path has no spaces, so it is passed unquoted; a path with spaces would
                     ' need quotes to reach Word as one argument.
-                    Process1.StartInfo.Arguments = "C:\Loupe2015\Work\LoupeData\定款絶対的記載事項.doc"
+                    Process1.StartInfo.Arguments = パス変換("C:\Loupe2015\Work\LoupeData\定款絶対的記載事項.doc")
                     Process1.StartInfo.FileName = "winword.exe"
                     ' If winword.exe cannot be found, Start throws instead of returning False, so
                     ' that case is reported by the Catch below with the file name and arguments.
@@ -56,11 +56,11 @@ Public Class Form3_定款
         Try
 
             If MessageBox.Show("総会は、最高意思決定機関です。" & vbLf & "「定款 てびきより 総会抜粋.doc」" & "総会に関する定款記載事項" & vbLf & "定款 てびきより 総会抜粋.doc をひらきますか？", "通知", MessageBoxButtons.OKCancel) = Windows.Forms.DialogResult.OK Then
-                bln = ファイル起動("C:\Loupe2015\Work\LoupeData\定款てびきより総会抜粋.doc")
+                bln = ファイル起動(パス変換("C:\Loupe2015\Work\LoupeData\定款てびきより総会抜粋.doc"))
                 If bln = False Then
                     ' Process1 is shared by the three document buttons, so each fallback sets both
                     ' Arguments and FileName again.
-                    Process1.StartInfo.Arguments = "C:\Loupe2015\Work\LoupeData\定款てびきより総会抜粋.doc"
+                    Process1.StartInfo.Arguments = パス変換("C:\Loupe2015\Work\LoupeData\定款てびきより総会抜粋.doc")
                     Process1.StartInfo.FileName = "winword.exe"
                     bln = Process1.Start
                     If bln = False Then
@@ -79,9 +79,9 @@ Public Class Form3_定款
         Try
             If MessageBox.Show("理事会は、法人の事業執行機関です。" & vbLf & "「定款 てびきより 理事会抜粋.doc」" & "理事会に関する定款記載事項" & vbLf & "定款 てびきより 理事会抜粋.doc をひらきますか？", "通知", MessageBoxButtons.OKCancel) = Windows.Forms.DialogResult.OK Then
 
-                bln = ファイル起動("C:\Loupe2015\Work\LoupeData\定款てびきより理事会抜粋.doc")
+                bln = ファイル起動(パス変換("C:\Loupe2015\Work\LoupeData\定款てびきより理事会抜粋.doc"))
                 If bln = False Then
-                    Process1.StartInfo.Arguments = "C:\Loupe2015\Work\LoupeData\定款てびきより理事会抜粋.doc"
+                    Process1.StartInfo.Arguments = パス変換("C:\Loupe2015\Work\LoupeData\定款てびきより理事会抜粋.doc")
                     Process1.StartInfo.FileName = "winword.exe"
                     bln = Process1.Start
                     If bln = False Then

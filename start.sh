@@ -1,0 +1,26 @@
+#!/usr/bin/env bash
+# Starts Loupe2015 on this machine: puts LoupeData in place as $HOME/Loupe2015/LoupeData when it
+# is missing, starts the printer stand-in (cupsd with a cups-pdf queue, printing PDFs into ~/PDF)
+# when it is not running, puts the stand-ins in stubs/ first on PATH, then builds and runs the
+# program from $HOME/Loupe2015. Without a display, run it as `xvfb-run -a ./start.sh`.
+set -euo pipefail
+root=$(cd "$(dirname "$0")" && pwd)
+export LANG=${LANG:-C.UTF-8}    # Mono's Encoding.Default follows the locale
+if [ ! -d "$HOME/Loupe2015/LoupeData" ]; then
+    mkdir -p "$HOME/Loupe2015"
+    cp -r "$root/LoupeData" "$HOME/Loupe2015/LoupeData"
+fi
+if command -v cupsd >/dev/null; then
+    pgrep -x cupsd >/dev/null || cupsd
+    for _ in $(seq 50); do lpstat -r >/dev/null 2>&1 && break; sleep 0.1; done
+    if ! lpstat -p PDF >/dev/null 2>&1; then
+        lpadmin -p PDF -v cups-pdf:/ -E -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd
+        lpadmin -d PDF
+    fi
+else
+    echo "cupsd not found: printing has no printer (see README, Setup)" >&2
+fi
+export PATH="$root/stubs:$PATH"
+dotnet build "$root/src" -nologo -v q
+cd "$HOME/Loupe2015"
+exec mono "$root/src/bin/Debug/net48/Loupe2015.exe"
