@@ -1,3 +1,168 @@
+''' <summary>
+''' The purpose the articles give, the kinds of specified non-profit activity they choose, the
+''' businesses and their outline, with the writer's comment and self-rating. Form19_表示 reports
+''' them (Button3); Form12_資源流通工夫 and Form20_損益 read the businesses.
+''' </summary>
 Public Class Form5_事業
-    Inherits System.Windows.Forms.Form
+#Region "表示"
+    Private Sub Form5_事業_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        TextBox1.Text = 定款の目的st
+        TextBox2.Text = 活動の種類st
+        TextBox3.Text = 事業概要st
+        RichTextBox5.Text = 感想stF5
+        ' A box never typed into leaves Nothing behind, which Form19's report cannot Replace, so
+        ' every box is written back once.
+        定款の目的st = TextBox1.Text : 活動の種類st = TextBox2.Text : 事業概要st = TextBox3.Text
+        感想stF5 = RichTextBox5.Text
+        ' Row k shows business k: its name 事業リストst(k - 1) and its kind 事業内容(k).
+        事業表示中 = True
+        For k = 1 To 15
+            事業名欄(k - 1).Text = 事業リストst(k - 1)
+            種類欄(k - 1).Text = 事業内容(k)
+        Next
+        事業表示中 = False
+        事業リスト登録()
+        RadioButton1.Checked = False
+        RadioButton2.Checked = False
+        RadioButton3.Checked = False
+        RadioButton4.Checked = False
+        RadioButton5.Checked = False
+        If 評価点F5 = 5 Then
+            RadioButton1.Checked = True
+        ElseIf 評価点F5 = 4 Then
+            RadioButton2.Checked = True
+        ElseIf 評価点F5 = 3 Then
+            RadioButton3.Checked = True
+        ElseIf 評価点F5 = 2 Then
+            RadioButton4.Checked = True
+        ElseIf 評価点F5 = 1 Then
+            RadioButton5.Checked = True
+        End If
+    End Sub
+#End Region
+#Region "記入"
+    Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged
+        定款の目的st = TextBox1.Text
+    End Sub
+
+    Private Sub TextBox2_TextChanged(sender As Object, e As EventArgs) Handles TextBox2.TextChanged
+        活動の種類st = TextBox2.Text
+    End Sub
+
+    Private Sub TextBox3_TextChanged(sender As Object, e As EventArgs) Handles TextBox3.TextChanged
+        事業概要st = TextBox3.Text
+    End Sub
+
+    Private Sub 事業_TextChanged(sender As Object, e As EventArgs) Handles _
+            TextBox4.TextChanged, TextBox5.TextChanged, TextBox6.TextChanged, TextBox7.TextChanged, TextBox8.TextChanged, _
+            TextBox9.TextChanged, TextBox10.TextChanged, TextBox11.TextChanged, TextBox12.TextChanged, TextBox13.TextChanged, _
+            TextBox14.TextChanged, TextBox15.TextChanged, TextBox16.TextChanged, TextBox17.TextChanged, TextBox18.TextChanged, _
+            TextBox19.TextChanged, TextBox20.TextChanged, TextBox21.TextChanged, TextBox22.TextChanged, TextBox23.TextChanged, _
+            TextBox24.TextChanged, TextBox25.TextChanged, TextBox26.TextChanged, TextBox27.TextChanged, TextBox28.TextChanged, _
+            TextBox29.TextChanged, TextBox30.TextChanged, TextBox31.TextChanged, TextBox32.TextChanged, TextBox33.TextChanged
+        If 事業表示中 = False Then 事業リスト登録()
+    End Sub
+
+    Private Sub RichTextBox5_TextChanged(sender As Object, e As EventArgs) Handles RichTextBox5.TextChanged
+        感想stF5 = RichTextBox5.Text
+    End Sub
+#End Region
+#Region "評価点"
+    Private Sub RadioButton1_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton1.CheckedChanged
+        評価点F5 = 5
+    End Sub
+
+    Private Sub RadioButton2_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton2.CheckedChanged
+        評価点F5 = 4
+    End Sub
+
+    Private Sub RadioButton3_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton3.CheckedChanged
+        評価点F5 = 3
+    End Sub
+
+    Private Sub RadioButton4_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton4.CheckedChanged
+        評価点F5 = 2
+    End Sub
+
+    Private Sub RadioButton5_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton5.CheckedChanged
+        評価点F5 = 1
+    End Sub
+#End Region
+#Region "事業リスト"
+    ''' <summary>
+    ''' True while Load fills the rows, so that a row filled first does not rewrite the lists
+    ''' before the later rows are shown.
+    ''' </summary>
+    Private 事業表示中 As Boolean = False
+
+    Private Function 事業名欄() As TextBox()
+        Return {TextBox4, TextBox5, TextBox6, TextBox7, TextBox8, TextBox9, TextBox10, TextBox11, TextBox12, TextBox13, TextBox14, TextBox15, TextBox16, TextBox17, TextBox18}
+    End Function
+
+    Private Function 種類欄() As TextBox()
+        Return {TextBox19, TextBox20, TextBox21, TextBox22, TextBox23, TextBox24, TextBox25, TextBox26, TextBox27, TextBox28, TextBox29, TextBox30, TextBox31, TextBox32, TextBox33}
+    End Function
+
+    ''' <summary>
+    ''' Writes the named rows into 事業リストst(0 … 14) and 事業内容(1 … 15), packed from slot 0 and
+    ''' clearing the slots after them (Form20_損益 counts the names and stops at the first empty
+    ''' one). The specified non-profit businesses come first and the businesses whose kind contains
+    ''' 「その他の事業」 after them, each group in row order: Form20_損益 heads column i with business
+    ''' i and puts the その他 columns after 事業部門計. The その他 names also go into その他の事業名(1 … 5),
+    ''' as Form20_損益 lists them. A row without a name is left out.
+    ''' </summary>
+    Private Sub 事業リスト登録()
+        Dim 名前() As TextBox = 事業名欄()
+        Dim 種類() As TextBox = 種類欄()
+        Dim j As Integer = 0
+        Dim s As Integer = 1
+        For その他 = 0 To 1
+            For k = 0 To 14
+                If 名前(k).Text <> "" And 種類(k).Text.Contains("その他の事業") = (その他 = 1) Then
+                    事業リストst(j) = 名前(k).Text
+                    事業内容(j + 1) = 種類(k).Text
+                    j += 1
+                    If その他 = 1 And s <= 5 Then
+                        その他の事業名(s) = 名前(k).Text
+                        s += 1
+                    End If
+                End If
+            Next
+        Next
+        For k = j To 14
+            事業リストst(k) = ""
+            事業内容(k + 1) = ""
+        Next
+        For k = s To 5
+            その他の事業名(k) = ""
+        Next
+    End Sub
+#End Region
+#Region "ボタン"
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Form2_目次.Show()
+        Me.Close()
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Form3_定款.Show()
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Form19_表示 comes back here through its 戻る, by the name left in 保存フォーム.
+    ''' </summary>
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        保存フォーム = "Form5_事業"
+        Form19_表示.Show()
+        Me.Close()
+    End Sub
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        保存Fg = True
+        Cursor = Cursors.WaitCursor
+        データ保存()
+        Cursor = Cursors.Default
+    End Sub
+#End Region
 End Class

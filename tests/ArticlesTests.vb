@@ -1,0 +1,129 @@
+Imports Loupe2015.Module1
+
+''' <summary>
+''' The four sections Form3_定款 opens (Form4 to Form7), their reports in Form19_表示 and the
+''' businesses Form5 hands on to Form20_損益.
+''' </summary>
+Public Class ArticlesTests
+    Public Sub New()
+        UI.CloseAll()
+        Directory.CreateDirectory(パス変換("C:\Loupe2015\Work"))
+        Directory.CreateDirectory(パス変換("C:\Loupe2015\MyData\Print"))
+    End Sub
+
+    ''' <summary>Section form n (4 to 7) as the program's default instance.</summary>
+    Private Function Section(n As Integer) As Form
+        Select Case n
+            Case 4 : Return UI.Forms.Form4_ビジョンミッション
+            Case 5 : Return UI.Forms.Form5_事業
+            Case 6 : Return UI.Forms.Form6_権能
+            Case Else : Return UI.Forms.Form7_規定
+        End Select
+    End Function
+
+    Private Sub Click(f As Form, name As String)
+        Dim c As Object = f.Controls.Find(name, True)(0)
+        c.PerformClick()
+    End Sub
+
+    <Theory>
+    <InlineData(4, "Button1")>
+    <InlineData(5, "Button3")>
+    <InlineData(6, "Button4")>
+    <InlineData(7, "Button5")>
+    Public Sub TypedTextShowsInItsReportAndBackReturnsToIt(n As Integer, report As String)
+        感想stF4 = Nothing : 感想stF5 = Nothing : 感想stF6 = Nothing : 感想stF7 = Nothing
+        定款の目的st = Nothing : 活動の種類st = Nothing : 事業概要st = Nothing
+        総会権能st = Nothing : 理事会権能st = Nothing : 内部規定st = Nothing
+        UI.Run(Sub()
+                   Dim f3 = UI.Forms.Form3_定款
+                   f3.Show()
+                   Click(f3, {"Button1", "Button2", "Button3", "Button7"}(n - 4))
+                   Dim f = Section(n)
+                   Assert.True(f.Visible)
+                   ' Only the first box and the rating are touched: the report must still build.
+                   f.Controls("TextBox1").Text = "記入" & n & vbCrLf & "二行目"
+                   Click(f, "RadioButton2")
+                   Click(f, "Button3")
+                   Dim f19 = UI.Forms.Form19_表示
+                   Assert.True(f19.Visible)
+                   Assert.True(f19.Controls.Find("Label" & (n - 3), True)(0).Visible)
+                   Click(f19, report)
+                   Assert.Contains("記入" & n, f19.RichTextBox1.Text)
+                   Assert.Contains(vbTab & "二行目", f19.RichTextBox1.Text)
+                   Click(f19, "Button12")
+                   Assert.True(Section(n).Visible)
+                   Assert.Equal("記入" & n & vbCrLf & "二行目", Section(n).Controls("TextBox1").Text)
+                   Assert.True(CType(Section(n).Controls.Find("RadioButton2", True)(0), RadioButton).Checked)
+               End Sub)
+        Assert.DoesNotContain(UI.Boxes, Function(b) b.StartsWith("Err"))
+        Assert.Equal(4, {評価点F4, 評価点F5, 評価点F6, 評価点F7}(n - 4))
+    End Sub
+
+    <Fact>
+    Public Sub VisionShowsSettingsDefaultsOnlyWhenEmpty()
+        何の為にst = "" : ミッションst = "私たちの使命" : ビジョンst = Nothing
+        UI.Run(Sub()
+                   UI.Forms.Form4_ビジョンミッション.Show()
+                   Assert.Equal("何の為に何をするか", UI.Forms.Form4_ビジョンミッション.TextBox1.Text)
+                   Assert.Equal("私たちの使命", UI.Forms.Form4_ビジョンミッション.TextBox2.Text)
+                   Assert.Equal("ビジョン", UI.Forms.Form4_ビジョンミッション.TextBox3.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RatingFollowsTheLastButtonTicked()
+        UI.Run(Sub()
+                   Dim f = UI.Forms.Form6_権能
+                   f.Show()
+                   f.RadioButton1.PerformClick()
+                   f.RadioButton4.PerformClick()
+               End Sub)
+        Assert.Equal(2, 評価点F6)
+    End Sub
+
+    ''' <summary>
+    ''' Rows typed with a gap are packed, an その他の事業 after the others (no stale その他の事業名 left),
+    ''' and the list reaches Form19's report and Form20's columns.
+    ''' </summary>
+    <Fact>
+    Public Sub BusinessesArePackedAndReachTheReportAndForm20()
+        その他の事業名(2) = "講座事業"
+        ' Form20 builds its rows from the account lists and reads every project's rows; it blanks
+        ' row 収益科目数 + 31 as well, so 23 expense titles are the fewest it loads with.
+        Array.Copy({"会費", "事業収益"}, 収益科目, 2)
+        For k = 0 To 22
+            費用科目(k) = {"人件費", "役員報酬", "給料手当", "法定福利費", "経費" & k}(Math.Min(k, 4))
+        Next
+        For p = 0 To 75
+            For r = 0 To 5
+                P収益list(p, r).科目 = "" : P費用list(p, r).科目 = ""
+            Next
+        Next
+        Try
+            UI.Run(Sub()
+                       Dim f = UI.Forms.Form5_事業
+                       f.Show()
+                       For Each t In f.Controls.OfType(Of TextBox)()
+                           t.Text = ""
+                       Next
+                       f.TextBox4.Text = "物品販売" : f.TextBox19.Text = "その他の事業"
+                       f.TextBox6.Text = "相談事業" : f.TextBox21.Text = "保健、医療又は福祉の増進を図る活動"
+                       f.TextBox7.Text = "講座事業" : f.TextBox22.Text = "社会教育の推進を図る活動"
+                       Assert.Equal({"相談事業", "講座事業", "物品販売", ""}, 事業リストst.Take(4).ToArray())
+                       Assert.Equal({"保健、医療又は福祉の増進を図る活動", "社会教育の推進を図る活動", "その他の事業", ""}, 事業内容.Skip(1).Take(4).ToArray())
+                       Assert.Equal({"物品販売", ""}, {その他の事業名(1), その他の事業名(2)})
+                       f.Button3.PerformClick()
+                       UI.Forms.Form19_表示.Button3.PerformClick()
+                       Assert.Matches("相談事業\s+講座事業\s+物品販売", UI.Forms.Form19_表示.RichTextBox1.Text)
+                       UI.Forms.Form20_損益.Show()
+                       Dim headers = UI.Forms.Form20_損益.DataGridView1.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.HeaderText).ToArray()
+                       Assert.Equal({"科   目", "相談事業", "講座事業", "事業部門計", "物品販売", "その他の事業計", "管理部門", "合計"}, headers)
+                   End Sub)
+        Finally
+            For Each a As Array In New Array() {収益科目, 費用科目, P収益list, P費用list, 事業リストst, 事業内容, その他の事業名}
+                Array.Clear(a, 0, a.Length)
+            Next
+        End Try
+    End Sub
+End Class
