@@ -292,7 +292,7 @@ Partial Class Form11_事業組立
         Me.GroupBox1.Controls.Add(Me.RadioButton3)
         Me.GroupBox1.Controls.Add(Me.RadioButton4)
         Me.GroupBox1.Controls.Add(Me.RadioButton5)
-        Me.GroupBox1.Location = New System.Drawing.Point(970, 8)
+        Me.GroupBox1.Location = New System.Drawing.Point(600, 8)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(190, 150)
         Me.GroupBox1.TabIndex = 25
@@ -357,7 +357,7 @@ Partial Class Form11_事業組立
         'Label8
         '
         Me.Label8.AutoSize = True
-        Me.Label8.Location = New System.Drawing.Point(970, 168)
+        Me.Label8.Location = New System.Drawing.Point(800, 8)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(29, 12)
         Me.Label8.TabIndex = 31
@@ -365,14 +365,14 @@ Partial Class Form11_事業組立
         '
         'RichTextBox5
         '
-        Me.RichTextBox5.Location = New System.Drawing.Point(970, 184)
+        Me.RichTextBox5.Location = New System.Drawing.Point(800, 24)
         Me.RichTextBox5.Name = "RichTextBox5"
-        Me.RichTextBox5.Size = New System.Drawing.Size(190, 180)
+        Me.RichTextBox5.Size = New System.Drawing.Size(150, 150)
         Me.RichTextBox5.TabIndex = 32
         '
         'Button4
         '
-        Me.Button4.Location = New System.Drawing.Point(750, 385)
+        Me.Button4.Location = New System.Drawing.Point(630, 385)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(100, 28)
         Me.Button4.TabIndex = 33
@@ -381,7 +381,7 @@ Partial Class Form11_事業組立
         '
         'Button3
         '
-        Me.Button3.Location = New System.Drawing.Point(860, 385)
+        Me.Button3.Location = New System.Drawing.Point(740, 385)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(100, 28)
         Me.Button3.TabIndex = 34
@@ -390,7 +390,7 @@ Partial Class Form11_事業組立
         '
         'Button2
         '
-        Me.Button2.Location = New System.Drawing.Point(970, 385)
+        Me.Button2.Location = New System.Drawing.Point(850, 385)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(100, 28)
         Me.Button2.TabIndex = 35
@@ -401,7 +401,7 @@ Partial Class Form11_事業組立
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1172, 425)
+        Me.ClientSize = New System.Drawing.Size(962, 425)
         Me.Controls.Add(Me.Button6)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Button1)
