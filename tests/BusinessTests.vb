@@ -55,9 +55,8 @@ Public Class BusinessTests
                    UI.Forms.Form13_事業計画.Button3.PerformClick()
                    Assert.True(UI.Forms.Form12_資源流通工夫.Visible)
                    UI.Forms.Form13_事業計画.Show()
-                   保存Fg = False
                    UI.Forms.Form13_事業計画.Button4.PerformClick()
-                   Assert.True(保存Fg)
+                   Assert.Single(Directory.GetFiles(パス変換("C:\Loupe2015\Work\SaveData")))
                    UI.Forms.Form13_事業計画.Button2.PerformClick()
                    Assert.True(UI.Forms.Form2_目次.Visible)
                End Sub)

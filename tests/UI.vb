@@ -55,13 +55,28 @@ Public Module UI
         If failure IsNot Nothing Then Throw New Exception(failure.ToString(), failure)
     End Sub
 
-    ''' <summary>Closes every open form, so that the next test starts from fresh default instances.</summary>
+    ''' <summary>
+    ''' Closes every open form and gives the next test a fresh start: new default instances, the
+    ''' globals of Module1 as at program start, and HOME at an empty temporary folder.
+    ''' </summary>
     Public Sub CloseAll()
         Run(Sub()
                 For Each f In Application.OpenForms.Cast(Of Form).ToList()
                     f.Close()
                 Next
             End Sub)
+        For Each f In GetType(Loupe2015.Module1).GetFields(Reflection.BindingFlags.Public Or Reflection.BindingFlags.Static)
+            Dim value = f.GetValue(Nothing)
+            If TypeOf value Is Array Then
+                Dim a = CType(value, Array)
+                f.SetValue(Nothing, Array.CreateInstance(f.FieldType.GetElementType(), Enumerable.Range(0, a.Rank).Select(Function(r) a.GetLength(r)).ToArray()))
+            Else
+                f.SetValue(Nothing, If(f.FieldType.IsValueType, Activator.CreateInstance(f.FieldType), Nothing))
+            End If
+        Next
+        Dim home = Path.Combine(Path.GetTempPath(), "loupe-test-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(home)
+        Environment.SetEnvironmentVariable("HOME", home)
     End Sub
 
     Private Sub AnswerBoxes(sender As Object, e As EventArgs)
