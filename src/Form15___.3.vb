@@ -196,6 +196,7 @@ Partial Public Class Form15_監査
 
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        Call KansaKeisan()
         保存Fg = True
         Cursor = Cursors.WaitCursor
         データ保存()
@@ -206,6 +207,7 @@ Partial Public Class Form15_監査
     'Button6_Click
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         ' The next audit form is shown before this one closes.
+        Call KansaKeisan()
         Form27_フォーム監査.Show()
         Me.Close()
     End Sub
