@@ -63,8 +63,8 @@ Public Class Form25_NPO印刷
         ' The background is white while the pages are captured, so the saved images are not
         ' tinted. Afterwards it is set to yellow, not back to the designer's green.
         PictureBox1.BackColor = Color.White
-        ' Files are written to C:\Loupe2015\MyData\Print as 組織1.jpg to 組織7.jpg. Nothing here
-        ' creates that folder, so it must already exist.
+        ' Files are written to C:\Loupe2015\MyData\Print as 特定非営利活動法人1.jpg to 特定非営利活動法人7.jpg.
+        ' Nothing here creates that folder, so it must already exist.
         For i As Integer = 1 To 7
 
             表示頁 = i
@@ -90,7 +90,7 @@ Public Class Form25_NPO印刷
             '前景を描画する
             Me.InvokePaint(PictureBox1, pea)
             '後始末
-            bmp.Save("C:\Loupe2015\MyData\Print\組織" + i.ToString + ".jpg")
+            bmp.Save("C:\Loupe2015\MyData\Print\特定非営利活動法人" + i.ToString + ".jpg")
             ' The Graphics draws on bmp, so it is released before the bitmap it wraps.
             g.Dispose()
             bmp.Dispose()
@@ -877,8 +877,6 @@ Public Class Form25_NPO印刷
         Gdisp = e
 
         データ処理("表示")
-
-        PictureBox1.Refresh()
     End Sub
 
 End Class

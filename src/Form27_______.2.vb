@@ -139,8 +139,8 @@ Public Class Form27_会計業務監査
             Me.InvokePaintBackground(PictureBox1, pe)
             Me.InvokePaint(PictureBox1, pe)
             ' The folder must already exist, because Bitmap.Save does not create it. Files are
-            ' named 外部評価内部評価1.jpg to 外部評価内部評価5.jpg and replace earlier files of the same name.
-            bmp.Save("C:\Loupe2015\MyData\Print\外部評価内部評価" + i.ToString + ".jpg")
+            ' named 監査1.jpg to 監査5.jpg and replace earlier files of the same name.
+            bmp.Save("C:\Loupe2015\MyData\Print\監査" + i.ToString + ".jpg")
             ' The Graphics is disposed before the Bitmap it draws on.
             g.Dispose()
             bmp.Dispose()
@@ -784,17 +784,16 @@ Public Class Form27_会計業務監査
                 x1 = 120
                 y1 = y1 + bottom + 70
                 g.DrawString("【　監査　】", New Font("MS Pゴシック", 12), Brushes.Black, x1, y1)
-                ' The self-assessment comes from Form15_監査's radio buttons, read in the same
-                ' rating order as the questions.
-                If Form15_監査.RadioButton1.Checked = True Then
+                ' The self-assessment is Form15_監査's rating, 5 for 良い down to 1 for わからない.
+                If 評価点F15 = 5 Then
                     ST = "良い（問題点はない）"
-                ElseIf Form15_監査.RadioButton2.Checked = True Then
+                ElseIf 評価点F15 = 4 Then
                     ST = "まあまあ（とくに問題点はなく良い状態である）"
-                ElseIf Form15_監査.RadioButton3.Checked = True Then
+                ElseIf 評価点F15 = 3 Then
                     ST = "普通（一般的な状態）"
-                ElseIf Form15_監査.RadioButton4.Checked = True Then
+                ElseIf 評価点F15 = 2 Then
                     ST = "改善が必要（問題点を認識している）"
-                ElseIf Form15_監査.RadioButton5.Checked = True Then
+                ElseIf 評価点F15 = 1 Then
                     ST = "わからない（知識不足である）"
                 End If
                 x1 = 135
@@ -851,7 +850,6 @@ Public Class Form27_会計業務監査
         ' The event args are kept for データ処理 and are only valid while this handler runs.
         Gdisp = e
         データ処理("表示")
-        PictureBox1.Refresh()
     End Sub
 
 End Class
