@@ -999,7 +999,6 @@ Public Class Form24_Form印刷保存
         Else
             Gdisp = e
             データ処理("表示")
-            PictureBox1.Refresh()
         End If
     End Sub
     ''' <summary>

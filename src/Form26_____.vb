@@ -157,7 +157,6 @@ Public Class Form26_評価印刷
         ' The latest screen paint args. データ処理 takes its Graphics from here, even when printing.
         Gdisp = e
         データ処理("表示")
-        PictureBox1.Refresh()
     End Sub
 
     ''' <summary>

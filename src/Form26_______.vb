@@ -367,7 +367,6 @@ Public Class Form26_フォーム評価
         ' reaches the last box. 出力Ｄ and 出力Ｅ do not set it, so those pages keep the height left by
         ' the page drawn before them.
         PictureBox1.Height = y1
-        PictureBox1.Refresh()
 
 
     End Sub
@@ -509,7 +508,6 @@ Public Class Form26_フォーム評価
         ' the height is applied to the picture box.
         y1 = y1 + 200
         PictureBox1.Height = y1
-        PictureBox1.Refresh()
 
 
     End Sub
@@ -674,7 +672,6 @@ Public Class Form26_フォーム評価
         Ｇ.DrawRectangle(Pens.Black, rect1.X, rect1.Y - 3, rect1.Width, rect1.Height + 3)
         y1 = y1 + 150
         PictureBox1.Height = y1
-        PictureBox1.Refresh()
 
 
     End Sub

@@ -567,7 +567,6 @@ Public Class Form27_フォーム監査
         ' The picture height is the last y plus 100, so the form's scroll range reaches the last
         ' box. Page 1 ends at y = 995, which gives a height of 1095.
         PictureBox1.Height = y + 100
-        PictureBox1.Refresh()
     End Sub
     Private Sub 出力Ｂ()
         Dim mj As Font = New Font("MS ゴシック", 10)
@@ -684,7 +683,6 @@ Public Class Form27_フォーム監査
         y += 120
 
         PictureBox1.Height = y + 100
-        PictureBox1.Refresh()
     End Sub
     Private Sub 出力Ｃ()
         Dim mj As Font = New Font("MS ゴシック", 10)
@@ -832,7 +830,6 @@ Public Class Form27_フォーム監査
         y += 120
 
         PictureBox1.Height = y + 100
-        PictureBox1.Refresh()
     End Sub
 
     Private Sub 出力Ｄ()
@@ -974,7 +971,6 @@ Public Class Form27_フォーム監査
         y += 120
 
         PictureBox1.Height = y + 100
-        PictureBox1.Refresh()
     End Sub
     Private Sub 出力Ｅ()
         Dim mj As Font = New Font("MS ゴシック", 10)
@@ -1071,7 +1067,6 @@ Public Class Form27_フォーム監査
         g.DrawString(txt, mj, Brushes.Black, x, y)
 
         PictureBox1.Height = y + 100
-        PictureBox1.Refresh()
 
     End Sub
 
