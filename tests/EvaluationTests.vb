@@ -1,0 +1,96 @@
+Imports Loupe2015.Module1
+
+Public Class EvaluationTests
+    Public Sub New()
+        UI.CloseAll()
+        起動mode = 55
+        記載者st = "山田" : Mailst = "taro@example.org" : 所属st = "事務局"
+        Array.Clear(ボタン, 0, ボタン.Length)
+        Array.Clear(KansaCheck, 0, KansaCheck.Length)
+    End Sub
+
+    <Fact>
+    Public Sub Form14AnswersSetButtonsAndScoresAndComeBack()
+        UI.Run(Sub()
+                   UI.Forms.Form2_目次.Show()
+                   UI.Forms.Form2_目次.Button10.PerformClick()
+                   Dim f = UI.Forms.Form14_内外評価
+                   f.RadioButton6.Checked = True    ' question 1, 良い (5)
+                   f.RadioButton12.Checked = True   ' question 2, まあまあ (4)
+                   f.RadioButton75.Checked = True   ' question 14, わからない (1)
+                   f.RadioButton2.Checked = True
+                   f.RichTextBox5.Text = "感想"
+                   f.Button1.PerformClick()
+                   Assert.True(ボタン(1) And ボタン(7) And ボタン(70))
+                   Assert.Equal(3, ボタン.Count(Function(b) b))
+                   Assert.Equal(9 / 35 * 100, 内部評価, 6)
+                   Assert.Equal(1 / 35 * 100, 外部評価, 6)
+                   Assert.Equal(4, 評価点F14)
+                   UI.Forms.Form14_内外評価.Show()
+                   f = UI.Forms.Form14_内外評価
+                   Assert.True(f.RadioButton6.Checked And f.RadioButton12.Checked And f.RadioButton75.Checked)
+                   Assert.True(f.RadioButton2.Checked)
+                   Assert.Equal("感想", f.RichTextBox5.Text)
+                   f.RadioButton10.Checked = True   ' question 1 again, わからない (1)
+                   f.Button4.PerformClick()
+                   Assert.True(UI.Forms.Form26_フォーム評価.Visible)
+                   Assert.False(ボタン(1))
+                   Assert.Equal(5 / 35 * 100, 内部評価, 6)
+               End Sub)
+        Assert.Empty(UI.Boxes)
+    End Sub
+
+    <Fact>
+    Public Sub Form15SaveAndPrintStoreTheAnswersJustTicked()
+        UI.Run(Sub()
+                   UI.Forms.Form2_目次.Show()
+                   UI.Forms.Form2_目次.Button11.PerformClick()
+                   Dim f = UI.Forms.Form15_監査
+                   Assert.True(f.Visible)
+                   f.RadioButton7.Checked = True
+                   f.Button5.PerformClick()
+                   Assert.True(KansaCheck(2))
+                   f.RadioButton8.Checked = True
+                   f.Button6.PerformClick()
+                   Assert.True(UI.Forms.Form27_フォーム監査.Visible)
+                   Assert.Equal("普通　(一般的)", UI.Forms.Form27_フォーム監査.採点(1))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Form16ShowsRatingsAndScores()
+        評価点F8 = 5 : 感想stF8 = "組織の感想" : 評価点F15 = 2 : 評価点F4 = 0
+        組織評価点 = 45 : NOP法人評価点 = -10
+        内部評価 = 60 : 外部評価 = 20 : 会計監査値 = 40 : 業務監査値 = 80
+        UI.Run(Sub()
+                   UI.Forms.Form2_目次.Show()
+                   UI.Forms.Form2_目次.Button15.PerformClick()
+                   Dim f = UI.Forms.Form16_評価
+                   Assert.True(f.Visible)
+                   Assert.Equal("良い", f.DataGridView1.Rows(4).Cells(1).Value)
+                   Assert.Equal("組織の感想", f.DataGridView1.Rows(4).Cells(2).Value)
+                   Assert.Equal("改善が必要", f.DataGridView1.Rows(11).Cells(1).Value)
+                   Assert.Equal("", f.DataGridView1.Rows(0).Cells(1).Value)
+                   Assert.Equal({"50", "0", "60", "20", "40", "80"},
+                                {f.TextBox1.Text, f.TextBox2.Text, f.TextBox3.Text, f.TextBox4.Text, f.TextBox5.Text, f.TextBox6.Text})
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Form23ButtonsOpenTheirViews()
+        UI.Run(Sub()
+                   Dim views = {"Form24_Form印刷保存", "Form25_NPO印刷", "Form26_評価印刷", "Form27_会計業務監査"}
+                   For i As Integer = 0 To 3
+                       UI.Forms.Form2_目次.Show()
+                       UI.Forms.Form2_目次.Button9.PerformClick()
+                       Dim menu = UI.Forms.Form23_印刷
+                       CType(menu.Controls("Button" & (i + 1)), Button).PerformClick()
+                       Application.DoEvents()
+                       Dim open = Application.OpenForms.Cast(Of Form).Single(Function(x) x.Visible)
+                       Assert.Equal(views(i), open.Name)
+                       open.Close()
+                   Next
+               End Sub)
+        Assert.Empty(UI.Boxes)
+    End Sub
+End Class
