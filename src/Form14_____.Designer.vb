@@ -164,7 +164,7 @@ Partial Class Form14_内外評価
         Me.GroupBox2.Controls.Add(Me.GroupBox10)
         Me.GroupBox2.Location = New System.Drawing.Point(4, 8)
         Me.GroupBox2.Name = "GroupBox2"
-        Me.GroupBox2.Size = New System.Drawing.Size(510, 590)
+        Me.GroupBox2.Size = New System.Drawing.Size(465, 590)
         Me.GroupBox2.TabIndex = 1
         Me.GroupBox2.TabStop = False
         Me.GroupBox2.Text = "内部評価"
@@ -179,7 +179,7 @@ Partial Class Form14_内外評価
         Me.GroupBox4.Controls.Add(Me.RadioButton10)
         Me.GroupBox4.Location = New System.Drawing.Point(5, 18)
         Me.GroupBox4.Name = "GroupBox4"
-        Me.GroupBox4.Size = New System.Drawing.Size(500, 78)
+        Me.GroupBox4.Size = New System.Drawing.Size(455, 78)
         Me.GroupBox4.TabIndex = 2
         Me.GroupBox4.TabStop = False
         Me.GroupBox4.Text = "[1] ガバナンス　１．社員総会・理事会"
@@ -189,14 +189,14 @@ Partial Class Form14_内外評価
         Me.Label1.AutoSize = False
         Me.Label1.Location = New System.Drawing.Point(6, 16)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(488, 30)
+        Me.Label1.Size = New System.Drawing.Size(443, 30)
         Me.Label1.TabIndex = 3
         Me.Label1.Text = "問．社員総会・理事会の運営は適切か？役員選任・解任・任期について適切な運営がされているか？"
         '
         'RadioButton6
         '
         Me.RadioButton6.AutoSize = True
-        Me.RadioButton6.Location = New System.Drawing.Point(36, 52)
+        Me.RadioButton6.Location = New System.Drawing.Point(20, 52)
         Me.RadioButton6.Name = "RadioButton6"
         Me.RadioButton6.Size = New System.Drawing.Size(45, 16)
         Me.RadioButton6.TabIndex = 4
@@ -207,7 +207,7 @@ Partial Class Form14_内外評価
         'RadioButton7
         '
         Me.RadioButton7.AutoSize = True
-        Me.RadioButton7.Location = New System.Drawing.Point(85, 52)
+        Me.RadioButton7.Location = New System.Drawing.Point(80, 52)
         Me.RadioButton7.Name = "RadioButton7"
         Me.RadioButton7.Size = New System.Drawing.Size(61, 16)
         Me.RadioButton7.TabIndex = 5
@@ -218,7 +218,7 @@ Partial Class Form14_内外評価
         'RadioButton8
         '
         Me.RadioButton8.AutoSize = True
-        Me.RadioButton8.Location = New System.Drawing.Point(150, 52)
+        Me.RadioButton8.Location = New System.Drawing.Point(160, 52)
         Me.RadioButton8.Name = "RadioButton8"
         Me.RadioButton8.Size = New System.Drawing.Size(47, 16)
         Me.RadioButton8.TabIndex = 6
@@ -229,7 +229,7 @@ Partial Class Form14_内外評価
         'RadioButton9
         '
         Me.RadioButton9.AutoSize = True
-        Me.RadioButton9.Location = New System.Drawing.Point(201, 52)
+        Me.RadioButton9.Location = New System.Drawing.Point(220, 52)
         Me.RadioButton9.Name = "RadioButton9"
         Me.RadioButton9.Size = New System.Drawing.Size(81, 16)
         Me.RadioButton9.TabIndex = 7
@@ -240,7 +240,7 @@ Partial Class Form14_内外評価
         'RadioButton10
         '
         Me.RadioButton10.AutoSize = True
-        Me.RadioButton10.Location = New System.Drawing.Point(290, 52)
+        Me.RadioButton10.Location = New System.Drawing.Point(320, 52)
         Me.RadioButton10.Name = "RadioButton10"
         Me.RadioButton10.Size = New System.Drawing.Size(71, 16)
         Me.RadioButton10.TabIndex = 8
@@ -258,7 +258,7 @@ Partial Class Form14_内外評価
         Me.GroupBox5.Controls.Add(Me.RadioButton15)
         Me.GroupBox5.Location = New System.Drawing.Point(5, 99)
         Me.GroupBox5.Name = "GroupBox5"
-        Me.GroupBox5.Size = New System.Drawing.Size(500, 78)
+        Me.GroupBox5.Size = New System.Drawing.Size(455, 78)
         Me.GroupBox5.TabIndex = 9
         Me.GroupBox5.TabStop = False
         Me.GroupBox5.Text = "[2] ガバナンス　２．役割と責任"
@@ -268,14 +268,14 @@ Partial Class Form14_内外評価
         Me.Label2.AutoSize = False
         Me.Label2.Location = New System.Drawing.Point(6, 16)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(488, 30)
+        Me.Label2.Size = New System.Drawing.Size(443, 30)
         Me.Label2.TabIndex = 10
         Me.Label2.Text = "問．スタッフの役割と責任は明確か？　チームマネジメントリーダーは居るか？"
         '
         'RadioButton11
         '
         Me.RadioButton11.AutoSize = True
-        Me.RadioButton11.Location = New System.Drawing.Point(36, 52)
+        Me.RadioButton11.Location = New System.Drawing.Point(20, 52)
         Me.RadioButton11.Name = "RadioButton11"
         Me.RadioButton11.Size = New System.Drawing.Size(45, 16)
         Me.RadioButton11.TabIndex = 11
@@ -286,7 +286,7 @@ Partial Class Form14_内外評価
         'RadioButton12
         '
         Me.RadioButton12.AutoSize = True
-        Me.RadioButton12.Location = New System.Drawing.Point(85, 52)
+        Me.RadioButton12.Location = New System.Drawing.Point(80, 52)
         Me.RadioButton12.Name = "RadioButton12"
         Me.RadioButton12.Size = New System.Drawing.Size(61, 16)
         Me.RadioButton12.TabIndex = 12
@@ -297,7 +297,7 @@ Partial Class Form14_内外評価
         'RadioButton13
         '
         Me.RadioButton13.AutoSize = True
-        Me.RadioButton13.Location = New System.Drawing.Point(150, 52)
+        Me.RadioButton13.Location = New System.Drawing.Point(160, 52)
         Me.RadioButton13.Name = "RadioButton13"
         Me.RadioButton13.Size = New System.Drawing.Size(47, 16)
         Me.RadioButton13.TabIndex = 13
@@ -308,7 +308,7 @@ Partial Class Form14_内外評価
         'RadioButton14
         '
         Me.RadioButton14.AutoSize = True
-        Me.RadioButton14.Location = New System.Drawing.Point(201, 52)
+        Me.RadioButton14.Location = New System.Drawing.Point(220, 52)
         Me.RadioButton14.Name = "RadioButton14"
         Me.RadioButton14.Size = New System.Drawing.Size(81, 16)
         Me.RadioButton14.TabIndex = 14
@@ -319,7 +319,7 @@ Partial Class Form14_内外評価
         'RadioButton15
         '
         Me.RadioButton15.AutoSize = True
-        Me.RadioButton15.Location = New System.Drawing.Point(290, 52)
+        Me.RadioButton15.Location = New System.Drawing.Point(320, 52)
         Me.RadioButton15.Name = "RadioButton15"
         Me.RadioButton15.Size = New System.Drawing.Size(71, 16)
         Me.RadioButton15.TabIndex = 15
@@ -337,7 +337,7 @@ Partial Class Form14_内外評価
         Me.GroupBox6.Controls.Add(Me.RadioButton20)
         Me.GroupBox6.Location = New System.Drawing.Point(5, 180)
         Me.GroupBox6.Name = "GroupBox6"
-        Me.GroupBox6.Size = New System.Drawing.Size(500, 78)
+        Me.GroupBox6.Size = New System.Drawing.Size(455, 78)
         Me.GroupBox6.TabIndex = 16
         Me.GroupBox6.TabStop = False
         Me.GroupBox6.Text = "[3] ガバナンス　３．事業意義・成果目標"
@@ -347,14 +347,14 @@ Partial Class Form14_内外評価
         Me.Label3.AutoSize = False
         Me.Label3.Location = New System.Drawing.Point(6, 16)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(488, 30)
+        Me.Label3.Size = New System.Drawing.Size(443, 30)
         Me.Label3.TabIndex = 17
         Me.Label3.Text = "問．「我々は何々のために、何々をする」が共有され明確な目的とビジョン達成の目標を立てているか？"
         '
         'RadioButton16
         '
         Me.RadioButton16.AutoSize = True
-        Me.RadioButton16.Location = New System.Drawing.Point(36, 52)
+        Me.RadioButton16.Location = New System.Drawing.Point(20, 52)
         Me.RadioButton16.Name = "RadioButton16"
         Me.RadioButton16.Size = New System.Drawing.Size(45, 16)
         Me.RadioButton16.TabIndex = 18
@@ -365,7 +365,7 @@ Partial Class Form14_内外評価
         'RadioButton17
         '
         Me.RadioButton17.AutoSize = True
-        Me.RadioButton17.Location = New System.Drawing.Point(85, 52)
+        Me.RadioButton17.Location = New System.Drawing.Point(80, 52)
         Me.RadioButton17.Name = "RadioButton17"
         Me.RadioButton17.Size = New System.Drawing.Size(61, 16)
         Me.RadioButton17.TabIndex = 19
@@ -376,7 +376,7 @@ Partial Class Form14_内外評価
         'RadioButton18
         '
         Me.RadioButton18.AutoSize = True
-        Me.RadioButton18.Location = New System.Drawing.Point(150, 52)
+        Me.RadioButton18.Location = New System.Drawing.Point(160, 52)
         Me.RadioButton18.Name = "RadioButton18"
         Me.RadioButton18.Size = New System.Drawing.Size(47, 16)
         Me.RadioButton18.TabIndex = 20
@@ -387,7 +387,7 @@ Partial Class Form14_内外評価
         'RadioButton19
         '
         Me.RadioButton19.AutoSize = True
-        Me.RadioButton19.Location = New System.Drawing.Point(201, 52)
+        Me.RadioButton19.Location = New System.Drawing.Point(220, 52)
         Me.RadioButton19.Name = "RadioButton19"
         Me.RadioButton19.Size = New System.Drawing.Size(81, 16)
         Me.RadioButton19.TabIndex = 21
@@ -398,7 +398,7 @@ Partial Class Form14_内外評価
         'RadioButton20
         '
         Me.RadioButton20.AutoSize = True
-        Me.RadioButton20.Location = New System.Drawing.Point(290, 52)
+        Me.RadioButton20.Location = New System.Drawing.Point(320, 52)
         Me.RadioButton20.Name = "RadioButton20"
         Me.RadioButton20.Size = New System.Drawing.Size(71, 16)
         Me.RadioButton20.TabIndex = 22
@@ -416,7 +416,7 @@ Partial Class Form14_内外評価
         Me.GroupBox7.Controls.Add(Me.RadioButton25)
         Me.GroupBox7.Location = New System.Drawing.Point(5, 261)
         Me.GroupBox7.Name = "GroupBox7"
-        Me.GroupBox7.Size = New System.Drawing.Size(500, 78)
+        Me.GroupBox7.Size = New System.Drawing.Size(455, 78)
         Me.GroupBox7.TabIndex = 23
         Me.GroupBox7.TabStop = False
         Me.GroupBox7.Text = "[4] コンプライアンス　会計規定・就労規定・組織風土"
@@ -426,14 +426,14 @@ Partial Class Form14_内外評価
         Me.Label4.AutoSize = False
         Me.Label4.Location = New System.Drawing.Point(6, 16)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(488, 30)
+        Me.Label4.Size = New System.Drawing.Size(443, 30)
         Me.Label4.TabIndex = 24
         Me.Label4.Text = "問．諸内部規定は遵守されているか？　組織風土は健全か？"
         '
         'RadioButton21
         '
         Me.RadioButton21.AutoSize = True
-        Me.RadioButton21.Location = New System.Drawing.Point(36, 52)
+        Me.RadioButton21.Location = New System.Drawing.Point(20, 52)
         Me.RadioButton21.Name = "RadioButton21"
         Me.RadioButton21.Size = New System.Drawing.Size(45, 16)
         Me.RadioButton21.TabIndex = 25
@@ -444,7 +444,7 @@ Partial Class Form14_内外評価
         'RadioButton22
         '
         Me.RadioButton22.AutoSize = True
-        Me.RadioButton22.Location = New System.Drawing.Point(85, 52)
+        Me.RadioButton22.Location = New System.Drawing.Point(80, 52)
         Me.RadioButton22.Name = "RadioButton22"
         Me.RadioButton22.Size = New System.Drawing.Size(61, 16)
         Me.RadioButton22.TabIndex = 26
@@ -455,7 +455,7 @@ Partial Class Form14_内外評価
         'RadioButton23
         '
         Me.RadioButton23.AutoSize = True
-        Me.RadioButton23.Location = New System.Drawing.Point(150, 52)
+        Me.RadioButton23.Location = New System.Drawing.Point(160, 52)
         Me.RadioButton23.Name = "RadioButton23"
         Me.RadioButton23.Size = New System.Drawing.Size(47, 16)
         Me.RadioButton23.TabIndex = 27
@@ -466,7 +466,7 @@ Partial Class Form14_内外評価
         'RadioButton24
         '
         Me.RadioButton24.AutoSize = True
-        Me.RadioButton24.Location = New System.Drawing.Point(201, 52)
+        Me.RadioButton24.Location = New System.Drawing.Point(220, 52)
         Me.RadioButton24.Name = "RadioButton24"
         Me.RadioButton24.Size = New System.Drawing.Size(81, 16)
         Me.RadioButton24.TabIndex = 28
@@ -477,7 +477,7 @@ Partial Class Form14_内外評価
         'RadioButton25
         '
         Me.RadioButton25.AutoSize = True
-        Me.RadioButton25.Location = New System.Drawing.Point(290, 52)
+        Me.RadioButton25.Location = New System.Drawing.Point(320, 52)
         Me.RadioButton25.Name = "RadioButton25"
         Me.RadioButton25.Size = New System.Drawing.Size(71, 16)
         Me.RadioButton25.TabIndex = 29
@@ -495,7 +495,7 @@ Partial Class Form14_内外評価
         Me.GroupBox8.Controls.Add(Me.RadioButton30)
         Me.GroupBox8.Location = New System.Drawing.Point(5, 342)
         Me.GroupBox8.Name = "GroupBox8"
-        Me.GroupBox8.Size = New System.Drawing.Size(500, 78)
+        Me.GroupBox8.Size = New System.Drawing.Size(455, 78)
         Me.GroupBox8.TabIndex = 30
         Me.GroupBox8.TabStop = False
         Me.GroupBox8.Text = "[5] マネジメント　１．ミッション・ビジョン"
@@ -505,14 +505,14 @@ Partial Class Form14_内外評価
         Me.Label5.AutoSize = False
         Me.Label5.Location = New System.Drawing.Point(6, 16)
         Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(488, 30)
+        Me.Label5.Size = New System.Drawing.Size(443, 30)
         Me.Label5.TabIndex = 31
         Me.Label5.Text = "問．ミッション・ビジョンを全員が共有しているか？　日常それらが語られ話題となるか？"
         '
         'RadioButton26
         '
         Me.RadioButton26.AutoSize = True
-        Me.RadioButton26.Location = New System.Drawing.Point(36, 52)
+        Me.RadioButton26.Location = New System.Drawing.Point(20, 52)
         Me.RadioButton26.Name = "RadioButton26"
         Me.RadioButton26.Size = New System.Drawing.Size(45, 16)
         Me.RadioButton26.TabIndex = 32
@@ -523,7 +523,7 @@ Partial Class Form14_内外評価
         'RadioButton27
         '
         Me.RadioButton27.AutoSize = True
-        Me.RadioButton27.Location = New System.Drawing.Point(85, 52)
+        Me.RadioButton27.Location = New System.Drawing.Point(80, 52)
         Me.RadioButton27.Name = "RadioButton27"
         Me.RadioButton27.Size = New System.Drawing.Size(61, 16)
         Me.RadioButton27.TabIndex = 33
@@ -534,7 +534,7 @@ Partial Class Form14_内外評価
         'RadioButton28
         '
         Me.RadioButton28.AutoSize = True
-        Me.RadioButton28.Location = New System.Drawing.Point(150, 52)
+        Me.RadioButton28.Location = New System.Drawing.Point(160, 52)
         Me.RadioButton28.Name = "RadioButton28"
         Me.RadioButton28.Size = New System.Drawing.Size(47, 16)
         Me.RadioButton28.TabIndex = 34
@@ -545,7 +545,7 @@ Partial Class Form14_内外評価
         'RadioButton29
         '
         Me.RadioButton29.AutoSize = True
-        Me.RadioButton29.Location = New System.Drawing.Point(201, 52)
+        Me.RadioButton29.Location = New System.Drawing.Point(220, 52)
         Me.RadioButton29.Name = "RadioButton29"
         Me.RadioButton29.Size = New System.Drawing.Size(81, 16)
         Me.RadioButton29.TabIndex = 35
@@ -556,7 +556,7 @@ Partial Class Form14_内外評価
         'RadioButton30
         '
         Me.RadioButton30.AutoSize = True
-        Me.RadioButton30.Location = New System.Drawing.Point(290, 52)
+        Me.RadioButton30.Location = New System.Drawing.Point(320, 52)
         Me.RadioButton30.Name = "RadioButton30"
         Me.RadioButton30.Size = New System.Drawing.Size(71, 16)
         Me.RadioButton30.TabIndex = 36
@@ -574,7 +574,7 @@ Partial Class Form14_内外評価
         Me.GroupBox9.Controls.Add(Me.RadioButton35)
         Me.GroupBox9.Location = New System.Drawing.Point(5, 423)
         Me.GroupBox9.Name = "GroupBox9"
-        Me.GroupBox9.Size = New System.Drawing.Size(500, 78)
+        Me.GroupBox9.Size = New System.Drawing.Size(455, 78)
         Me.GroupBox9.TabIndex = 37
         Me.GroupBox9.TabStop = False
         Me.GroupBox9.Text = "[6] マネジメント　２．人事"
@@ -584,14 +584,14 @@ Partial Class Form14_内外評価
         Me.Label6.AutoSize = False
         Me.Label6.Location = New System.Drawing.Point(6, 16)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(488, 30)
+        Me.Label6.Size = New System.Drawing.Size(443, 30)
         Me.Label6.TabIndex = 38
         Me.Label6.Text = "問．強みを活かした人事で、活き活きしているか？　役割と責任の人事か？　コミットする人材がいるか？"
         '
         'RadioButton31
         '
         Me.RadioButton31.AutoSize = True
-        Me.RadioButton31.Location = New System.Drawing.Point(36, 52)
+        Me.RadioButton31.Location = New System.Drawing.Point(20, 52)
         Me.RadioButton31.Name = "RadioButton31"
         Me.RadioButton31.Size = New System.Drawing.Size(45, 16)
         Me.RadioButton31.TabIndex = 39
@@ -602,7 +602,7 @@ Partial Class Form14_内外評価
         'RadioButton32
         '
         Me.RadioButton32.AutoSize = True
-        Me.RadioButton32.Location = New System.Drawing.Point(85, 52)
+        Me.RadioButton32.Location = New System.Drawing.Point(80, 52)
         Me.RadioButton32.Name = "RadioButton32"
         Me.RadioButton32.Size = New System.Drawing.Size(61, 16)
         Me.RadioButton32.TabIndex = 40
@@ -613,7 +613,7 @@ Partial Class Form14_内外評価
         'RadioButton33
         '
         Me.RadioButton33.AutoSize = True
-        Me.RadioButton33.Location = New System.Drawing.Point(150, 52)
+        Me.RadioButton33.Location = New System.Drawing.Point(160, 52)
         Me.RadioButton33.Name = "RadioButton33"
         Me.RadioButton33.Size = New System.Drawing.Size(47, 16)
         Me.RadioButton33.TabIndex = 41
@@ -624,7 +624,7 @@ Partial Class Form14_内外評価
         'RadioButton34
         '
         Me.RadioButton34.AutoSize = True
-        Me.RadioButton34.Location = New System.Drawing.Point(201, 52)
+        Me.RadioButton34.Location = New System.Drawing.Point(220, 52)
         Me.RadioButton34.Name = "RadioButton34"
         Me.RadioButton34.Size = New System.Drawing.Size(81, 16)
         Me.RadioButton34.TabIndex = 42
@@ -635,7 +635,7 @@ Partial Class Form14_内外評価
         'RadioButton35
         '
         Me.RadioButton35.AutoSize = True
-        Me.RadioButton35.Location = New System.Drawing.Point(290, 52)
+        Me.RadioButton35.Location = New System.Drawing.Point(320, 52)
         Me.RadioButton35.Name = "RadioButton35"
         Me.RadioButton35.Size = New System.Drawing.Size(71, 16)
         Me.RadioButton35.TabIndex = 43
@@ -653,7 +653,7 @@ Partial Class Form14_内外評価
         Me.GroupBox10.Controls.Add(Me.RadioButton40)
         Me.GroupBox10.Location = New System.Drawing.Point(5, 504)
         Me.GroupBox10.Name = "GroupBox10"
-        Me.GroupBox10.Size = New System.Drawing.Size(500, 78)
+        Me.GroupBox10.Size = New System.Drawing.Size(455, 78)
         Me.GroupBox10.TabIndex = 44
         Me.GroupBox10.TabStop = False
         Me.GroupBox10.Text = "[7] マネジメント　３．成果"
@@ -663,14 +663,14 @@ Partial Class Form14_内外評価
         Me.Label7.AutoSize = False
         Me.Label7.Location = New System.Drawing.Point(6, 16)
         Me.Label7.Name = "Label7"
-        Me.Label7.Size = New System.Drawing.Size(488, 30)
+        Me.Label7.Size = New System.Drawing.Size(443, 30)
         Me.Label7.TabIndex = 45
         Me.Label7.Text = "問．活動成果の満足度・ビジョンへの達成度・外部評価から成果が評価されているか？"
         '
         'RadioButton36
         '
         Me.RadioButton36.AutoSize = True
-        Me.RadioButton36.Location = New System.Drawing.Point(36, 52)
+        Me.RadioButton36.Location = New System.Drawing.Point(20, 52)
         Me.RadioButton36.Name = "RadioButton36"
         Me.RadioButton36.Size = New System.Drawing.Size(45, 16)
         Me.RadioButton36.TabIndex = 46
@@ -681,7 +681,7 @@ Partial Class Form14_内外評価
         'RadioButton37
         '
         Me.RadioButton37.AutoSize = True
-        Me.RadioButton37.Location = New System.Drawing.Point(85, 52)
+        Me.RadioButton37.Location = New System.Drawing.Point(80, 52)
         Me.RadioButton37.Name = "RadioButton37"
         Me.RadioButton37.Size = New System.Drawing.Size(61, 16)
         Me.RadioButton37.TabIndex = 47
@@ -692,7 +692,7 @@ Partial Class Form14_内外評価
         'RadioButton38
         '
         Me.RadioButton38.AutoSize = True
-        Me.RadioButton38.Location = New System.Drawing.Point(150, 52)
+        Me.RadioButton38.Location = New System.Drawing.Point(160, 52)
         Me.RadioButton38.Name = "RadioButton38"
         Me.RadioButton38.Size = New System.Drawing.Size(47, 16)
         Me.RadioButton38.TabIndex = 48
@@ -703,7 +703,7 @@ Partial Class Form14_内外評価
         'RadioButton39
         '
         Me.RadioButton39.AutoSize = True
-        Me.RadioButton39.Location = New System.Drawing.Point(201, 52)
+        Me.RadioButton39.Location = New System.Drawing.Point(220, 52)
         Me.RadioButton39.Name = "RadioButton39"
         Me.RadioButton39.Size = New System.Drawing.Size(81, 16)
         Me.RadioButton39.TabIndex = 49
@@ -714,7 +714,7 @@ Partial Class Form14_内外評価
         'RadioButton40
         '
         Me.RadioButton40.AutoSize = True
-        Me.RadioButton40.Location = New System.Drawing.Point(290, 52)
+        Me.RadioButton40.Location = New System.Drawing.Point(320, 52)
         Me.RadioButton40.Name = "RadioButton40"
         Me.RadioButton40.Size = New System.Drawing.Size(71, 16)
         Me.RadioButton40.TabIndex = 50
@@ -731,9 +731,9 @@ Partial Class Form14_内外評価
         Me.GroupBox3.Controls.Add(Me.GroupBox15)
         Me.GroupBox3.Controls.Add(Me.GroupBox16)
         Me.GroupBox3.Controls.Add(Me.GroupBox17)
-        Me.GroupBox3.Location = New System.Drawing.Point(518, 8)
+        Me.GroupBox3.Location = New System.Drawing.Point(473, 8)
         Me.GroupBox3.Name = "GroupBox3"
-        Me.GroupBox3.Size = New System.Drawing.Size(510, 590)
+        Me.GroupBox3.Size = New System.Drawing.Size(465, 590)
         Me.GroupBox3.TabIndex = 51
         Me.GroupBox3.TabStop = False
         Me.GroupBox3.Text = "外部評価"
@@ -748,7 +748,7 @@ Partial Class Form14_内外評価
         Me.GroupBox11.Controls.Add(Me.RadioButton45)
         Me.GroupBox11.Location = New System.Drawing.Point(5, 18)
         Me.GroupBox11.Name = "GroupBox11"
-        Me.GroupBox11.Size = New System.Drawing.Size(500, 78)
+        Me.GroupBox11.Size = New System.Drawing.Size(455, 78)
         Me.GroupBox11.TabIndex = 52
         Me.GroupBox11.TabStop = False
         Me.GroupBox11.Text = "[8] マーケッティング・イノベーション　１．ミッション・ビジョンに共感をもち支援されているか？"
@@ -758,14 +758,14 @@ Partial Class Form14_内外評価
         Me.Label8.AutoSize = False
         Me.Label8.Location = New System.Drawing.Point(6, 16)
         Me.Label8.Name = "Label8"
-        Me.Label8.Size = New System.Drawing.Size(488, 30)
+        Me.Label8.Size = New System.Drawing.Size(443, 30)
         Me.Label8.TabIndex = 53
         Me.Label8.Text = "問．活動が社会に受け入れられ、必要とされているか？　地域の問題解決に貢献しているか？"
         '
         'RadioButton41
         '
         Me.RadioButton41.AutoSize = True
-        Me.RadioButton41.Location = New System.Drawing.Point(36, 52)
+        Me.RadioButton41.Location = New System.Drawing.Point(20, 52)
         Me.RadioButton41.Name = "RadioButton41"
         Me.RadioButton41.Size = New System.Drawing.Size(45, 16)
         Me.RadioButton41.TabIndex = 54
@@ -776,7 +776,7 @@ Partial Class Form14_内外評価
         'RadioButton42
         '
         Me.RadioButton42.AutoSize = True
-        Me.RadioButton42.Location = New System.Drawing.Point(85, 52)
+        Me.RadioButton42.Location = New System.Drawing.Point(80, 52)
         Me.RadioButton42.Name = "RadioButton42"
         Me.RadioButton42.Size = New System.Drawing.Size(61, 16)
         Me.RadioButton42.TabIndex = 55
@@ -787,7 +787,7 @@ Partial Class Form14_内外評価
         'RadioButton43
         '
         Me.RadioButton43.AutoSize = True
-        Me.RadioButton43.Location = New System.Drawing.Point(150, 52)
+        Me.RadioButton43.Location = New System.Drawing.Point(160, 52)
         Me.RadioButton43.Name = "RadioButton43"
         Me.RadioButton43.Size = New System.Drawing.Size(47, 16)
         Me.RadioButton43.TabIndex = 56
@@ -798,7 +798,7 @@ Partial Class Form14_内外評価
         'RadioButton44
         '
         Me.RadioButton44.AutoSize = True
-        Me.RadioButton44.Location = New System.Drawing.Point(201, 52)
+        Me.RadioButton44.Location = New System.Drawing.Point(220, 52)
         Me.RadioButton44.Name = "RadioButton44"
         Me.RadioButton44.Size = New System.Drawing.Size(81, 16)
         Me.RadioButton44.TabIndex = 57
@@ -809,7 +809,7 @@ Partial Class Form14_内外評価
         'RadioButton45
         '
         Me.RadioButton45.AutoSize = True
-        Me.RadioButton45.Location = New System.Drawing.Point(290, 52)
+        Me.RadioButton45.Location = New System.Drawing.Point(320, 52)
         Me.RadioButton45.Name = "RadioButton45"
         Me.RadioButton45.Size = New System.Drawing.Size(71, 16)
         Me.RadioButton45.TabIndex = 58
@@ -827,7 +827,7 @@ Partial Class Form14_内外評価
         Me.GroupBox12.Controls.Add(Me.RadioButton50)
         Me.GroupBox12.Location = New System.Drawing.Point(5, 99)
         Me.GroupBox12.Name = "GroupBox12"
-        Me.GroupBox12.Size = New System.Drawing.Size(500, 78)
+        Me.GroupBox12.Size = New System.Drawing.Size(455, 78)
         Me.GroupBox12.TabIndex = 59
         Me.GroupBox12.TabStop = False
         Me.GroupBox12.Text = "[9] マーケッティング・イノベーション　２．提供するサービスや価値観に共感され受け入れられたか？"
@@ -837,14 +837,14 @@ Partial Class Form14_内外評価
         Me.Label9.AutoSize = False
         Me.Label9.Location = New System.Drawing.Point(6, 16)
         Me.Label9.Name = "Label9"
-        Me.Label9.Size = New System.Drawing.Size(488, 30)
+        Me.Label9.Size = New System.Drawing.Size(443, 30)
         Me.Label9.TabIndex = 60
         Me.Label9.Text = "問．積極的に顧客からの情報を収集しているか？　提供するサービスの見直しをしているか？"
         '
         'RadioButton46
         '
         Me.RadioButton46.AutoSize = True
-        Me.RadioButton46.Location = New System.Drawing.Point(36, 52)
+        Me.RadioButton46.Location = New System.Drawing.Point(20, 52)
         Me.RadioButton46.Name = "RadioButton46"
         Me.RadioButton46.Size = New System.Drawing.Size(45, 16)
         Me.RadioButton46.TabIndex = 61
@@ -855,7 +855,7 @@ Partial Class Form14_内外評価
         'RadioButton47
         '
         Me.RadioButton47.AutoSize = True
-        Me.RadioButton47.Location = New System.Drawing.Point(85, 52)
+        Me.RadioButton47.Location = New System.Drawing.Point(80, 52)
         Me.RadioButton47.Name = "RadioButton47"
         Me.RadioButton47.Size = New System.Drawing.Size(61, 16)
         Me.RadioButton47.TabIndex = 62
@@ -866,7 +866,7 @@ Partial Class Form14_内外評価
         'RadioButton48
         '
         Me.RadioButton48.AutoSize = True
-        Me.RadioButton48.Location = New System.Drawing.Point(150, 52)
+        Me.RadioButton48.Location = New System.Drawing.Point(160, 52)
         Me.RadioButton48.Name = "RadioButton48"
         Me.RadioButton48.Size = New System.Drawing.Size(47, 16)
         Me.RadioButton48.TabIndex = 63
@@ -877,7 +877,7 @@ Partial Class Form14_内外評価
         'RadioButton49
         '
         Me.RadioButton49.AutoSize = True
-        Me.RadioButton49.Location = New System.Drawing.Point(201, 52)
+        Me.RadioButton49.Location = New System.Drawing.Point(220, 52)
         Me.RadioButton49.Name = "RadioButton49"
         Me.RadioButton49.Size = New System.Drawing.Size(81, 16)
         Me.RadioButton49.TabIndex = 64
@@ -888,7 +888,7 @@ Partial Class Form14_内外評価
         'RadioButton50
         '
         Me.RadioButton50.AutoSize = True
-        Me.RadioButton50.Location = New System.Drawing.Point(290, 52)
+        Me.RadioButton50.Location = New System.Drawing.Point(320, 52)
         Me.RadioButton50.Name = "RadioButton50"
         Me.RadioButton50.Size = New System.Drawing.Size(71, 16)
         Me.RadioButton50.TabIndex = 65
@@ -906,7 +906,7 @@ Partial Class Form14_内外評価
         Me.GroupBox13.Controls.Add(Me.RadioButton55)
         Me.GroupBox13.Location = New System.Drawing.Point(5, 180)
         Me.GroupBox13.Name = "GroupBox13"
-        Me.GroupBox13.Size = New System.Drawing.Size(500, 78)
+        Me.GroupBox13.Size = New System.Drawing.Size(455, 78)
         Me.GroupBox13.TabIndex = 66
         Me.GroupBox13.TabStop = False
         Me.GroupBox13.Text = "[10] パートナシップ　１．他の団体や行政との情報交換やパートナシップが得られたか？"
@@ -916,14 +916,14 @@ Partial Class Form14_内外評価
         Me.Label10.AutoSize = False
         Me.Label10.Location = New System.Drawing.Point(6, 16)
         Me.Label10.Name = "Label10"
-        Me.Label10.Size = New System.Drawing.Size(488, 30)
+        Me.Label10.Size = New System.Drawing.Size(443, 30)
         Me.Label10.TabIndex = 67
         Me.Label10.Text = "問．単独な活動でなく他とのパートナーシップをもち、社会的な役割をもっているか？"
         '
         'RadioButton51
         '
         Me.RadioButton51.AutoSize = True
-        Me.RadioButton51.Location = New System.Drawing.Point(36, 52)
+        Me.RadioButton51.Location = New System.Drawing.Point(20, 52)
         Me.RadioButton51.Name = "RadioButton51"
         Me.RadioButton51.Size = New System.Drawing.Size(45, 16)
         Me.RadioButton51.TabIndex = 68
@@ -934,7 +934,7 @@ Partial Class Form14_内外評価
         'RadioButton52
         '
         Me.RadioButton52.AutoSize = True
-        Me.RadioButton52.Location = New System.Drawing.Point(85, 52)
+        Me.RadioButton52.Location = New System.Drawing.Point(80, 52)
         Me.RadioButton52.Name = "RadioButton52"
         Me.RadioButton52.Size = New System.Drawing.Size(61, 16)
         Me.RadioButton52.TabIndex = 69
@@ -945,7 +945,7 @@ Partial Class Form14_内外評価
         'RadioButton53
         '
         Me.RadioButton53.AutoSize = True
-        Me.RadioButton53.Location = New System.Drawing.Point(150, 52)
+        Me.RadioButton53.Location = New System.Drawing.Point(160, 52)
         Me.RadioButton53.Name = "RadioButton53"
         Me.RadioButton53.Size = New System.Drawing.Size(47, 16)
         Me.RadioButton53.TabIndex = 70
@@ -956,7 +956,7 @@ Partial Class Form14_内外評価
         'RadioButton54
         '
         Me.RadioButton54.AutoSize = True
-        Me.RadioButton54.Location = New System.Drawing.Point(201, 52)
+        Me.RadioButton54.Location = New System.Drawing.Point(220, 52)
         Me.RadioButton54.Name = "RadioButton54"
         Me.RadioButton54.Size = New System.Drawing.Size(81, 16)
         Me.RadioButton54.TabIndex = 71
@@ -967,7 +967,7 @@ Partial Class Form14_内外評価
         'RadioButton55
         '
         Me.RadioButton55.AutoSize = True
-        Me.RadioButton55.Location = New System.Drawing.Point(290, 52)
+        Me.RadioButton55.Location = New System.Drawing.Point(320, 52)
         Me.RadioButton55.Name = "RadioButton55"
         Me.RadioButton55.Size = New System.Drawing.Size(71, 16)
         Me.RadioButton55.TabIndex = 72
@@ -985,7 +985,7 @@ Partial Class Form14_内外評価
         Me.GroupBox14.Controls.Add(Me.RadioButton60)
         Me.GroupBox14.Location = New System.Drawing.Point(5, 261)
         Me.GroupBox14.Name = "GroupBox14"
-        Me.GroupBox14.Size = New System.Drawing.Size(500, 78)
+        Me.GroupBox14.Size = New System.Drawing.Size(455, 78)
         Me.GroupBox14.TabIndex = 73
         Me.GroupBox14.TabStop = False
         Me.GroupBox14.Text = "[11] パートナシップ　２．地域社会で役割をもち責任を果たしているか？"
@@ -995,14 +995,14 @@ Partial Class Form14_内外評価
         Me.Label11.AutoSize = False
         Me.Label11.Location = New System.Drawing.Point(6, 16)
         Me.Label11.Name = "Label11"
-        Me.Label11.Size = New System.Drawing.Size(488, 30)
+        Me.Label11.Size = New System.Drawing.Size(443, 30)
         Me.Label11.TabIndex = 74
         Me.Label11.Text = "問．組織の社会的な存続意義が評価されているか？"
         '
         'RadioButton56
         '
         Me.RadioButton56.AutoSize = True
-        Me.RadioButton56.Location = New System.Drawing.Point(36, 52)
+        Me.RadioButton56.Location = New System.Drawing.Point(20, 52)
         Me.RadioButton56.Name = "RadioButton56"
         Me.RadioButton56.Size = New System.Drawing.Size(45, 16)
         Me.RadioButton56.TabIndex = 75
@@ -1013,7 +1013,7 @@ Partial Class Form14_内外評価
         'RadioButton57
         '
         Me.RadioButton57.AutoSize = True
-        Me.RadioButton57.Location = New System.Drawing.Point(85, 52)
+        Me.RadioButton57.Location = New System.Drawing.Point(80, 52)
         Me.RadioButton57.Name = "RadioButton57"
         Me.RadioButton57.Size = New System.Drawing.Size(61, 16)
         Me.RadioButton57.TabIndex = 76
@@ -1024,7 +1024,7 @@ Partial Class Form14_内外評価
         'RadioButton58
         '
         Me.RadioButton58.AutoSize = True
-        Me.RadioButton58.Location = New System.Drawing.Point(150, 52)
+        Me.RadioButton58.Location = New System.Drawing.Point(160, 52)
         Me.RadioButton58.Name = "RadioButton58"
         Me.RadioButton58.Size = New System.Drawing.Size(47, 16)
         Me.RadioButton58.TabIndex = 77
@@ -1035,7 +1035,7 @@ Partial Class Form14_内外評価
         'RadioButton59
         '
         Me.RadioButton59.AutoSize = True
-        Me.RadioButton59.Location = New System.Drawing.Point(201, 52)
+        Me.RadioButton59.Location = New System.Drawing.Point(220, 52)
         Me.RadioButton59.Name = "RadioButton59"
         Me.RadioButton59.Size = New System.Drawing.Size(81, 16)
         Me.RadioButton59.TabIndex = 78
@@ -1046,7 +1046,7 @@ Partial Class Form14_内外評価
         'RadioButton60
         '
         Me.RadioButton60.AutoSize = True
-        Me.RadioButton60.Location = New System.Drawing.Point(290, 52)
+        Me.RadioButton60.Location = New System.Drawing.Point(320, 52)
         Me.RadioButton60.Name = "RadioButton60"
         Me.RadioButton60.Size = New System.Drawing.Size(71, 16)
         Me.RadioButton60.TabIndex = 79
@@ -1064,7 +1064,7 @@ Partial Class Form14_内外評価
         Me.GroupBox15.Controls.Add(Me.RadioButton65)
         Me.GroupBox15.Location = New System.Drawing.Point(5, 342)
         Me.GroupBox15.Name = "GroupBox15"
-        Me.GroupBox15.Size = New System.Drawing.Size(500, 78)
+        Me.GroupBox15.Size = New System.Drawing.Size(455, 78)
         Me.GroupBox15.TabIndex = 80
         Me.GroupBox15.TabStop = False
         Me.GroupBox15.Text = "[12] アンケート実施と情報収集　外部の要求・要望・ニーズ"
@@ -1074,14 +1074,14 @@ Partial Class Form14_内外評価
         Me.Label12.AutoSize = False
         Me.Label12.Location = New System.Drawing.Point(6, 16)
         Me.Label12.Name = "Label12"
-        Me.Label12.Size = New System.Drawing.Size(488, 30)
+        Me.Label12.Size = New System.Drawing.Size(443, 30)
         Me.Label12.TabIndex = 81
         Me.Label12.Text = "問．要求やニーズを掘り起こし顧客創造に努力しているか？"
         '
         'RadioButton61
         '
         Me.RadioButton61.AutoSize = True
-        Me.RadioButton61.Location = New System.Drawing.Point(36, 52)
+        Me.RadioButton61.Location = New System.Drawing.Point(20, 52)
         Me.RadioButton61.Name = "RadioButton61"
         Me.RadioButton61.Size = New System.Drawing.Size(45, 16)
         Me.RadioButton61.TabIndex = 82
@@ -1092,7 +1092,7 @@ Partial Class Form14_内外評価
         'RadioButton62
         '
         Me.RadioButton62.AutoSize = True
-        Me.RadioButton62.Location = New System.Drawing.Point(85, 52)
+        Me.RadioButton62.Location = New System.Drawing.Point(80, 52)
         Me.RadioButton62.Name = "RadioButton62"
         Me.RadioButton62.Size = New System.Drawing.Size(61, 16)
         Me.RadioButton62.TabIndex = 83
@@ -1103,7 +1103,7 @@ Partial Class Form14_内外評価
         'RadioButton63
         '
         Me.RadioButton63.AutoSize = True
-        Me.RadioButton63.Location = New System.Drawing.Point(150, 52)
+        Me.RadioButton63.Location = New System.Drawing.Point(160, 52)
         Me.RadioButton63.Name = "RadioButton63"
         Me.RadioButton63.Size = New System.Drawing.Size(47, 16)
         Me.RadioButton63.TabIndex = 84
@@ -1114,7 +1114,7 @@ Partial Class Form14_内外評価
         'RadioButton64
         '
         Me.RadioButton64.AutoSize = True
-        Me.RadioButton64.Location = New System.Drawing.Point(201, 52)
+        Me.RadioButton64.Location = New System.Drawing.Point(220, 52)
         Me.RadioButton64.Name = "RadioButton64"
         Me.RadioButton64.Size = New System.Drawing.Size(81, 16)
         Me.RadioButton64.TabIndex = 85
@@ -1125,7 +1125,7 @@ Partial Class Form14_内外評価
         'RadioButton65
         '
         Me.RadioButton65.AutoSize = True
-        Me.RadioButton65.Location = New System.Drawing.Point(290, 52)
+        Me.RadioButton65.Location = New System.Drawing.Point(320, 52)
         Me.RadioButton65.Name = "RadioButton65"
         Me.RadioButton65.Size = New System.Drawing.Size(71, 16)
         Me.RadioButton65.TabIndex = 86
@@ -1143,7 +1143,7 @@ Partial Class Form14_内外評価
         Me.GroupBox16.Controls.Add(Me.RadioButton70)
         Me.GroupBox16.Location = New System.Drawing.Point(5, 423)
         Me.GroupBox16.Name = "GroupBox16"
-        Me.GroupBox16.Size = New System.Drawing.Size(500, 78)
+        Me.GroupBox16.Size = New System.Drawing.Size(455, 78)
         Me.GroupBox16.TabIndex = 87
         Me.GroupBox16.TabStop = False
         Me.GroupBox16.Text = "[13] 受益者や資源提供者とのコミュニケーション"
@@ -1153,14 +1153,14 @@ Partial Class Form14_内外評価
         Me.Label13.AutoSize = False
         Me.Label13.Location = New System.Drawing.Point(6, 16)
         Me.Label13.Name = "Label13"
-        Me.Label13.Size = New System.Drawing.Size(488, 30)
+        Me.Label13.Size = New System.Drawing.Size(443, 30)
         Me.Label13.TabIndex = 88
         Me.Label13.Text = "問．顧客と積極的にコミュニケーションの機会をつくり連携と共助の輪ができているか？"
         '
         'RadioButton66
         '
         Me.RadioButton66.AutoSize = True
-        Me.RadioButton66.Location = New System.Drawing.Point(36, 52)
+        Me.RadioButton66.Location = New System.Drawing.Point(20, 52)
         Me.RadioButton66.Name = "RadioButton66"
         Me.RadioButton66.Size = New System.Drawing.Size(45, 16)
         Me.RadioButton66.TabIndex = 89
@@ -1171,7 +1171,7 @@ Partial Class Form14_内外評価
         'RadioButton67
         '
         Me.RadioButton67.AutoSize = True
-        Me.RadioButton67.Location = New System.Drawing.Point(85, 52)
+        Me.RadioButton67.Location = New System.Drawing.Point(80, 52)
         Me.RadioButton67.Name = "RadioButton67"
         Me.RadioButton67.Size = New System.Drawing.Size(61, 16)
         Me.RadioButton67.TabIndex = 90
@@ -1182,7 +1182,7 @@ Partial Class Form14_内外評価
         'RadioButton68
         '
         Me.RadioButton68.AutoSize = True
-        Me.RadioButton68.Location = New System.Drawing.Point(150, 52)
+        Me.RadioButton68.Location = New System.Drawing.Point(160, 52)
         Me.RadioButton68.Name = "RadioButton68"
         Me.RadioButton68.Size = New System.Drawing.Size(47, 16)
         Me.RadioButton68.TabIndex = 91
@@ -1193,7 +1193,7 @@ Partial Class Form14_内外評価
         'RadioButton69
         '
         Me.RadioButton69.AutoSize = True
-        Me.RadioButton69.Location = New System.Drawing.Point(201, 52)
+        Me.RadioButton69.Location = New System.Drawing.Point(220, 52)
         Me.RadioButton69.Name = "RadioButton69"
         Me.RadioButton69.Size = New System.Drawing.Size(81, 16)
         Me.RadioButton69.TabIndex = 92
@@ -1204,7 +1204,7 @@ Partial Class Form14_内外評価
         'RadioButton70
         '
         Me.RadioButton70.AutoSize = True
-        Me.RadioButton70.Location = New System.Drawing.Point(290, 52)
+        Me.RadioButton70.Location = New System.Drawing.Point(320, 52)
         Me.RadioButton70.Name = "RadioButton70"
         Me.RadioButton70.Size = New System.Drawing.Size(71, 16)
         Me.RadioButton70.TabIndex = 93
@@ -1222,7 +1222,7 @@ Partial Class Form14_内外評価
         Me.GroupBox17.Controls.Add(Me.RadioButton75)
         Me.GroupBox17.Location = New System.Drawing.Point(5, 504)
         Me.GroupBox17.Name = "GroupBox17"
-        Me.GroupBox17.Size = New System.Drawing.Size(500, 78)
+        Me.GroupBox17.Size = New System.Drawing.Size(455, 78)
         Me.GroupBox17.TabIndex = 94
         Me.GroupBox17.TabStop = False
         Me.GroupBox17.Text = "[14] 支援提供者と受益者の満足度　顧客は満足しているか？"
@@ -1232,14 +1232,14 @@ Partial Class Form14_内外評価
         Me.Label14.AutoSize = False
         Me.Label14.Location = New System.Drawing.Point(6, 16)
         Me.Label14.Name = "Label14"
-        Me.Label14.Size = New System.Drawing.Size(488, 30)
+        Me.Label14.Size = New System.Drawing.Size(443, 30)
         Me.Label14.TabIndex = 95
         Me.Label14.Text = "問．受益者・資源提供者(顧客)は満足しているか？"
         '
         'RadioButton71
         '
         Me.RadioButton71.AutoSize = True
-        Me.RadioButton71.Location = New System.Drawing.Point(36, 52)
+        Me.RadioButton71.Location = New System.Drawing.Point(20, 52)
         Me.RadioButton71.Name = "RadioButton71"
         Me.RadioButton71.Size = New System.Drawing.Size(45, 16)
         Me.RadioButton71.TabIndex = 96
@@ -1250,7 +1250,7 @@ Partial Class Form14_内外評価
         'RadioButton72
         '
         Me.RadioButton72.AutoSize = True
-        Me.RadioButton72.Location = New System.Drawing.Point(85, 52)
+        Me.RadioButton72.Location = New System.Drawing.Point(80, 52)
         Me.RadioButton72.Name = "RadioButton72"
         Me.RadioButton72.Size = New System.Drawing.Size(61, 16)
         Me.RadioButton72.TabIndex = 97
@@ -1261,7 +1261,7 @@ Partial Class Form14_内外評価
         'RadioButton73
         '
         Me.RadioButton73.AutoSize = True
-        Me.RadioButton73.Location = New System.Drawing.Point(150, 52)
+        Me.RadioButton73.Location = New System.Drawing.Point(160, 52)
         Me.RadioButton73.Name = "RadioButton73"
         Me.RadioButton73.Size = New System.Drawing.Size(47, 16)
         Me.RadioButton73.TabIndex = 98
@@ -1272,7 +1272,7 @@ Partial Class Form14_内外評価
         'RadioButton74
         '
         Me.RadioButton74.AutoSize = True
-        Me.RadioButton74.Location = New System.Drawing.Point(201, 52)
+        Me.RadioButton74.Location = New System.Drawing.Point(220, 52)
         Me.RadioButton74.Name = "RadioButton74"
         Me.RadioButton74.Size = New System.Drawing.Size(81, 16)
         Me.RadioButton74.TabIndex = 99
@@ -1283,7 +1283,7 @@ Partial Class Form14_内外評価
         'RadioButton75
         '
         Me.RadioButton75.AutoSize = True
-        Me.RadioButton75.Location = New System.Drawing.Point(290, 52)
+        Me.RadioButton75.Location = New System.Drawing.Point(320, 52)
         Me.RadioButton75.Name = "RadioButton75"
         Me.RadioButton75.Size = New System.Drawing.Size(71, 16)
         Me.RadioButton75.TabIndex = 100
@@ -1298,9 +1298,9 @@ Partial Class Form14_内外評価
         Me.GroupBox1.Controls.Add(Me.RadioButton3)
         Me.GroupBox1.Controls.Add(Me.RadioButton4)
         Me.GroupBox1.Controls.Add(Me.RadioButton5)
-        Me.GroupBox1.Location = New System.Drawing.Point(1040, 250)
+        Me.GroupBox1.Location = New System.Drawing.Point(944, 240)
         Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(125, 130)
+        Me.GroupBox1.Size = New System.Drawing.Size(130, 130)
         Me.GroupBox1.TabIndex = 101
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "自己評価"
@@ -1363,7 +1363,7 @@ Partial Class Form14_内外評価
         'Label15
         '
         Me.Label15.AutoSize = True
-        Me.Label15.Location = New System.Drawing.Point(1040, 14)
+        Me.Label15.Location = New System.Drawing.Point(944, 14)
         Me.Label15.Name = "Label15"
         Me.Label15.Size = New System.Drawing.Size(73, 12)
         Me.Label15.TabIndex = 107
@@ -1371,15 +1371,15 @@ Partial Class Form14_内外評価
         '
         'RichTextBox5
         '
-        Me.RichTextBox5.Location = New System.Drawing.Point(1040, 30)
+        Me.RichTextBox5.Location = New System.Drawing.Point(944, 30)
         Me.RichTextBox5.Name = "RichTextBox5"
-        Me.RichTextBox5.Size = New System.Drawing.Size(160, 210)
+        Me.RichTextBox5.Size = New System.Drawing.Size(130, 200)
         Me.RichTextBox5.TabIndex = 108
         Me.RichTextBox5.Text = ""
         '
         'Button3
         '
-        Me.Button3.Location = New System.Drawing.Point(1040, 400)
+        Me.Button3.Location = New System.Drawing.Point(944, 385)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(46, 30)
         Me.Button3.TabIndex = 109
@@ -1388,7 +1388,7 @@ Partial Class Form14_内外評価
         '
         'Button4
         '
-        Me.Button4.Location = New System.Drawing.Point(1100, 400)
+        Me.Button4.Location = New System.Drawing.Point(1004, 385)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(46, 30)
         Me.Button4.TabIndex = 110
@@ -1397,7 +1397,7 @@ Partial Class Form14_内外評価
         '
         'Button2
         '
-        Me.Button2.Location = New System.Drawing.Point(1040, 440)
+        Me.Button2.Location = New System.Drawing.Point(944, 425)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(46, 30)
         Me.Button2.TabIndex = 111
@@ -1406,7 +1406,7 @@ Partial Class Form14_内外評価
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(1100, 440)
+        Me.Button1.Location = New System.Drawing.Point(1004, 425)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(46, 30)
         Me.Button1.TabIndex = 112
@@ -1419,7 +1419,7 @@ Partial Class Form14_内外評価
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
         Me.BackColor = System.Drawing.Color.LightSkyBlue
-        Me.ClientSize = New System.Drawing.Size(1221, 610)
+        Me.ClientSize = New System.Drawing.Size(1080, 605)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button4)

@@ -62,7 +62,7 @@ Partial Class Form16_評価
         Me.Column1.HeaderText = "項目"
         Me.Column1.Name = "Column1"
         Me.Column1.ReadOnly = True
-        Me.Column1.Width = 180
+        Me.Column1.Width = 200
         '
         'Column2
         '
@@ -73,12 +73,12 @@ Partial Class Form16_評価
         '
         'Column3
         '
+        Me.Column3.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
         Me.Column3.HeaderText = "記入者　感想"
         Me.Column3.Name = "Column3"
         DataGridViewCellStyle1.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.Column3.DefaultCellStyle = DataGridViewCellStyle1
         Me.Column3.ReadOnly = True
-        Me.Column3.Width = 470
         '
         'Label1
         '

@@ -54,6 +54,9 @@ Public Class EvaluationTests
                    f.Button6.PerformClick()
                    Assert.True(UI.Forms.Form27_フォーム監査.Visible)
                    Assert.Equal("普通　(一般的)", UI.Forms.Form27_フォーム監査.採点(1))
+                   UI.Forms.Form27_フォーム監査.Button6.PerformClick()
+                   Assert.True(UI.Forms.Form15_監査.RadioButton8.Checked)
+                   Assert.Equal("9", UI.Forms.Form15_監査.Label3.Text)   ' 3 / 35 * 100
                End Sub)
     End Sub
 
