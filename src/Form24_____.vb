@@ -170,6 +170,7 @@ Public Class Form24_フォーム
             Me.表示頁 = 1
 
         End If
+        PictureBox1.Refresh()
     End Sub
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
 
@@ -192,6 +193,7 @@ Public Class Form24_フォーム
             Me.表示頁 = 6
 
         End If
+        PictureBox1.Refresh()
     End Sub
     Private Sub 出力Ａ()
 
@@ -486,9 +488,6 @@ Public Class Form24_フォーム
             PictureBox1.Height = CInt(y1 + 200)     '画像がちゃんと印刷される為に必要
         End If
 
-        If 印刷起動 = False And 画像保存 = False Then
-            PictureBox1.Refresh()
-        End If
         If 画像保存 = True Then
 
             g.Dispose()
@@ -746,7 +745,6 @@ Public Class Form24_フォーム
             PictureBox1.Height = CInt(y1 + 200)     '画像がちゃんと印刷される為に必要
 
         End If
-        PictureBox1.Refresh()
     End Sub
     Private Sub 出力Ａ3()
 
@@ -993,7 +991,6 @@ Public Class Form24_フォーム
             PictureBox1.Height = CInt(y1 + 200)     '画像がちゃんと印刷される為に必要
 
         End If
-        PictureBox1.Refresh()
 
     End Sub
     Private Sub 出力Ｂ()
@@ -1238,7 +1235,6 @@ Public Class Form24_フォーム
             間 += 1
             PictureBox1.Height = CInt(y1 + 200)     '画像がちゃんと印刷される為に必要
         End If
-        PictureBox1.Refresh()
 
     End Sub
     Private Sub 出力Ｂ2()
@@ -1483,7 +1479,6 @@ Public Class Form24_フォーム
             間 += 1
             PictureBox1.Height = CInt(y1 + 200)     '画像がちゃんと印刷される為に必要
         End If
-        PictureBox1.Refresh()
 
     End Sub
     Private Sub 出力Ｂ3()
@@ -1733,7 +1728,6 @@ Public Class Form24_フォーム
             PictureBox1.Height = CInt(y1 + 200)     '画像がちゃんと印刷される為に必要
         End If
 
-        PictureBox1.Refresh()
     End Sub
     Private Sub 出力Ｃ()
 
@@ -1804,7 +1798,6 @@ Public Class Form24_フォーム
             '----------------------------------------------------------------------------------------------
             PictureBox1.Height = CInt(y1 + 200)     '画像がちゃんと印刷される為に必要
         End If
-        PictureBox1.Refresh()
     End Sub
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         ' The table of contents is shown before this form closes, so one form stays visible

@@ -208,12 +208,12 @@ Public Class Form25_NPO印刷
                 x1 += 40 : y1 += 15
                 ' The If and ElseIf between them cover both Boolean values, so data is always Yes
                 ' or No before it is drawn.
-                If CheckItem(1) Then
+                If NPOCheckItem(1) Then
                     data = "Yes"
-                ElseIf Not CheckItem(1) Then
+                ElseIf Not NPOCheckItem(1) Then
                     data = "No"
                 End If
-                ' The expected answer is fixed inside this string. CheckItem only supplies the
+                ' The expected answer is fixed inside this string. NPOCheckItem only supplies the
                 ' trainee's Yes or No, so changing a correct answer means editing the literal
                 ' here.
                 g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -232,9 +232,9 @@ Public Class Form25_NPO印刷
                 ' at 235. Any step must stay above 25 plus the previous h.
                 g.DrawString("問２　　" + Form9_NPO法人.CheckBox2.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(2) Then
+                If NPOCheckItem(2) Then
                     data = "Yes"
-                ElseIf Not CheckItem(2) Then
+                ElseIf Not NPOCheckItem(2) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -246,9 +246,9 @@ Public Class Form25_NPO印刷
                 x1 = 135 : y1 += 125
                 g.DrawString("問３　　" + Form9_NPO法人.CheckBox3.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(3) Then
+                If NPOCheckItem(3) Then
                     data = "Yes"
-                ElseIf Not CheckItem(3) Then
+                ElseIf Not NPOCheckItem(3) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -260,9 +260,9 @@ Public Class Form25_NPO印刷
                 x1 = 135 : y1 += 125
                 g.DrawString("問４　　" + Form9_NPO法人.CheckBox4.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(4) Then
+                If NPOCheckItem(4) Then
                     data = "Yes"
-                ElseIf Not CheckItem(4) Then
+                ElseIf Not NPOCheckItem(4) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -274,9 +274,9 @@ Public Class Form25_NPO印刷
                 x1 = 135 : y1 += 125
                 g.DrawString("問５　　" + Form9_NPO法人.CheckBox5.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(5) Then
+                If NPOCheckItem(5) Then
                     data = "Yes"
-                ElseIf Not CheckItem(5) Then
+                ElseIf Not NPOCheckItem(5) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -290,9 +290,9 @@ Public Class Form25_NPO印刷
                 ' that leaves a 10 gap before this line.
                 g.DrawString("問６　　" + Form9_NPO法人.CheckBox6.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(6) Then
+                If NPOCheckItem(6) Then
                     data = "Yes"
-                ElseIf Not CheckItem(6) Then
+                ElseIf Not NPOCheckItem(6) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -313,9 +313,9 @@ Public Class Form25_NPO印刷
                 x1 = 135 : y1 = 50
                 g.DrawString("問７　　" + Form9_NPO法人.CheckBox7.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(7) Then
+                If NPOCheckItem(7) Then
                     data = "Yes"
-                ElseIf Not CheckItem(7) Then
+                ElseIf Not NPOCheckItem(7) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -331,9 +331,9 @@ Public Class Form25_NPO印刷
                 x1 = 135 : y1 += 145
                 g.DrawString("問８　　" + Form9_NPO法人.CheckBox8.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(8) Then
+                If NPOCheckItem(8) Then
                     data = "Yes"
-                ElseIf Not CheckItem(8) Then
+                ElseIf Not NPOCheckItem(8) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -348,9 +348,9 @@ Public Class Form25_NPO印刷
                 x1 = 135 : y1 += 150
                 g.DrawString("問９　　" + Form9_NPO法人.CheckBox9.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(9) Then
+                If NPOCheckItem(9) Then
                     data = "Yes"
-                ElseIf Not CheckItem(9) Then
+                ElseIf Not NPOCheckItem(9) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -365,9 +365,9 @@ Public Class Form25_NPO印刷
                 x1 = 135 : y1 += 140
                 g.DrawString("問１０　　" + Form9_NPO法人.CheckBox10.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(10) Then
+                If NPOCheckItem(10) Then
                     data = "Yes"
-                ElseIf Not CheckItem(10) Then
+                ElseIf Not NPOCheckItem(10) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -382,9 +382,9 @@ Public Class Form25_NPO印刷
                 x1 = 135 : y1 += 135
                 g.DrawString("問１１　　" + Form9_NPO法人.CheckBox11.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(11) Then
+                If NPOCheckItem(11) Then
                     data = "Yes"
-                ElseIf Not CheckItem(11) Then
+                ElseIf Not NPOCheckItem(11) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -399,13 +399,13 @@ Public Class Form25_NPO印刷
 
                 '問12
                 x1 = 135 : y1 += 125
-                ' Question 12 reads CheckBox36 and CheckItem(36), not index 12. The printed
+                ' Question 12 reads CheckBox36 and NPOCheckItem(36), not index 12. The printed
                 ' question number and the checkbox index stop matching from here on.
                 g.DrawString("問１２　　" + Form9_NPO法人.CheckBox36.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(36) Then
+                If NPOCheckItem(36) Then
                     data = "Yes"
-                ElseIf Not CheckItem(36) Then
+                ElseIf Not NPOCheckItem(36) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -420,13 +420,13 @@ Public Class Form25_NPO印刷
                 '問13
                 x1 = 135 : y1 += 30
                 ' From question 13 the printed number runs one ahead of the index: 問１３ reads
-                ' CheckBox12 and CheckItem(12), up to 問２３ with index 22. Keep the CheckBox and
-                ' CheckItem numbers in step when editing.
+                ' CheckBox12 and NPOCheckItem(12), up to 問２３ with index 22. Keep the CheckBox and
+                ' NPOCheckItem numbers in step when editing.
                 g.DrawString("問１３　　" + Form9_NPO法人.CheckBox12.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(12) Then
+                If NPOCheckItem(12) Then
                     data = "Yes"
-                ElseIf Not CheckItem(12) Then
+                ElseIf Not NPOCheckItem(12) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -442,9 +442,9 @@ Public Class Form25_NPO印刷
                 x1 = 135 : y1 += 160
                 g.DrawString("問１４　　" + Form9_NPO法人.CheckBox13.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(13) Then
+                If NPOCheckItem(13) Then
                     data = "Yes"
-                ElseIf Not CheckItem(13) Then
+                ElseIf Not NPOCheckItem(13) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -458,9 +458,9 @@ Public Class Form25_NPO印刷
                 x1 = 135 : y1 += 165
                 g.DrawString("問１５　　" + Form9_NPO法人.CheckBox14.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(14) Then
+                If NPOCheckItem(14) Then
                     data = "Yes"
-                ElseIf Not CheckItem(14) Then
+                ElseIf Not NPOCheckItem(14) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -474,9 +474,9 @@ Public Class Form25_NPO印刷
                 x1 = 135 : y1 += 125
                 g.DrawString("問１６　　" + Form9_NPO法人.CheckBox15.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(15) Then
+                If NPOCheckItem(15) Then
                     data = "Yes"
-                ElseIf Not CheckItem(15) Then
+                ElseIf Not NPOCheckItem(15) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -489,9 +489,9 @@ Public Class Form25_NPO印刷
                 x1 = 135 : y1 += 125
                 g.DrawString("問１７　　" + Form9_NPO法人.CheckBox16.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(16) Then
+                If NPOCheckItem(16) Then
                     data = "Yes"
-                ElseIf Not CheckItem(16) Then
+                ElseIf Not NPOCheckItem(16) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -506,9 +506,9 @@ Public Class Form25_NPO印刷
                 x1 = 135 : y1 += 140
                 g.DrawString("問１８　　" + Form9_NPO法人.CheckBox17.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(17) Then
+                If NPOCheckItem(17) Then
                     data = "Yes"
-                ElseIf Not CheckItem(17) Then
+                ElseIf Not NPOCheckItem(17) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -524,9 +524,9 @@ Public Class Form25_NPO印刷
                 x1 = 135 : y1 += 30
                 g.DrawString("問１９　　" + Form9_NPO法人.CheckBox18.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(18) Then
+                If NPOCheckItem(18) Then
                     data = "Yes"
-                ElseIf Not CheckItem(18) Then
+                ElseIf Not NPOCheckItem(18) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -545,9 +545,9 @@ Public Class Form25_NPO印刷
                 x1 = 135 : y1 += 140
                 g.DrawString("問２０　　" + Form9_NPO法人.CheckBox19.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(19) Then
+                If NPOCheckItem(19) Then
                     data = "Yes"
-                ElseIf Not CheckItem(19) Then
+                ElseIf Not NPOCheckItem(19) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -562,9 +562,9 @@ Public Class Form25_NPO印刷
                 x1 = 135 : y1 += 150
                 g.DrawString("問２１　　" + Form9_NPO法人.CheckBox20.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(20) Then
+                If NPOCheckItem(20) Then
                     data = "Yes"
-                ElseIf Not CheckItem(20) Then
+                ElseIf Not NPOCheckItem(20) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -579,9 +579,9 @@ Public Class Form25_NPO印刷
                 x1 = 135 : y1 += 140
                 g.DrawString("問２２　　" + Form9_NPO法人.CheckBox21.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(21) Then
+                If NPOCheckItem(21) Then
                     data = "Yes"
-                ElseIf Not CheckItem(21) Then
+                ElseIf Not NPOCheckItem(21) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -596,9 +596,9 @@ Public Class Form25_NPO印刷
                 x1 = 135 : y1 += 140
                 g.DrawString("問２３　　" + Form9_NPO法人.CheckBox22.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(22) Then
+                If NPOCheckItem(22) Then
                     data = "Yes"
-                ElseIf Not CheckItem(22) Then
+                ElseIf Not NPOCheckItem(22) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -609,13 +609,13 @@ Public Class Form25_NPO印刷
                              New Font("MS Pゴシック", 10), Brushes.Black, rectf)
                 '問24
                 x1 = 135 : y1 += 140
-                ' Question 24 reads CheckBox35 and CheckItem(35). Question 25 then resumes the
+                ' Question 24 reads CheckBox35 and NPOCheckItem(35). Question 25 then resumes the
                 ' shifted sequence at index 23.
                 g.DrawString("問２４　　" + Form9_NPO法人.CheckBox35.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(35) Then
+                If NPOCheckItem(35) Then
                     data = "Yes"
-                ElseIf Not CheckItem(35) Then
+                ElseIf Not NPOCheckItem(35) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -633,9 +633,9 @@ Public Class Form25_NPO印刷
                 x1 = 135 : y1 += 30
                 g.DrawString("問２５　　" + Form9_NPO法人.CheckBox23.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(23) Then
+                If NPOCheckItem(23) Then
                     data = "Yes"
-                ElseIf Not CheckItem(23) Then
+                ElseIf Not NPOCheckItem(23) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -650,9 +650,9 @@ Public Class Form25_NPO印刷
                 x1 = 135 : y1 = y + 100
                 g.DrawString("問２６　　" + Form9_NPO法人.CheckBox24.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(24) Then
+                If NPOCheckItem(24) Then
                     data = "Yes"
-                ElseIf Not CheckItem(24) Then
+                ElseIf Not NPOCheckItem(24) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -665,9 +665,9 @@ Public Class Form25_NPO印刷
                 x1 = 135 : y1 = y + 100
                 g.DrawString("問２７　　" + Form9_NPO法人.CheckBox25.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(25) Then
+                If NPOCheckItem(25) Then
                     data = "Yes"
-                ElseIf Not CheckItem(25) Then
+                ElseIf Not NPOCheckItem(25) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -680,9 +680,9 @@ Public Class Form25_NPO印刷
                 x1 = 135 : y1 = y + 100
                 g.DrawString("問２８　　" + Form9_NPO法人.CheckBox26.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(26) Then
+                If NPOCheckItem(26) Then
                     data = "Yes"
-                ElseIf Not CheckItem(26) Then
+                ElseIf Not NPOCheckItem(26) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -695,9 +695,9 @@ Public Class Form25_NPO印刷
                 x1 = 135 : y1 = y + 100
                 g.DrawString("問２９　　" + Form9_NPO法人.CheckBox27.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(27) Then
+                If NPOCheckItem(27) Then
                     data = "Yes"
-                ElseIf Not CheckItem(27) Then
+                ElseIf Not NPOCheckItem(27) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -710,9 +710,9 @@ Public Class Form25_NPO印刷
                 x1 = 135 : y1 = y + 100
                 g.DrawString("問３０　　" + Form9_NPO法人.CheckBox28.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(28) Then
+                If NPOCheckItem(28) Then
                     data = "Yes"
-                ElseIf Not CheckItem(28) Then
+                ElseIf Not NPOCheckItem(28) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -729,9 +729,9 @@ Public Class Form25_NPO印刷
                 x1 = 135 : y1 += 30
                 g.DrawString("問３１　　" + Form9_NPO法人.CheckBox29.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(29) Then
+                If NPOCheckItem(29) Then
                     data = "Yes"
-                ElseIf Not CheckItem(29) Then
+                ElseIf Not NPOCheckItem(29) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -748,9 +748,9 @@ Public Class Form25_NPO印刷
                 x1 = 135 : y1 = y + 115
                 g.DrawString("問３２　　" + Form9_NPO法人.CheckBox30.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(30) Then
+                If NPOCheckItem(30) Then
                     data = "Yes"
-                ElseIf Not CheckItem(30) Then
+                ElseIf Not NPOCheckItem(30) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -763,9 +763,9 @@ Public Class Form25_NPO印刷
                 x1 = 135 : y1 = y + 80
                 g.DrawString("問３３　　" + Form9_NPO法人.CheckBox31.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(31) Then
+                If NPOCheckItem(31) Then
                     data = "Yes"
-                ElseIf Not CheckItem(31) Then
+                ElseIf Not NPOCheckItem(31) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -778,9 +778,9 @@ Public Class Form25_NPO印刷
                 x1 = 135 : y1 = y + 120
                 g.DrawString("問３４　　" + Form9_NPO法人.CheckBox32.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(32) Then
+                If NPOCheckItem(32) Then
                     data = "Yes"
-                ElseIf Not CheckItem(32) Then
+                ElseIf Not NPOCheckItem(32) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -794,9 +794,9 @@ Public Class Form25_NPO印刷
                 x1 = 135 : y1 = y + 100
                 g.DrawString("問３５　　" + Form9_NPO法人.CheckBox33.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(33) Then
+                If NPOCheckItem(33) Then
                     data = "Yes"
-                ElseIf Not CheckItem(33) Then
+                ElseIf Not NPOCheckItem(33) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
@@ -811,9 +811,9 @@ Public Class Form25_NPO印刷
                 x1 = 135 : y1 = y + 120
                 g.DrawString("問３６　　" + Form9_NPO法人.CheckBox34.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                If CheckItem(34) Then
+                If NPOCheckItem(34) Then
                     data = "Yes"
-                ElseIf Not CheckItem(34) Then
+                ElseIf Not NPOCheckItem(34) Then
                     data = "No"
                 End If
                 g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)

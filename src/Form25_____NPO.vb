@@ -3,7 +3,7 @@
 ''' run from 1 to 7 and map to the same routines. 出力Ａ covers questions 1–6, 出力Ａ2 covers 7–12, 出力Ａ3
 ''' covers 13–18, 出力Ｂ covers 19–24, 出力Ｂ2 covers 25–30, 出力Ｂ3 covers 31–36, and 出力Ｃ shows the
 ''' self-score and comments. Question text comes from the checkboxes on Form9_NPO法人 and the
-''' respondent's answers come from CheckItem.
+''' respondent's answers come from NPOCheckItem.
 ''' </summary>
 Public Class Form25_フォームNPO
 
@@ -89,6 +89,7 @@ Public Class Form25_フォームNPO
             表示頁 = 6
 
         End If
+        PictureBox1.Refresh()
     End Sub
 
     ''' <summary>
@@ -181,8 +182,7 @@ Public Class Form25_フォームNPO
     Private Sub PictureBox1_Paint(sender As Object, e As PaintEventArgs) Handles PictureBox1.Paint
 
         ' While printing, this handler must not draw. If it did, the output routines would pick up
-        ' 印刷e.Graphics and draw the screen page onto the printed page. The PictureBox1.Refresh
-        ' calls that the routines make during printing land here.
+        ' 印刷e.Graphics and draw the screen page onto the printed page.
         If 印刷起動 = True Then
             Return
         End If
@@ -264,12 +264,12 @@ Public Class Form25_フォームNPO
         XX = 65 + 横空 : YY = YY
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
-        ' CheckItem(n) False gives [No] and True gives [Yes]. If neither comparison holds, hantei
+        ' NPOCheckItem(n) False gives [No] and True gives [Yes]. If neither comparison holds, hantei
         ' stays empty and only "回答" is drawn.
         hantei = ""
-        If CheckItem(1) = False Then
+        If NPOCheckItem(1) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(1) = True Then
+        ElseIf NPOCheckItem(1) = True Then
             hantei = "[Yes]"
         End If
 
@@ -315,9 +315,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(2) = False Then
+        If NPOCheckItem(2) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(2) = True Then
+        ElseIf NPOCheckItem(2) = True Then
             hantei = "[Yes]"
         End If
 
@@ -353,9 +353,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(3) = False Then
+        If NPOCheckItem(3) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(3) = True Then
+        ElseIf NPOCheckItem(3) = True Then
             hantei = "[Yes]"
         End If
 
@@ -391,9 +391,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(4) = False Then
+        If NPOCheckItem(4) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(4) = True Then
+        ElseIf NPOCheckItem(4) = True Then
             hantei = "[Yes]"
         End If
 
@@ -429,9 +429,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(5) = False Then
+        If NPOCheckItem(5) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(5) = True Then
+        ElseIf NPOCheckItem(5) = True Then
             hantei = "[Yes]"
         End If
 
@@ -467,9 +467,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(6) = False Then
+        If NPOCheckItem(6) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(6) = True Then
+        ElseIf NPOCheckItem(6) = True Then
             hantei = "[Yes]"
         End If
 
@@ -498,7 +498,6 @@ Public Class Form25_フォームNPO
         ' 1 gives 1015 + 200 = 1215. Button7 reads this size for its capture, so changing it also
         ' changes the saved image.
         PictureBox1.Height = YY + 200
-        PictureBox1.Refresh()
 
     End Sub
     ''' <summary>
@@ -545,9 +544,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(7) = False Then
+        If NPOCheckItem(7) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(7) = True Then
+        ElseIf NPOCheckItem(7) = True Then
             hantei = "[Yes]"
         End If
 
@@ -582,9 +581,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(8) = False Then
+        If NPOCheckItem(8) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(8) = True Then
+        ElseIf NPOCheckItem(8) = True Then
             hantei = "[Yes]"
         End If
 
@@ -619,9 +618,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(9) = False Then
+        If NPOCheckItem(9) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(9) = True Then
+        ElseIf NPOCheckItem(9) = True Then
             hantei = "[Yes]"
         End If
 
@@ -656,9 +655,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(10) = False Then
+        If NPOCheckItem(10) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(10) = True Then
+        ElseIf NPOCheckItem(10) = True Then
             hantei = "[Yes]"
         End If
 
@@ -694,9 +693,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(11) = False Then
+        If NPOCheckItem(11) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(11) = True Then
+        ElseIf NPOCheckItem(11) = True Then
             hantei = "[Yes]"
         End If
 
@@ -729,16 +728,16 @@ Public Class Form25_フォームNPO
         YY = YY + 30
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
-        ' 問12 reads CheckBox36 and CheckItem(36), not index 12. From here on, the question number
+        ' 問12 reads CheckBox36 and NPOCheckItem(36), not index 12. From here on, the question number
         ' and the checkbox index no longer match.
         mozi = Form9_NPO法人.CheckBox36.Text
         XX = 65 + 横空 : YY = YY
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(36) = False Then
+        If NPOCheckItem(36) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(36) = True Then
+        ElseIf NPOCheckItem(36) = True Then
             hantei = "[Yes]"
         End If
 
@@ -763,11 +762,10 @@ Public Class Form25_フォームNPO
         問 = 問 + 1
 
         PictureBox1.Height = YY + 200
-        PictureBox1.Refresh()
 
     End Sub
     ''' <summary>
-    ''' Page 3: 問13 to 問18 read CheckBox12–17 and CheckItem(12)–(17), one below their question
+    ''' Page 3: 問13 to 問18 read CheckBox12–17 and NPOCheckItem(12)–(17), one below their question
     ''' numbers.
     ''' </summary>
     Private Sub 出力Ａ3()
@@ -809,9 +807,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(12) = False Then
+        If NPOCheckItem(12) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(12) = True Then
+        ElseIf NPOCheckItem(12) = True Then
             hantei = "[Yes]"
         End If
 
@@ -849,9 +847,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(13) = False Then
+        If NPOCheckItem(13) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(13) = True Then
+        ElseIf NPOCheckItem(13) = True Then
             hantei = "[Yes]"
         End If
 
@@ -886,9 +884,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(14) = False Then
+        If NPOCheckItem(14) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(14) = True Then
+        ElseIf NPOCheckItem(14) = True Then
             hantei = "[Yes]"
         End If
 
@@ -924,9 +922,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(15) = False Then
+        If NPOCheckItem(15) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(15) = True Then
+        ElseIf NPOCheckItem(15) = True Then
             hantei = "[Yes]"
         End If
 
@@ -962,9 +960,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(16) = False Then
+        If NPOCheckItem(16) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(16) = True Then
+        ElseIf NPOCheckItem(16) = True Then
             hantei = "[Yes]"
         End If
 
@@ -1000,9 +998,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(17) = False Then
+        If NPOCheckItem(17) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(17) = True Then
+        ElseIf NPOCheckItem(17) = True Then
             hantei = "[Yes]"
         End If
 
@@ -1026,7 +1024,6 @@ Public Class Form25_フォームNPO
         問 = 問 + 1
 
         PictureBox1.Height = YY + 200
-        PictureBox1.Refresh()
 
 
     End Sub
@@ -1068,9 +1065,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(18) = False Then
+        If NPOCheckItem(18) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(18) = True Then
+        ElseIf NPOCheckItem(18) = True Then
             hantei = "[Yes]"
         End If
 
@@ -1107,9 +1104,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(19) = False Then
+        If NPOCheckItem(19) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(19) = True Then
+        ElseIf NPOCheckItem(19) = True Then
             hantei = "[Yes]"
         End If
 
@@ -1147,9 +1144,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(20) = False Then
+        If NPOCheckItem(20) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(20) = True Then
+        ElseIf NPOCheckItem(20) = True Then
             hantei = "[Yes]"
         End If
 
@@ -1187,9 +1184,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(21) = False Then
+        If NPOCheckItem(21) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(21) = True Then
+        ElseIf NPOCheckItem(21) = True Then
             hantei = "[Yes]"
         End If
 
@@ -1224,9 +1221,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(22) = False Then
+        If NPOCheckItem(22) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(22) = True Then
+        ElseIf NPOCheckItem(22) = True Then
             hantei = "[Yes]"
         End If
 
@@ -1254,15 +1251,15 @@ Public Class Form25_フォームNPO
         YY = YY + 30
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
-        ' 問24 reads CheckBox35 and CheckItem(35).
+        ' 問24 reads CheckBox35 and NPOCheckItem(35).
         mozi = Form9_NPO法人.CheckBox35.Text
         XX = 65 + 横空 : YY = YY
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(35) = False Then
+        If NPOCheckItem(35) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(35) = True Then
+        ElseIf NPOCheckItem(35) = True Then
             hantei = "[Yes]"
         End If
 
@@ -1286,7 +1283,6 @@ Public Class Form25_フォームNPO
 
 
         PictureBox1.Height = YY + 200
-        PictureBox1.Refresh()
 
     End Sub
     ''' <summary>
@@ -1325,9 +1321,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(23) = False Then
+        If NPOCheckItem(23) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(23) = True Then
+        ElseIf NPOCheckItem(23) = True Then
             hantei = "[Yes]"
         End If
 
@@ -1359,9 +1355,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(24) = False Then
+        If NPOCheckItem(24) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(24) = True Then
+        ElseIf NPOCheckItem(24) = True Then
             hantei = "[Yes]"
         End If
 
@@ -1395,9 +1391,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(25) = False Then
+        If NPOCheckItem(25) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(25) = True Then
+        ElseIf NPOCheckItem(25) = True Then
             hantei = "[Yes]"
         End If
 
@@ -1429,9 +1425,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(26) = False Then
+        If NPOCheckItem(26) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(26) = True Then
+        ElseIf NPOCheckItem(26) = True Then
             hantei = "[Yes]"
         End If
 
@@ -1464,9 +1460,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(27) = False Then
+        If NPOCheckItem(27) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(27) = True Then
+        ElseIf NPOCheckItem(27) = True Then
             hantei = "[Yes]"
         End If
 
@@ -1501,9 +1497,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(28) = False Then
+        If NPOCheckItem(28) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(28) = True Then
+        ElseIf NPOCheckItem(28) = True Then
             hantei = "[Yes]"
         End If
 
@@ -1527,7 +1523,6 @@ Public Class Form25_フォームNPO
         問 = 問 + 1
 
         PictureBox1.Height = YY + 200
-        PictureBox1.Refresh()
     End Sub
 
     ''' <summary>
@@ -1566,9 +1561,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(29) = False Then
+        If NPOCheckItem(29) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(29) = True Then
+        ElseIf NPOCheckItem(29) = True Then
             hantei = "[Yes]"
         End If
 
@@ -1605,9 +1600,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(30) = False Then
+        If NPOCheckItem(30) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(30) = True Then
+        ElseIf NPOCheckItem(30) = True Then
             hantei = "[Yes]"
         End If
 
@@ -1643,9 +1638,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(31) = False Then
+        If NPOCheckItem(31) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(31) = True Then
+        ElseIf NPOCheckItem(31) = True Then
             hantei = "[Yes]"
         End If
 
@@ -1679,9 +1674,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(32) = False Then
+        If NPOCheckItem(32) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(32) = True Then
+        ElseIf NPOCheckItem(32) = True Then
             hantei = "[Yes]"
         End If
 
@@ -1714,9 +1709,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(33) = False Then
+        If NPOCheckItem(33) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(33) = True Then
+        ElseIf NPOCheckItem(33) = True Then
             hantei = "[Yes]"
         End If
 
@@ -1748,9 +1743,9 @@ Public Class Form25_フォームNPO
         g.DrawString(mozi, drawfont, Brushes.Black, XX, YY)
 
         hantei = ""
-        If CheckItem(34) = False Then
+        If NPOCheckItem(34) = False Then
             hantei = "[No]"
-        ElseIf CheckItem(34) = True Then
+        ElseIf NPOCheckItem(34) = True Then
             hantei = "[Yes]"
         End If
 
@@ -1773,7 +1768,6 @@ Public Class Form25_フォームNPO
         問 = 問 + 1
 
         PictureBox1.Height = YY + 200
-        PictureBox1.Refresh()
 
     End Sub
     ''' <summary>
@@ -1836,7 +1830,6 @@ Public Class Form25_フォームNPO
 
         ' The box top here is 20 + 50 + 30 = 100, so the picture height becomes 300.
         PictureBox1.Height = YY + 200
-        PictureBox1.Refresh()
 
     End Sub
 
@@ -1859,7 +1852,7 @@ Public Class Form25_フォームNPO
         ElseIf 表示頁 = 7 Then
             表示頁 = 1
         End If
-
+        PictureBox1.Refresh()
     End Sub
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
 
