@@ -1,0 +1,89 @@
+Imports System.Drawing
+Imports Loupe2015.Module1
+
+Public Class ChecklistTests
+    Public Sub New()
+        UI.CloseAll()
+        Array.Clear(CheckItem, 0, CheckItem.Length)
+        Array.Clear(NPOCheckItem, 0, NPOCheckItem.Length)
+        組織評価点 = 0 : NOP法人評価点 = 0 : 印刷mode = ""
+    End Sub
+
+    <Fact>
+    Public Sub Form8TicksScoreAndComeBackFromTheView()
+        UI.Run(Sub()
+                   Dim f = UI.Forms.Form8_組織
+                   f.Show()
+                   f.CheckBox1.Checked = True    ' expects Yes: +5
+                   f.CheckBox22.Checked = True   ' expects Yes: +5
+                   f.CheckBox4.Checked = True    ' expects No: -5
+                   f.CheckBox36.Checked = True
+                   f.CheckBox36.Checked = False
+                   f.RichTextBox5.Text = "感想8"
+                   f.RadioButton2.Checked = True
+                   Assert.Equal(5, 組織評価点)
+                   Assert.True(CheckItem(1) And CheckItem(22) And CheckItem(4))
+                   Assert.False(CheckItem(36) Or NPOCheckItem(1))
+                   f.Button1.PerformClick()
+                   Assert.Equal("組織", 印刷mode)
+                   UI.Forms.Form24_フォーム.Button6.PerformClick()
+                   Dim g = UI.Forms.Form8_組織
+                   Assert.NotSame(f, g)
+                   Assert.True(g.Visible And g.CheckBox1.Checked And g.CheckBox22.Checked And g.CheckBox4.Checked)
+                   Assert.False(g.CheckBox36.Checked)
+                   Assert.Equal("感想8", g.RichTextBox5.Text)
+                   Assert.True(g.RadioButton2.Checked)
+                   Assert.Equal(5, 組織評価点)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Form9TicksGoToNPOCheckItemAndComeBack()
+        UI.Run(Sub()
+                   Dim f = UI.Forms.Form9_NPO法人
+                   f.Show()
+                   f.CheckBox1.Checked = True    ' expects No: -5
+                   f.CheckBox2.Checked = True    ' expects Yes: +5
+                   f.CheckBox35.Checked = True   ' expects Yes: +5
+                   f.RichTextBox5.Text = "感想9"
+                   f.RadioButton5.Checked = True
+                   Assert.Equal(5, NOP法人評価点)
+                   Assert.True(NPOCheckItem(1) And NPOCheckItem(2) And NPOCheckItem(35))
+                   Assert.False(CheckItem(1) Or CheckItem(2))
+                   Assert.Equal(0, 組織評価点)
+                   f.Close()
+                   Dim g = UI.Forms.Form9_NPO法人
+                   g.Show()
+                   Assert.True(g.CheckBox1.Checked And g.CheckBox2.Checked And g.CheckBox35.Checked)
+                   Assert.Equal("感想9", g.RichTextBox5.Text)
+                   Assert.Equal(1, 評価点F9)
+                   Assert.Equal(5, NOP法人評価点)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NPOViewShowsForm9TicksNotForm8s()
+        Dim before As Byte() = Nothing, after As Byte() = Nothing
+        UI.Run(Sub()
+                   UI.Forms.Form8_組織.Show()
+                   UI.Forms.Form8_組織.CheckBox1.Checked = True
+                   UI.Forms.Form8_組織.Close()
+                   UI.Forms.Form9_NPO法人.Show()
+                   UI.Forms.Form9_NPO法人.Button1.PerformClick()
+                   before = Page(UI.Forms.Form25_フォームNPO.PictureBox1)
+                   UI.Forms.Form25_フォームNPO.Button6.PerformClick()
+                   UI.Forms.Form9_NPO法人.CheckBox1.Checked = True
+                   UI.Forms.Form9_NPO法人.Button1.PerformClick()
+                   after = Page(UI.Forms.Form25_フォームNPO.PictureBox1)
+               End Sub)
+        Assert.NotEqual(before, after)
+    End Sub
+
+    Private Function Page(p As PictureBox) As Byte()
+        Using b As New Bitmap(p.Width, p.Height), ms As New MemoryStream()
+            p.DrawToBitmap(b, New Rectangle(0, 0, p.Width, p.Height))
+            b.Save(ms, Imaging.ImageFormat.Png)
+            Return ms.ToArray()
+        End Using
+    End Function
+End Class
