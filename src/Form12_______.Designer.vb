@@ -1135,7 +1135,6 @@ Partial Class Form12_資源流通工夫
         'ListBox1
         '
         Me.ListBox1.FormattingEnabled = True
-        Me.ListBox1.ItemHeight = 12
         Me.ListBox1.Items.AddRange(New Object() {"人件費", "役員報酬", "給料手当", "法定福利費", "旅費交通費", "通信運搬費", "消耗品費", "印刷製本費", "水道光熱費", "地代家賃", "支払手数料", "雑費"})
         Me.ListBox1.Location = New System.Drawing.Point(720, 188)
         Me.ListBox1.Name = "ListBox1"
@@ -1202,7 +1201,6 @@ Partial Class Form12_資源流通工夫
         'ListBox2
         '
         Me.ListBox2.FormattingEnabled = True
-        Me.ListBox2.ItemHeight = 12
         Me.ListBox2.Items.AddRange(New Object() {"受取会費", "受取寄附金", "受取助成金等", "事業収益", "その他収益"})
         Me.ListBox2.Location = New System.Drawing.Point(720, 398)
         Me.ListBox2.Name = "ListBox2"

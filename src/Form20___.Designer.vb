@@ -50,6 +50,7 @@ Partial Class Form20_損益
         'DataGridView1
         '
         Me.DataGridView1.AllowDrop = True
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AllowUserToOrderColumns = True
         DataGridViewCellStyle1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
         DataGridViewCellStyle1.Format = "N0"

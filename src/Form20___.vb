@@ -314,8 +314,8 @@ Public Class Form20_損益
             DataGridView1.Item(k, Kamoku1 + 2).Value = ""
             DataGridView1.Item(k, Kamoku1 + 3).Value = ""
             DataGridView1.Item(k, Kamoku1 + 9).Value = ""
-            DataGridView1.Item(k, Kamoku1 + 30).Value = ""
-            DataGridView1.Item(k, Kamoku1 + 31).Value = ""
+            DataGridView1.Item(k, Kamoku1 + Kamoku2 + 7).Value = ""
+            DataGridView1.Item(k, Kamoku1 + Kamoku2 + 8).Value = ""
         Next
 
         Dim gokei3 As Double
@@ -882,8 +882,8 @@ Public Class Form20_損益
             DataGridView1.Item(k, Kamoku1 + 2).Value = ""
             DataGridView1.Item(k, Kamoku1 + 3).Value = ""
             DataGridView1.Item(k, Kamoku1 + 9).Value = ""
-            DataGridView1.Item(k, Kamoku1 + 30).Value = ""
-            DataGridView1.Item(k, Kamoku1 + 31).Value = ""
+            DataGridView1.Item(k, Kamoku1 + Kamoku2 + 7).Value = ""
+            DataGridView1.Item(k, Kamoku1 + Kamoku2 + 8).Value = ""
         Next
 
         Dim kaku3 As Double

@@ -572,6 +572,10 @@ sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellMous
     End Sub
 
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
+        ' Hands the sheet on: row i becomes 管理部門(i + 1), the entries Form20 reads from 1 on.
+        For i As Integer = 0 To Math.Min(DataGridView1.RowCount, 50) - 1
+            管理部門(i + 1) = New Kanri With {.科目 = DataGridView1(0, i).Value, .金額 = Val(DataGridView1(1, i).Value), .色 = Color.FromName(DataGridView1(4, i).Value & "")}
+        Next
         Form12_資源流通工夫.Show()
     End Sub
 
@@ -725,8 +729,8 @@ sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellMous
         ' Draws the 0-based RowIndex, so the header number matches the row part of the addresses
         ' used in formulas and shown in TextBox1.
         System.Windows.Forms.TextRenderer.DrawText(e.Graphics, e.RowIndex.ToString(),
-            e.InheritedRowStyle.Font, rect,
-            e.InheritedRowStyle.ForeColor,
+            grid.Font, rect,
+            grid.ForeColor,
             System.Windows.Forms.TextFormatFlags.Right Or
             System.Windows.Forms.TextFormatFlags.VerticalCenter)
     End Sub
