@@ -28,6 +28,7 @@ Partial Public Class Form12_資源流通工夫
 
 
         科目リスト読込()
+        科目リスト登録()
         ' Both list boxes start hidden.
         ListBox1.Visible = False
         ListBox2.Visible = False

@@ -260,7 +260,7 @@ Public Class Form20_損益
                     For k3 = 1 To 5
                         ' Matching is by substring, so a subject name that is part of another
                         ' sheet subject also collects that subject's amounts.
-                        If P収益list(ProJ(k1, Kami1), k3).科目.Contains(kaku7) Then
+                        If (P収益list(ProJ(k1, Kami1), k3).科目 & "").Contains(kaku7) Then
                             kaku = Double.Parse(P収益list(ProJ(k1, Kami1), k3).収益)
                             dat = kaku + dat
                         End If
@@ -398,7 +398,7 @@ Public Class Form20_損益
                     Do
                         '横5列
                         For k8 = 1 To 5
-                            If P費用list(ProJ(k2, Kami1), k8).科目.Contains(Junin) = True Then
+                            If (P費用list(ProJ(k2, Kami1), k8).科目 & "").Contains(Junin) = True Then
                                 If P費用list(ProJ(k2, Kami1), k8).費用 <> Nothing Then
                                     dat = Double.Parse(P費用list(ProJ(k2, Kami1), k8).費用) + dat
                                 End If
@@ -416,7 +416,7 @@ Public Class Form20_損益
                     Do
                         '横5列
                         For k8 = 1 To 5
-                            If P費用list(ProJ(k2, Kami1), k8).科目.Contains(Junin) = True Then
+                            If (P費用list(ProJ(k2, Kami1), k8).科目 & "").Contains(Junin) = True Then
                                 If P費用list(ProJ(k2, Kami1), k8).費用 <> Nothing Then
                                     dat = Double.Parse(P費用list(ProJ(k2, Kami1), k8).費用) + dat
                                 End If
@@ -524,7 +524,7 @@ Public Class Form20_損益
                         Do
                             '横5列
                             For k8 = 1 To 5
-                                If P費用list(ProJ(k3, Kami1), k8).科目.Contains(Junin) = True Then
+                                If (P費用list(ProJ(k3, Kami1), k8).科目 & "").Contains(Junin) = True Then
                                     If P費用list(ProJ(k3, Kami1), k8).費用 <> Nothing Then
                                         dat = Double.Parse(P費用list(ProJ(k3, Kami1), k8).費用) + dat
                                     End If
@@ -558,7 +558,7 @@ Public Class Form20_損益
                         Do
                             '横5列
                             For k8 = 1 To 5
-                                If P費用list(ProJ(k3, Kami1), k8).科目.Contains(Junin) = True Then
+                                If (P費用list(ProJ(k3, Kami1), k8).科目 & "").Contains(Junin) = True Then
                                     If P費用list(ProJ(k3, Kami1), k8).費用 <> Nothing Then
                                         dat = Double.Parse(P費用list(ProJ(k3, Kami1), k8).費用) + dat
                                     End If
@@ -845,7 +845,7 @@ Public Class Form20_損益
                 k3 = 1
                 Do
                     For k1 = 1 To 5
-                        If P収益list(ProJ(k2, k3), k1).科目.Contains(kaku7) Then
+                        If (P収益list(ProJ(k2, k3), k1).科目 & "").Contains(kaku7) Then
                             kaku = Double.Parse(P収益list(ProJ(k2, k3), k1).収益)
                             dat = kaku + dat
                         End If
@@ -953,7 +953,7 @@ Public Class Form20_損益
                 Kami1 = 1
                 Do
                     For k5 = 1 To 5
-                        If P費用list(ProJ(k2, Kami1), k5).科目.Contains(Junin) = True Then
+                        If (P費用list(ProJ(k2, Kami1), k5).科目 & "").Contains(Junin) = True Then
                             If P費用list(ProJ(k2, Kami1), k5).費用 <> Nothing Then
                                 dat = Double.Parse(P費用list(ProJ(k2, Kami1), k5).費用) + dat
                             End If
@@ -1030,7 +1030,7 @@ Public Class Form20_損益
                     Kami1 = 1
                     Do
                         For j1 = 1 To 5
-                            If P費用list(ProJ(k2, Kami1), j1).科目.Contains(Junin) = True Then
+                            If (P費用list(ProJ(k2, Kami1), j1).科目 & "").Contains(Junin) = True Then
                                 If P費用list(ProJ(k2, Kami1), j1).費用 <> Nothing Then
                                     dat = Double.Parse(P費用list(ProJ(k2, Kami1), j1).費用) + dat
                                 End If

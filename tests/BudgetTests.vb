@@ -7,13 +7,6 @@ Imports Loupe2015.Module1
 Public Class BudgetTests
     Public Sub New()
         UI.CloseAll()
-        FopenFg = False
-        Array.Clear(収益科目, 0, 26) : Array.Clear(費用科目, 0, 26) : Array.Clear(管理部門, 0, 51)
-        Array.Clear(収益合計, 0, 76) : Array.Clear(費用合計, 0, 76)
-        Array.Clear(P収益list, 0, P収益list.Length) : Array.Clear(P費用list, 0, P費用list.Length)
-        ' データ読込 gives "" for every saved string; Form20 calls .Contains on these.
-        For i = 0 To 75 : For j = 0 To 5 : P収益list(i, j).科目 = "" : P費用list(i, j).科目 = "" : Next : Next
-        Array.Clear(事業リストst, 0, 16) : Array.Clear(事業内容, 0, 16) : Array.Clear(その他の事業名, 0, 6)
         事業リストst(0) = "事業A" : 事業リストst(1) = "事業B"
         事業内容(1) = "講座" : 事業内容(2) = "相談"
     End Sub
@@ -27,7 +20,7 @@ Public Class BudgetTests
         box.Focus() : box.Text = text : nextBox.Focus()
     End Sub
 
-    ''' <summary>Form2_目次 → 資源流通と工夫, with both account lists registered from their editors.</summary>
+    ''' <summary>Form2_目次 → 資源流通と工夫, with the revenue list's editor shown.</summary>
     Private Shared Function Open12() As Form12_資源流通工夫
         Dim m = UI.Forms.Form2_目次
         m.Show()
@@ -35,7 +28,6 @@ Public Class BudgetTests
         m.Button7.PerformClick()
         Dim f = UI.Forms.Form12_資源流通工夫
         Raise(f.TextBox67, "OnMouseHover", EventArgs.Empty)
-        f.Button13.PerformClick()
         Return f
     End Function
 
@@ -46,6 +38,17 @@ Public Class BudgetTests
         UI.Forms.Form21_管理部門.Button11.PerformClick()
         UI.Forms.Form12_資源流通工夫.Button8.PerformClick()
         Return UI.Forms.Form20_損益.DataGridView1
+    End Function
+
+    ''' <summary>A timer that accepts the file dialogs Form21 shows, once started.</summary>
+    Private Shared Function AcceptDialogs() As Timer
+        Dim accept As New Timer With {.Interval = 100}
+        AddHandler accept.Tick, Sub()
+                                    For Each d In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.AcceptButton IsNot Nothing).ToList()
+                                        d.AcceptButton.PerformClick()
+                                    Next
+                                End Sub
+        Return accept
     End Function
 
     Private Shared Function Row(g As DataGridView, label As String) As Integer
@@ -126,20 +129,34 @@ Public Class BudgetTests
     End Sub
 
     <Fact>
+    Public Sub ShippedKanriSheetLinesUpWithBudgetRows()
+        Dim shipped = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "LoupeData", "Data")
+        Dim data = パス変換("C:\Loupe2015\LoupeData\Data")
+        Directory.CreateDirectory(data)
+        File.Copy(Path.Combine(shipped, "管理部門.TXT"), Path.Combine(data, "管理部門.TXT"))
+        Dim accept = AcceptDialogs()
+        UI.Run(Sub()
+                   Dim f = Open12()
+                   Dim g = Open20(f, Sub(k)
+                                         UI.Forms.Form21_管理部門.OpenFileDialog1.FileName = パス変換("C:\Loupe2015\Work\Kanrihi\管理部門.TXT")
+                                         accept.Start()
+                                         UI.Forms.Form21_管理部門.Button7.PerformClick()
+                                         accept.Stop()
+                                         k(1, Row(k, "給料手当")).Value = 3000 : k(1, Row(k, "旅費交通費")).Value = 1200
+                                     End Sub)
+                   Assert.Equal({3000.0, 1200.0}, {g(4, Row(g, "3.給料手当")).Value, g(4, Row(g, "1.旅費交通費")).Value})
+               End Sub)
+        accept.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub KanriSaveThenOpenGivesBackRowsColoursAndFormulas()
         Dim dir = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Dim file = Path.Combine(dir, "kanri.TXT")
         Dim home = Environment.GetEnvironmentVariable("HOME"), cwd = Environment.CurrentDirectory
         Directory.CreateDirectory(Path.Combine(dir, "Loupe2015", "LoupeData", "Data"))
-        ' Until Form21's literals go through パス変換, Mono takes "C:\Loupe2015\…" as one relative name.
-        Directory.CreateDirectory(Path.Combine(dir, "C:\Loupe2015\LoupeData\Data"))
         Environment.SetEnvironmentVariable("HOME", dir) : Environment.CurrentDirectory = dir
-        Dim accept As New Timer With {.Interval = 100}
-        AddHandler accept.Tick, Sub()
-                                    For Each d In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.AcceptButton IsNot Nothing).ToList()
-                                        d.AcceptButton.PerformClick()
-                                    Next
-                                End Sub
+        Dim accept = AcceptDialogs()
         Try
             UI.Run(Sub()
                        accept.Start()
