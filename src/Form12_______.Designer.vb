@@ -335,7 +335,7 @@ Partial Class Form12_資源流通工夫
         Me.GroupBox2.Controls.Add(Me.TextBox62)
         Me.GroupBox2.Location = New System.Drawing.Point(590, 8)
         Me.GroupBox2.Name = "GroupBox2"
-        Me.GroupBox2.Size = New System.Drawing.Size(660, 155)
+        Me.GroupBox2.Size = New System.Drawing.Size(480, 155)
         Me.GroupBox2.TabIndex = 17
         Me.GroupBox2.TabStop = False
         Me.GroupBox2.Text = "ビジネスモデル"
@@ -345,31 +345,31 @@ Partial Class Form12_資源流通工夫
         Me.Label3.AutoSize = True
         Me.Label3.Location = New System.Drawing.Point(10, 22)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(80, 12)
+        Me.Label3.Size = New System.Drawing.Size(70, 12)
         Me.Label3.TabIndex = 18
         Me.Label3.Text = "工夫"
         '
         'TextBox9
         '
-        Me.TextBox9.Location = New System.Drawing.Point(90, 18)
+        Me.TextBox9.Location = New System.Drawing.Point(80, 18)
         Me.TextBox9.Name = "TextBox9"
-        Me.TextBox9.Size = New System.Drawing.Size(225, 19)
+        Me.TextBox9.Size = New System.Drawing.Size(150, 19)
         Me.TextBox9.TabIndex = 19
         '
         'Label4
         '
         Me.Label4.AutoSize = True
-        Me.Label4.Location = New System.Drawing.Point(335, 22)
+        Me.Label4.Location = New System.Drawing.Point(245, 22)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(80, 12)
+        Me.Label4.Size = New System.Drawing.Size(70, 12)
         Me.Label4.TabIndex = 20
         Me.Label4.Text = "第２の顧客"
         '
         'TextBox10
         '
-        Me.TextBox10.Location = New System.Drawing.Point(415, 18)
+        Me.TextBox10.Location = New System.Drawing.Point(315, 18)
         Me.TextBox10.Name = "TextBox10"
-        Me.TextBox10.Size = New System.Drawing.Size(225, 19)
+        Me.TextBox10.Size = New System.Drawing.Size(150, 19)
         Me.TextBox10.TabIndex = 21
         '
         'Label5
@@ -377,31 +377,31 @@ Partial Class Form12_資源流通工夫
         Me.Label5.AutoSize = True
         Me.Label5.Location = New System.Drawing.Point(10, 54)
         Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(80, 12)
+        Me.Label5.Size = New System.Drawing.Size(70, 12)
         Me.Label5.TabIndex = 22
         Me.Label5.Text = "資源"
         '
         'TextBox11
         '
-        Me.TextBox11.Location = New System.Drawing.Point(90, 50)
+        Me.TextBox11.Location = New System.Drawing.Point(80, 50)
         Me.TextBox11.Name = "TextBox11"
-        Me.TextBox11.Size = New System.Drawing.Size(225, 19)
+        Me.TextBox11.Size = New System.Drawing.Size(150, 19)
         Me.TextBox11.TabIndex = 23
         '
         'Label6
         '
         Me.Label6.AutoSize = True
-        Me.Label6.Location = New System.Drawing.Point(335, 54)
+        Me.Label6.Location = New System.Drawing.Point(245, 54)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(80, 12)
+        Me.Label6.Size = New System.Drawing.Size(70, 12)
         Me.Label6.TabIndex = 24
         Me.Label6.Text = "第１の顧客"
         '
         'TextBox12
         '
-        Me.TextBox12.Location = New System.Drawing.Point(415, 50)
+        Me.TextBox12.Location = New System.Drawing.Point(315, 50)
         Me.TextBox12.Name = "TextBox12"
-        Me.TextBox12.Size = New System.Drawing.Size(225, 19)
+        Me.TextBox12.Size = New System.Drawing.Size(150, 19)
         Me.TextBox12.TabIndex = 25
         '
         'Label7
@@ -409,31 +409,31 @@ Partial Class Form12_資源流通工夫
         Me.Label7.AutoSize = True
         Me.Label7.Location = New System.Drawing.Point(10, 86)
         Me.Label7.Name = "Label7"
-        Me.Label7.Size = New System.Drawing.Size(80, 12)
+        Me.Label7.Size = New System.Drawing.Size(70, 12)
         Me.Label7.TabIndex = 26
         Me.Label7.Text = "魅力"
         '
         'TextBox13
         '
-        Me.TextBox13.Location = New System.Drawing.Point(90, 82)
+        Me.TextBox13.Location = New System.Drawing.Point(80, 82)
         Me.TextBox13.Name = "TextBox13"
-        Me.TextBox13.Size = New System.Drawing.Size(225, 19)
+        Me.TextBox13.Size = New System.Drawing.Size(150, 19)
         Me.TextBox13.TabIndex = 27
         '
         'Label8
         '
         Me.Label8.AutoSize = True
-        Me.Label8.Location = New System.Drawing.Point(335, 86)
+        Me.Label8.Location = New System.Drawing.Point(245, 86)
         Me.Label8.Name = "Label8"
-        Me.Label8.Size = New System.Drawing.Size(80, 12)
+        Me.Label8.Size = New System.Drawing.Size(70, 12)
         Me.Label8.TabIndex = 28
         Me.Label8.Text = "改革"
         '
         'TextBox14
         '
-        Me.TextBox14.Location = New System.Drawing.Point(415, 82)
+        Me.TextBox14.Location = New System.Drawing.Point(315, 82)
         Me.TextBox14.Name = "TextBox14"
-        Me.TextBox14.Size = New System.Drawing.Size(225, 19)
+        Me.TextBox14.Size = New System.Drawing.Size(150, 19)
         Me.TextBox14.TabIndex = 29
         '
         'Label9
@@ -441,31 +441,31 @@ Partial Class Form12_資源流通工夫
         Me.Label9.AutoSize = True
         Me.Label9.Location = New System.Drawing.Point(10, 118)
         Me.Label9.Name = "Label9"
-        Me.Label9.Size = New System.Drawing.Size(80, 12)
+        Me.Label9.Size = New System.Drawing.Size(70, 12)
         Me.Label9.TabIndex = 30
         Me.Label9.Text = "サービス"
         '
         'TextBox15
         '
-        Me.TextBox15.Location = New System.Drawing.Point(90, 114)
+        Me.TextBox15.Location = New System.Drawing.Point(80, 114)
         Me.TextBox15.Name = "TextBox15"
-        Me.TextBox15.Size = New System.Drawing.Size(225, 19)
+        Me.TextBox15.Size = New System.Drawing.Size(150, 19)
         Me.TextBox15.TabIndex = 31
         '
         'Label10
         '
         Me.Label10.AutoSize = True
-        Me.Label10.Location = New System.Drawing.Point(335, 118)
+        Me.Label10.Location = New System.Drawing.Point(245, 118)
         Me.Label10.Name = "Label10"
-        Me.Label10.Size = New System.Drawing.Size(80, 12)
+        Me.Label10.Size = New System.Drawing.Size(70, 12)
         Me.Label10.TabIndex = 32
         Me.Label10.Text = "協働"
         '
         'TextBox62
         '
-        Me.TextBox62.Location = New System.Drawing.Point(415, 114)
+        Me.TextBox62.Location = New System.Drawing.Point(315, 114)
         Me.TextBox62.Name = "TextBox62"
-        Me.TextBox62.Size = New System.Drawing.Size(225, 19)
+        Me.TextBox62.Size = New System.Drawing.Size(150, 19)
         Me.TextBox62.TabIndex = 33
         '
         'GroupBox4
@@ -1261,9 +1261,9 @@ Partial Class Form12_資源流通工夫
         Me.GroupBox1.Controls.Add(Me.RadioButton3)
         Me.GroupBox1.Controls.Add(Me.RadioButton4)
         Me.GroupBox1.Controls.Add(Me.RadioButton5)
-        Me.GroupBox1.Location = New System.Drawing.Point(1060, 170)
+        Me.GroupBox1.Location = New System.Drawing.Point(10, 640)
         Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(190, 150)
+        Me.GroupBox1.Size = New System.Drawing.Size(420, 60)
         Me.GroupBox1.TabIndex = 122
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "自己評価"
@@ -1271,9 +1271,9 @@ Partial Class Form12_資源流通工夫
         'RadioButton1
         '
         Me.RadioButton1.AutoSize = True
-        Me.RadioButton1.Location = New System.Drawing.Point(15, 20)
+        Me.RadioButton1.Location = New System.Drawing.Point(10, 25)
         Me.RadioButton1.Name = "RadioButton1"
-        Me.RadioButton1.Size = New System.Drawing.Size(100, 16)
+        Me.RadioButton1.Size = New System.Drawing.Size(75, 16)
         Me.RadioButton1.TabIndex = 123
         Me.RadioButton1.TabStop = True
         Me.RadioButton1.Text = "良い"
@@ -1282,9 +1282,9 @@ Partial Class Form12_資源流通工夫
         'RadioButton2
         '
         Me.RadioButton2.AutoSize = True
-        Me.RadioButton2.Location = New System.Drawing.Point(15, 44)
+        Me.RadioButton2.Location = New System.Drawing.Point(90, 25)
         Me.RadioButton2.Name = "RadioButton2"
-        Me.RadioButton2.Size = New System.Drawing.Size(100, 16)
+        Me.RadioButton2.Size = New System.Drawing.Size(75, 16)
         Me.RadioButton2.TabIndex = 124
         Me.RadioButton2.TabStop = True
         Me.RadioButton2.Text = "まあまあ"
@@ -1293,9 +1293,9 @@ Partial Class Form12_資源流通工夫
         'RadioButton3
         '
         Me.RadioButton3.AutoSize = True
-        Me.RadioButton3.Location = New System.Drawing.Point(15, 68)
+        Me.RadioButton3.Location = New System.Drawing.Point(170, 25)
         Me.RadioButton3.Name = "RadioButton3"
-        Me.RadioButton3.Size = New System.Drawing.Size(100, 16)
+        Me.RadioButton3.Size = New System.Drawing.Size(75, 16)
         Me.RadioButton3.TabIndex = 125
         Me.RadioButton3.TabStop = True
         Me.RadioButton3.Text = "普通"
@@ -1304,9 +1304,9 @@ Partial Class Form12_資源流通工夫
         'RadioButton4
         '
         Me.RadioButton4.AutoSize = True
-        Me.RadioButton4.Location = New System.Drawing.Point(15, 92)
+        Me.RadioButton4.Location = New System.Drawing.Point(250, 25)
         Me.RadioButton4.Name = "RadioButton4"
-        Me.RadioButton4.Size = New System.Drawing.Size(100, 16)
+        Me.RadioButton4.Size = New System.Drawing.Size(75, 16)
         Me.RadioButton4.TabIndex = 126
         Me.RadioButton4.TabStop = True
         Me.RadioButton4.Text = "改善が必要"
@@ -1315,9 +1315,9 @@ Partial Class Form12_資源流通工夫
         'RadioButton5
         '
         Me.RadioButton5.AutoSize = True
-        Me.RadioButton5.Location = New System.Drawing.Point(15, 116)
+        Me.RadioButton5.Location = New System.Drawing.Point(330, 25)
         Me.RadioButton5.Name = "RadioButton5"
-        Me.RadioButton5.Size = New System.Drawing.Size(100, 16)
+        Me.RadioButton5.Size = New System.Drawing.Size(75, 16)
         Me.RadioButton5.TabIndex = 127
         Me.RadioButton5.TabStop = True
         Me.RadioButton5.Text = "わからない"
@@ -1326,7 +1326,7 @@ Partial Class Form12_資源流通工夫
         'Label28
         '
         Me.Label28.AutoSize = True
-        Me.Label28.Location = New System.Drawing.Point(1060, 330)
+        Me.Label28.Location = New System.Drawing.Point(440, 640)
         Me.Label28.Name = "Label28"
         Me.Label28.Size = New System.Drawing.Size(100, 12)
         Me.Label28.TabIndex = 128
@@ -1334,43 +1334,43 @@ Partial Class Form12_資源流通工夫
         '
         'RichTextBox5
         '
-        Me.RichTextBox5.Location = New System.Drawing.Point(1060, 346)
+        Me.RichTextBox5.Location = New System.Drawing.Point(440, 656)
         Me.RichTextBox5.Name = "RichTextBox5"
-        Me.RichTextBox5.Size = New System.Drawing.Size(190, 180)
+        Me.RichTextBox5.Size = New System.Drawing.Size(630, 100)
         Me.RichTextBox5.TabIndex = 129
         '
         'Button5
         '
-        Me.Button5.Location = New System.Drawing.Point(720, 594)
+        Me.Button5.Location = New System.Drawing.Point(720, 590)
         Me.Button5.Name = "Button5"
-        Me.Button5.Size = New System.Drawing.Size(170, 28)
+        Me.Button5.Size = New System.Drawing.Size(110, 28)
         Me.Button5.TabIndex = 130
         Me.Button5.Text = "参考"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'Button7
         '
-        Me.Button7.Location = New System.Drawing.Point(900, 594)
+        Me.Button7.Location = New System.Drawing.Point(840, 590)
         Me.Button7.Name = "Button7"
-        Me.Button7.Size = New System.Drawing.Size(170, 28)
+        Me.Button7.Size = New System.Drawing.Size(110, 28)
         Me.Button7.TabIndex = 131
         Me.Button7.Text = "法人事業"
         Me.Button7.UseVisualStyleBackColor = True
         '
         'Button15
         '
-        Me.Button15.Location = New System.Drawing.Point(1080, 594)
+        Me.Button15.Location = New System.Drawing.Point(960, 590)
         Me.Button15.Name = "Button15"
-        Me.Button15.Size = New System.Drawing.Size(170, 28)
+        Me.Button15.Size = New System.Drawing.Size(110, 28)
         Me.Button15.TabIndex = 132
         Me.Button15.Text = "管理部門"
         Me.Button15.UseVisualStyleBackColor = True
         '
         'Button8
         '
-        Me.Button8.Location = New System.Drawing.Point(720, 626)
+        Me.Button8.Location = New System.Drawing.Point(720, 622)
         Me.Button8.Name = "Button8"
-        Me.Button8.Size = New System.Drawing.Size(170, 28)
+        Me.Button8.Size = New System.Drawing.Size(110, 28)
         Me.Button8.TabIndex = 133
         Me.Button8.Text = "事業別予算書"
         Me.Button8.UseVisualStyleBackColor = True
@@ -1378,9 +1378,9 @@ Partial Class Form12_資源流通工夫
         '
         'Button3
         '
-        Me.Button3.Location = New System.Drawing.Point(900, 626)
+        Me.Button3.Location = New System.Drawing.Point(840, 622)
         Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(170, 28)
+        Me.Button3.Size = New System.Drawing.Size(110, 28)
         Me.Button3.TabIndex = 134
         Me.Button3.Text = "活動予算書"
         Me.Button3.UseVisualStyleBackColor = True
@@ -1388,9 +1388,9 @@ Partial Class Form12_資源流通工夫
         '
         'Button16
         '
-        Me.Button16.Location = New System.Drawing.Point(1080, 626)
+        Me.Button16.Location = New System.Drawing.Point(960, 622)
         Me.Button16.Name = "Button16"
-        Me.Button16.Size = New System.Drawing.Size(170, 28)
+        Me.Button16.Size = New System.Drawing.Size(110, 28)
         Me.Button16.TabIndex = 135
         Me.Button16.Text = "保存"
         Me.Button16.UseVisualStyleBackColor = True
@@ -1398,9 +1398,9 @@ Partial Class Form12_資源流通工夫
         'StatusStrip1
         '
         Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripStatusLabel1})
-        Me.StatusStrip1.Location = New System.Drawing.Point(0, 678)
+        Me.StatusStrip1.Location = New System.Drawing.Point(0, 768)
         Me.StatusStrip1.Name = "StatusStrip1"
-        Me.StatusStrip1.Size = New System.Drawing.Size(1264, 22)
+        Me.StatusStrip1.Size = New System.Drawing.Size(1080, 22)
         Me.StatusStrip1.TabIndex = 136
         Me.StatusStrip1.Text = "StatusStrip1"
         '
@@ -1413,7 +1413,7 @@ Partial Class Form12_資源流通工夫
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1264, 700)
+        Me.ClientSize = New System.Drawing.Size(1080, 790)
         Me.Controls.Add(Me.Button6)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Button1)
