@@ -10,14 +10,7 @@ if [ ! -d "$HOME/Loupe2015/LoupeData" ]; then
     mkdir -p "$HOME/Loupe2015"
     cp -r "$root/LoupeData" "$HOME/Loupe2015/LoupeData"
 fi
-if command -v cupsd >/dev/null; then
-    pgrep -x cupsd >/dev/null || cupsd || echo "start.sh: cupsd did not start" >&2
-    for _ in $(seq 50); do lpstat -r >/dev/null 2>&1 && break; sleep 0.1; done
-    lpstat -p PDF >/dev/null 2>&1 || { lpadmin -p PDF -v cups-pdf:/ -E -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd &&
-        lpadmin -d PDF; } || echo "start.sh: no PDF printer queue" >&2
-else
-    echo "cupsd not found: printing has no printer (see README, Setup)" >&2
-fi
+bash "$root/stubs/printer.sh"
 export PATH="$root/stubs:$PATH"
 dotnet build "$root/src" -nologo -v q
 cd "$HOME/Loupe2015"

@@ -1217,6 +1217,9 @@ Public Class Form20_損益
         If ret = Windows.Forms.DialogResult.OK Then
             PrintPreviewDialog1.ShowDialog()
             ' Print runs after the preview window closes, whatever was done in the preview.
+            ' Under Mono the preview leaves its own controller on the document, so the print is sent
+            ' to the printer through a printing controller again.
+            PrintDocument1.PrintController = New PrintControllerWithStatusDialog(New Printing.StandardPrintController())
             PrintDocument1.Print()
         End If
     End Sub

@@ -73,6 +73,9 @@ Public Class Form24_フォーム
             Me.curPageNumber = 1
             ' Print runs as soon as ShowDialog returns, however the preview window was closed, so
             ' every click of this button ends in a print job of seven pages.
+            ' Under Mono the preview leaves its own controller on the document, so the print is sent
+            ' to the printer through a printing controller again.
+            Me.PrintDocument1.PrintController = New PrintControllerWithStatusDialog(New Printing.StandardPrintController())
             Me.PrintDocument1.Print()
 
         Catch ex As Exception

@@ -115,6 +115,9 @@ Public Class Form25_フォームNPO
             curPageNumber = 1
             ' Sends the same seven pages to the printer using PrintDocument1's printer settings;
             ' PrintDialog1 is not shown here.
+            ' Under Mono the preview leaves its own controller on the document, so the print is sent
+            ' to the printer through a printing controller again.
+            PrintDocument1.PrintController = New PrintControllerWithStatusDialog(New Printing.StandardPrintController())
             PrintDocument1.Print()
 
         Catch ex As Exception

@@ -92,6 +92,9 @@ Public Class Form26_フォーム評価
             curPageNumber = 1
             PrintPreviewDialog1.ShowDialog()
             curPageNumber = 1
+            ' Under Mono the preview leaves its own controller on the document, so the print is sent
+            ' to the printer through a printing controller again.
+            PrintDocument1.PrintController = New PrintControllerWithStatusDialog(New Printing.StandardPrintController())
             PrintDocument1.Print()
         Catch ex As Exception
             MessageBox.Show(ex.Message)

@@ -97,6 +97,9 @@ Public Class Form27_フォーム監査
             ' ShowDialog renders all five pages through PrintPage for the preview, and Print then
             ' renders them again.
             PrintPreviewDialog1.ShowDialog()
+            ' Under Mono the preview leaves its own controller on the document, so the print is sent
+            ' to the printer through a printing controller again.
+            PrintDocument1.PrintController = New PrintControllerWithStatusDialog(New Printing.StandardPrintController())
             PrintDocument1.Print()
         Catch ex As Exception
             MessageBox.Show(ex.Message)

@@ -86,4 +86,28 @@ Public Class ChecklistTests
             Return ms.ToArray()
         End Using
     End Function
+
+    <Fact>
+    Public Sub PrintAfterThePreviewReachesThePrinter()
+        Dim printed As New List(Of Boolean)
+        Dim closer As New Timer With {.Interval = 200}
+        AddHandler closer.Tick, Sub()
+                                    For Each d In Application.OpenForms.OfType(Of PrintPreviewDialog).ToList()
+                                        d.Close()
+                                    Next
+                                End Sub
+        印刷mode = "組織"
+        UI.Run(Sub()
+                   Dim v = UI.Forms.Form24_フォーム
+                   v.Show()
+                   AddHandler v.PrintDocument1.PrintPage, Sub(s, e) printed.Add(v.PrintDocument1.PrintController.IsPreview)
+                   closer.Start()
+                   v.Button3.PerformClick()
+                   closer.Stop()
+               End Sub)
+        closer.Dispose()
+        Assert.Empty(UI.Boxes)
+        Assert.Equal(14, printed.Count)
+        Assert.Equal(7, printed.Where(Function(p) Not p).Count())
+    End Sub
 End Class

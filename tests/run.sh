@@ -1,9 +1,11 @@
 #!/usr/bin/env bash
-# Builds the program and its tests, then runs every test under Mono and Xvfb with a scratch
-# home folder (the program's folders and Mono's registry go there) and prints a closing line.
+# Builds the program and its tests, starts the printer stand-in, then runs every test under Mono
+# and Xvfb with a scratch home folder (the program's folders and Mono's registry go there) and
+# prints a closing line.
 set -uo pipefail
 root=$(cd "$(dirname "$0")/.." && pwd)
 dotnet build "$root/tests/Loupe2015.Tests.vbproj" -nologo -v q || exit 1
+bash "$root/stubs/printer.sh"    # the 印刷 tests print to the printer stand-in
 packages=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
 scratch=$(mktemp -d)
 out=$(mktemp)
