@@ -4,9 +4,6 @@ Imports Loupe2015.Module1
 Public Class ChecklistTests
     Public Sub New()
         UI.CloseAll()
-        Array.Clear(CheckItem, 0, CheckItem.Length)
-        Array.Clear(NPOCheckItem, 0, NPOCheckItem.Length)
-        組織評価点 = 0 : NOP法人評価点 = 0 : 印刷mode = ""
     End Sub
 
     <Fact>

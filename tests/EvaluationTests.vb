@@ -5,8 +5,6 @@ Public Class EvaluationTests
         UI.CloseAll()
         起動mode = 55
         記載者st = "山田" : Mailst = "taro@example.org" : 所属st = "事務局"
-        Array.Clear(ボタン, 0, ボタン.Length)
-        Array.Clear(KansaCheck, 0, KansaCheck.Length)
     End Sub
 
     <Fact>

@@ -14,7 +14,6 @@ Public Class SaveLoadTests
     Public Sub New()
         UI.CloseAll()
         Environment.SetEnvironmentVariable("HOME", home)
-        保存Fg = False : 読込Fg = False : 復帰モード = False
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
