@@ -1,6 +1,6 @@
 #!/usr/bin/env bash
 # The printer stand-in: starts cupsd and a cups-pdf queue named PDF, the default printer, which
-# writes every job as a PDF into ~/PDF, when they are not running. start.sh and .ci/run call it.
+# writes every job as a PDF into ~/PDF, when they are not running. start.sh and tests/run.sh call it.
 if command -v cupsd >/dev/null; then
     pgrep -x cupsd >/dev/null || cupsd || echo "printer.sh: cupsd did not start" >&2
     for _ in $(seq 50); do lpstat -r >/dev/null 2>&1 && break; sleep 0.1; done
