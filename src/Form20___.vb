@@ -273,14 +273,13 @@ Public Class Form20_損益
                 '事業別収益計表示
                 Dim k6 As Integer = 0
                 Dim flag6 As String = 事業リストst(k1 - 1)
+                ' Business k1 of the list, when it is an その他 business, has column k1 + 1.
                 For k7 = 1 To 5
-                    If flag6 <> その他の事業名(k7) Then
-                        DataGridView1.Item(k1, k + 1).Value = dat
-                    ElseIf flag6 = その他の事業名(k7) Then
-                        DataGridView1.Item(NPO事業数 + 2 + k6, k + 1).Value = dat
-                        k6 += 1
+                    If flag6 = その他の事業名(k7) Then
+                        k6 = 1
                     End If
                 Next
+                DataGridView1.Item(k1 + k6, k + 1).Value = dat
                 dat = 0
                 kaku = 0
             Next
@@ -427,9 +426,7 @@ Public Class Form20_損益
                             Exit Do
                         End If
                     Loop
-                    ' Every business found in その他の事業名 writes to column NPO事業数 + 2, the first その他
-                    ' column.
-                    DataGridView1.Item(NPO事業数 + 2, Kamoku1 + w + 3).Value = Format(dat, "###,##0")
+                    DataGridView1.Item(k2 + 1, Kamoku1 + w + 3).Value = Format(dat, "###,##0")
                     dat = 0
                 End If
             Next
@@ -535,13 +532,10 @@ Public Class Form20_損益
                                 Exit Do
                             End If
                         Loop
-                        DataGridView1.Item(NPO事業数 + 2, Kamoku1 + k4 + 6).Value = Format(dat, "###,##0")
+                        DataGridView1.Item(k3 + 1, Kamoku1 + k4 + 6).Value = Format(dat, "###,##0")
                         dat = 0
                     End If
                 Next
-                ' Leaves the business loop, so businesses listed after this first one in その他の事業名
-                ' are not visited in this pass.
-                Exit For
             Else
                 'NPO事業
                 For k4 = 1 To Kamoku2

@@ -481,9 +481,9 @@ sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellMous
                     rowStr(4) = st.Substring(4).Clone()
                 ElseIf st.Substring(0, 4) = "[計算]" Then
                     rowStr(5) = st.Substring(4).Clone()
-                    ' Formatting a String argument with "{0:#,0}" leaves it unchanged. The text
-                    ' goes in as read, and the Integer columns convert it.
-                    DataGridView1.Rows.Add(rowStr(0), String.Format("{0:#,0}", rowStr(1)), String.Format("{0:#,0}", rowStr(2)), rowStr(3), rowStr(4), rowStr(5))
+                    ' The amounts go in as numbers (an empty one stays empty), so that the Integer
+                    ' columns' type and "#,0" format apply to them.
+                    DataGridView1.Rows.Add(rowStr(0), If(rowStr(1) = "", Nothing, CObj(CInt(rowStr(1)))), If(rowStr(2) = "", Nothing, CObj(CInt(rowStr(2)))), rowStr(3), rowStr(4), rowStr(5))
                 Else
                     MessageBox.Show("データファイル形式エラー" & vbLf & 開くファイル名)
                     ' Exit Sub here still runs Finally, which closes the reader. Rows already
@@ -572,10 +572,13 @@ sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellMous
     End Sub
 
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
-        ' Hands the sheet on: row i becomes 管理部門(i + 1), the entries Form20 reads from 1 on.
-        For i As Integer = 0 To Math.Min(DataGridView1.RowCount, 50) - 1
-            管理部門(i + 1) = New Kanri With {.科目 = DataGridView1(0, i).Value, .金額 = Val(DataGridView1(1, i).Value), .色 = Color.FromName(DataGridView1(4, i).Value & "")}
-        Next
+        ' Hands the sheet on, when it holds rows: row i becomes 管理部門(i + 1), the entries Form20
+        ' reads from 1 on.
+        If DataGridView1.Rows.Cast(Of DataGridViewRow).Any(Function(r) r.Cells(0).Value & "" <> "") Then
+            For i As Integer = 0 To Math.Min(DataGridView1.RowCount, 50) - 1
+                管理部門(i + 1) = New Kanri With {.科目 = DataGridView1(0, i).Value, .金額 = Val(DataGridView1(1, i).Value), .色 = Color.FromName(DataGridView1(4, i).Value & "")}
+            Next
+        End If
         Form12_資源流通工夫.Show()
     End Sub
 

@@ -823,8 +823,7 @@ Public Class Form27_会計業務監査
                 bottom = 120.0F
                 g.DrawRectangle(myPen, x1, y1 - 5, right, bottom)
                 drawRect = New RectangleF(x1, y1, right, bottom)
-                g.DrawString("会計監査のみが監査ではない。監査が提出する書類は、監査証明書のみというのは不自然。" + ControlChars.NewLine + _
-                             "監査チェックリストによる監査や実施した監査記録も提出があるべき。", New Font("MS Pゴシック", 10), Brushes.Black, drawRect)
+                g.DrawString(感想stF15, New Font("MS Pゴシック", 10), Brushes.Black, drawRect)
                 PictureBox1.Height = y1 + bottom + 50
             End If
 

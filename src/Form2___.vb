@@ -123,6 +123,7 @@ Public Class Form2_目次
             If Not Ffg Then
                 Form1_表紙.Show()
                 Close()
+                Exit Sub
             End If
 
             Cursor = Cursors.WaitCursor
@@ -157,6 +158,7 @@ Public Class Form2_目次
                                 "[" + Rpath + "]", "通知")
                 Form1_表紙.Show()
                 Close()
+                Exit Sub
             End If
 
             ListBox1.Items.Clear()

@@ -143,10 +143,23 @@ Public Class BudgetTests
                                          UI.Forms.Form21_管理部門.Button7.PerformClick()
                                          accept.Stop()
                                          k(1, Row(k, "給料手当")).Value = 3000 : k(1, Row(k, "旅費交通費")).Value = 1200
+                                         k.CurrentCell = k(1, Row(k, "雑費"))
+                                         k.BeginEdit(True) : k.EditingControl.Text = "abc" : k.EndEdit()
+                                         Assert.Contains(UI.Boxes, Function(b) b.Contains("入力エラー"))
                                      End Sub)
                    Assert.Equal({3000.0, 1200.0}, {g(4, Row(g, "3.給料手当")).Value, g(4, Row(g, "1.旅費交通費")).Value})
                End Sub)
         accept.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub KanriBackWithoutOpenKeepsTheAmounts()
+        管理部門(1).科目 = "受取会費" : 管理部門(1).金額 = 10000
+        UI.Run(Sub()
+                   Open12().Button15.PerformClick()
+                   UI.Forms.Form21_管理部門.Button11.PerformClick()
+               End Sub)
+        Assert.Equal(10000.0, 管理部門(1).金額)
     End Sub
 
     <Fact>
@@ -177,7 +190,7 @@ Public Class BudgetTests
                        k.OpenFileDialog1.FileName = file
                        k.Button7.PerformClick()
                        accept.Stop()
-                       Assert.Equal({"受取会費", "100", "事業収益", "LightGray", "[B2]=[B0]+[B1]"}, {g(0, 0).Value, g(1, 0).Value, g(0, 1).Value, g(4, 1).Value, g(5, 2).Value})
+                       Assert.Equal({"受取会費", 100, "事業収益", "LightGray", "[B2]=[B0]+[B1]"}, {g(0, 0).Value, g(1, 0).Value, g(0, 1).Value, g(4, 1).Value, g(5, 2).Value})
                        Assert.Equal(Drawing.Color.LightGray, g.Rows(1).DefaultCellStyle.BackColor)
                        Assert.Equal(300, g(1, 2).Value)
                    End Sub)
@@ -189,23 +202,32 @@ Public Class BudgetTests
     End Sub
 
     <Fact>
-    Public Sub BudgetColumnsFollowBusinessesWithOtherBusinessApart()
+    Public Sub BudgetColumnsFollowBusinessesEachOtherBusinessApart()
         事業リストst(2) = "事業C" : 事業内容(3) = "その他の事業（物販）"
+        事業リストst(3) = "事業D" : 事業内容(4) = "その他の事業（飲食）"
         UI.Run(Sub()
                    Dim f = Open12()
-                   Type(f.TextBox54, "1", f.TextBox53) : Type(f.TextBox53, "600", f.TextBox54)
-                   f.ListBox2.SelectedItem = "事業収益"
-                   Raise(f.TextBox67, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
-                   f.Button1.PerformClick() : f.Button1.PerformClick()
-                   Type(f.TextBox54, "1", f.TextBox53) : Type(f.TextBox53, "400", f.TextBox54)
-                   f.ListBox2.SelectedItem = "事業収益"
-                   Raise(f.TextBox67, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
+                   Dim revenue = {"600", "", "400", "300"}, cost = {"", "", "給料手当", "水道光熱費"}
+                   For i = 0 To 3
+                       If i > 0 Then f.Button1.PerformClick()
+                       If revenue(i) <> "" Then
+                           Type(f.TextBox54, "1", f.TextBox53) : Type(f.TextBox53, revenue(i), f.TextBox54)
+                           f.ListBox2.SelectedItem = "事業収益"
+                           Raise(f.TextBox67, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
+                       End If
+                       If cost(i) <> "" Then
+                           f.ListBox1.SelectedItem = cost(i)
+                           Raise(f.TextBox73, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
+                           Type(f.TextBox22, "1", f.TextBox21) : Type(f.TextBox21, "100", f.TextBox22)
+                       End If
+                   Next
                    Dim g = Open20(f)
-                   Assert.Equal({"科   目", "事業A", "事業B", "事業部門計", "事業C", "その他の事業計", "管理部門", "合計"},
+                   Assert.Equal({"科   目", "事業A", "事業B", "事業部門計", "事業C", "事業D", "その他の事業計", "管理部門", "合計"},
                                 g.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.HeaderText).ToArray())
-                   Dim r = Row(g, "4.事業収益")
-                   Assert.Equal({"600", "400", "400", "1,000"}, {CStr(g(1, r).Value), CStr(g(4, r).Value), g(5, r).Value, g(7, r).Value})
-                   Assert.Equal("1,000", g(7, Row(g, "当期経常増減額")).Value)
+                   Dim r = Row(g, "4.事業収益"), p = Row(g, "3.給料手当"), u = Row(g, "5.水道光熱費")
+                   Assert.Equal({"600", "400", "300", "700", "1,300"}, {CStr(g(1, r).Value), CStr(g(4, r).Value), CStr(g(5, r).Value), g(6, r).Value, g(8, r).Value})
+                   Assert.Equal({"100", "0", "0", "100"}, {g(4, p).Value, g(5, p).Value, g(4, u).Value, g(5, u).Value})
+                   Assert.Equal({"300", "200", "1,100"}, {g(4, Row(g, "当期経常増減額")).Value, g(5, Row(g, "当期経常増減額")).Value, g(8, Row(g, "当期経常増減額")).Value})
                End Sub)
     End Sub
 End Class

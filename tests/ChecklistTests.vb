@@ -76,7 +76,7 @@ Public Class ChecklistTests
         Assert.NotEqual(before, after)
     End Sub
 
-    Private Function Page(p As PictureBox) As Byte()
+    Friend Shared Function Page(p As PictureBox) As Byte()
         Using b As New Bitmap(p.Width, p.Height), ms As New MemoryStream()
             p.DrawToBitmap(b, New Rectangle(0, 0, p.Width, p.Height))
             b.Save(ms, Imaging.ImageFormat.Png)

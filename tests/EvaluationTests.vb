@@ -59,6 +59,26 @@ Public Class EvaluationTests
     End Sub
 
     <Fact>
+    Public Sub AuditViewPageFiveShowsTheCommentTypedOnForm15()
+        Dim pages As New List(Of Byte())
+        UI.Run(Sub()
+                   For Each comment In {"", "監査の感想"}
+                       UI.Forms.Form2_目次.Show()
+                       UI.Forms.Form2_目次.Button11.PerformClick()
+                       UI.Forms.Form15_監査.RichTextBox5.Text = comment
+                       UI.Forms.Form2_目次.Show()
+                       UI.Forms.Form2_目次.Button9.PerformClick()
+                       UI.Forms.Form23_印刷.Button4.PerformClick()
+                       Dim v = UI.Forms.Form27_会計業務監査
+                       v.Button3.PerformClick() : v.Button3.PerformClick() : v.Button3.PerformClick()
+                       pages.Add(ChecklistTests.Page(v.PictureBox1))
+                       v.Close()
+                   Next
+               End Sub)
+        Assert.NotEqual(pages(0), pages(1))
+    End Sub
+
+    <Fact>
     Public Sub Form16ShowsRatingsAndScores()
         評価点F8 = 5 : 感想stF8 = "組織の感想" : 評価点F15 = 2 : 評価点F4 = 0
         組織評価点 = 45 : NOP法人評価点 = -10

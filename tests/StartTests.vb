@@ -20,6 +20,20 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub ContinuedStartWithNobodyRegisteredLeavesTheCoverWorking()
+        Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("Software\ElmeMex\Loupe2015", False)
+        UI.Run(Sub()
+                   UI.Forms.Form1_表紙.Show()
+                   起動mode = 0
+                   UI.Forms.Form1_表紙.Button3.PerformClick()
+                   Assert.False(UI.Forms.Form2_目次.Visible)
+                   UI.Forms.Form1_表紙.Button1.PerformClick()
+                   Assert.True(UI.Forms.Form2_目次.Visible)
+               End Sub)
+        Assert.DoesNotContain(UI.Boxes, Function(b) b.Contains("読み込むデータがありません"))
+    End Sub
+
+    <Fact>
     Public Sub RegistrationIsShownAgainOnContinuedStart()
         UI.Run(Sub()
                    起動mode = 1
