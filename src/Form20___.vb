@@ -1220,6 +1220,10 @@ Public Class Form20_損益
 
 
     Private Sub PrintDocument1_PrintPage(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        画像経由印刷(sender, e, AddressOf 頁描画)
+    End Sub
+
+    Private Sub 頁描画(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs)
         Dim g As Graphics = e.Graphics 'PrintPageを処理するGraphicsオブジェクト
         Dim pe As New PaintEventArgs(g, New Rectangle(New Point(0, 0), Me.Size))
         ' pd_PrintPage never reads its sender, so the PaintEventArgs only fills that argument.

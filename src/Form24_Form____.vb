@@ -61,6 +61,10 @@ Public Class Form24_Form印刷保存
     End Sub
     '**************************************************************
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        画像経由印刷(sender, e, AddressOf 頁描画)
+    End Sub
+
+    Private Sub 頁描画(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         ' While the flag is set, the printed page is left blank.
         If 画像保存Fg = True Then
         Else

@@ -85,6 +85,10 @@ Public Class Form24_フォーム
 
     End Sub
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        画像経由印刷(sender, e, AddressOf 頁描画)
+    End Sub
+
+    Private Sub 頁描画(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         '印刷
         If 印刷起動 = False Then Exit Sub
 

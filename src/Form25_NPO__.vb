@@ -162,6 +162,10 @@ Public Class Form25_NPO印刷
         End If
     End Sub
     Private Sub PrintDocument1_PrintPage(sender As System.Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        画像経由印刷(sender, e, AddressOf 頁描画)
+    End Sub
+
+    Private Sub 頁描画(sender As System.Object, e As System.Drawing.Printing.PrintPageEventArgs)
 
         ' Printing is suppressed under the same flag as screen painting, so no page is drawn while
         ' the save confirmation is open.

@@ -133,6 +133,10 @@ Public Class Form25_フォームNPO
     ''' to False, which ends the run.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        画像経由印刷(sender, e, AddressOf 頁描画)
+    End Sub
+
+    Private Sub 頁描画(sender As Object, e As Printing.PrintPageEventArgs)
 
         ' Only print runs started from Button3 draw anything. Any other run gets one blank page,
         ' because HasMorePages stays False.

@@ -146,6 +146,10 @@ Public Class Form26_評価印刷
     End Sub
 
     Private Sub PrintDocument1_PrintPage(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        画像経由印刷(sender, e, AddressOf 頁描画)
+    End Sub
+
+    Private Sub 頁描画(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs)
         If 画像保存Fg = True Then Exit Sub
         ' Stored for データ処理, which draws to this Graphics when Om is "印刷".
         Gprint = e

@@ -103,6 +103,10 @@ Public Class Form26_フォーム評価
     End Sub
 
     Private Sub PrintDocument1_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        画像経由印刷(sender, e, AddressOf 頁描画)
+    End Sub
+
+    Private Sub 頁描画(sender As Object, e As Printing.PrintPageEventArgs)
         ' Runs only while 印刷起動 is True, so the print preview and the print job are the only
         ' callers that draw onto 印刷e, and a paint event can never reach this path.
         If 印刷起動 = False Then Exit Sub

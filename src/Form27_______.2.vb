@@ -834,6 +834,10 @@ Public Class Form27_会計業務監査
     End Sub
 
     Private Sub PrintDocument1_PrintPage(sender As System.Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        画像経由印刷(sender, e, AddressOf 頁描画)
+    End Sub
+
+    Private Sub 頁描画(sender As System.Object, e As System.Drawing.Printing.PrintPageEventArgs)
         ' While 画像保存Fg is True nothing is drawn. Button4_Click resets it to False before calling
         ' 画像保存, so the saved pages still render.
         If 画像保存Fg = True Then Exit Sub

@@ -123,6 +123,10 @@ Public Class Form27_フォーム監査
     ''' HasMorePages stays False, ending the job after one sheet.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        画像経由印刷(sender, e, AddressOf 頁描画)
+    End Sub
+
+    Private Sub 頁描画(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         If 印刷起動 = False Then
             Exit Sub
         End If

@@ -1,3 +1,4 @@
+Imports System.Drawing.Printing
 Imports System.Globalization
 Imports System.IO
 Imports System.Text
@@ -91,6 +92,23 @@ Public Module Module2_Sub
             Return False
         End Try
     End Function
+
+    ''' <summary>
+    ''' Prints one page through 描画, the view's own page routine, drawn on a white bitmap of the
+    ''' page at 200 dpi with the same bounds and settings, and then the bitmap onto the paper.
+    ''' Mono's libgdiplus draws text on a printer page as if one unit were a point, while the page
+    ''' is laid out in hundredths of an inch; on a bitmap the page comes out as the preview shows it.
+    ''' </summary>
+    Public Sub 画像経由印刷(ByVal sender As Object, ByVal e As PrintPageEventArgs, ByVal 描画 As PrintPageEventHandler)
+        Using 頁 As New Bitmap(e.PageBounds.Width * 2, e.PageBounds.Height * 2), g As Graphics = Graphics.FromImage(頁)
+            g.Clear(Color.White)
+            g.ScaleTransform(2, 2)
+            Dim 頁e As New PrintPageEventArgs(g, e.MarginBounds, e.PageBounds, e.PageSettings)
+            描画(sender, 頁e)
+            e.Graphics.DrawImage(頁, e.PageBounds)
+            e.HasMorePages = 頁e.HasMorePages
+        End Using
+    End Sub
 
     ''' <summary>
     ''' Turns a path written as C:\Loupe2015\... into this machine's path: unchanged on Windows;

@@ -84,8 +84,20 @@ Public Class ChecklistTests
         End Using
     End Function
 
+    ''' <summary>Runs a command of this machine and returns what it printed.</summary>
+    Private Shared Function Command(name As String, args As String) As String
+        Using p = Process.Start(New ProcessStartInfo(name, args) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+            Dim output = p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+            Return output
+        End Using
+    End Function
+
     <Fact>
-    Public Sub PrintAfterThePreviewReachesThePrinter()
+    Public Sub PrintAfterThePreviewReachesThePrinterAsThePreviewShowsIt()
+        ' The printer stand-in (cups-pdf) writes into ~/PDF of the job's user.
+        Dim pdfs = Path.Combine(File.ReadLines("/etc/passwd").First(Function(l) l.StartsWith(Environment.UserName & ":")).Split(":"c)(5), "PDF")
+        Dim before = If(Directory.Exists(pdfs), Directory.GetFiles(pdfs), {})
         Dim printed As New List(Of Boolean)
         Dim closer As New Timer With {.Interval = 200}
         AddHandler closer.Tick, Sub()
@@ -106,5 +118,15 @@ Public Class ChecklistTests
         Assert.Empty(UI.Boxes)
         Assert.Equal(14, printed.Count)
         Assert.Equal(7, printed.Where(Function(p) Not p).Count())
+        Dim pdf As String = Nothing
+        For i = 1 To 300
+            pdf = If(Directory.Exists(pdfs), Directory.GetFiles(pdfs).Except(before).FirstOrDefault(), Nothing)
+            If pdf IsNot Nothing AndAlso Command("lpstat", "-o").Trim() = "" Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        ' The page is an image on the paper: OCR reads question 6, the last on the first page.
+        Dim png = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Command("pdftoppm", "-r 200 -f 1 -l 1 -singlefile -png """ & pdf & """ " & png)
+        Assert.Contains("同じものである", Command("tesseract", png & ".png - -l jpn").Replace(" ", ""))
     End Sub
 End Class
