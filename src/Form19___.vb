@@ -88,7 +88,7 @@ Public Class Form19_表示
             ' The suggested file name is the report name. The user's answer becomes the RTF file
             ' name without its extension.
             FilesP = InputBox("保存ファイル名を入力してください。" & vbLf & "保存先" & vbLf & FilesPath & FilesP, "保存", "何の為に")
-            RichTextBox1.SaveFile(パス変換("C:\Loupe2015\MyData\Print\" & FilesP & ".rtf"), RichTextBoxStreamType.RichText)
+            RTF保存(RichTextBox1, パス変換("C:\Loupe2015\MyData\Print\" & FilesP & ".rtf"))
             ' The work file is deleted only after an OK. After Cancel it stays until the next
             ' build deletes it.
             System.IO.File.Delete(FilesN)
@@ -204,7 +204,7 @@ Public Class Form19_表示
         FilesN = FilesPath & FileName & ".txt"
         If MessageBox.Show("「定款規定の事業」のファイルを編集してから保存します。" & vbLf & "保存先" & vbLf & "C\Loupe2015\MyData\Print", "通知", MessageBoxButtons.OKCancel) = Windows.Forms.DialogResult.OK Then
             FilesP = InputBox("保存ファイル名を入力してください。" & vbLf & "保存先" & vbLf & FilesPath & FilesP, "保存", "定款規定の事業")
-            RichTextBox1.SaveFile(パス変換("C:\Loupe2015\MyData\Print\" & FilesP & ".rtf"), RichTextBoxStreamType.RichText)
+            RTF保存(RichTextBox1, パス変換("C:\Loupe2015\MyData\Print\" & FilesP & ".rtf"))
             System.IO.File.Delete(FilesN)
             '終了音
             Call Beep()
@@ -260,7 +260,7 @@ Public Class Form19_表示
         FilesN = FilesPath & FileName & ".txt"
         If MessageBox.Show("「社員総会・理事会」のファイルを編集してから保存します。" & vbLf & "保存先" & vbLf & "C\Loupe2015\MyData\Print", "通知", MessageBoxButtons.OKCancel) = Windows.Forms.DialogResult.OK Then
             FilesP = InputBox("保存ファイル名を入力してください。" & vbLf & "保存先" & vbLf & FilesPath & FilesP, "保存", "社員総会・理事会")
-            RichTextBox1.SaveFile(パス変換("C:\Loupe2015\MyData\Print\" & FilesP & ".rtf"), RichTextBoxStreamType.RichText)
+            RTF保存(RichTextBox1, パス変換("C:\Loupe2015\MyData\Print\" & FilesP & ".rtf"))
             System.IO.File.Delete(FilesN)
             '終了音
             Call Beep()
@@ -311,7 +311,7 @@ Public Class Form19_表示
         FilesN = FilesPath & FileName & ".txt"
         If MessageBox.Show("「諸規定」のファイルを編集してから保存します。" & vbLf & "保存先" & vbLf & "C\Loupe2015\MyData\Print", "通知", MessageBoxButtons.OKCancel) = Windows.Forms.DialogResult.OK Then
             FilesP = InputBox("保存ファイル名を入力してください。" & vbLf & "保存先" & vbLf & FilesPath & FilesP, "保存", "諸規定")
-            RichTextBox1.SaveFile(パス変換("C:\Loupe2015\MyData\Print\" & FilesP & ".rtf"), RichTextBoxStreamType.RichText)
+            RTF保存(RichTextBox1, パス変換("C:\Loupe2015\MyData\Print\" & FilesP & ".rtf"))
             System.IO.File.Delete(FilesN)
             '終了音
             Call Beep()
@@ -385,7 +385,7 @@ Public Class Form19_表示
         FilesN = FilesPath & FileName & ".txt"
         If MessageBox.Show("「内部環境・外部環境」のファイルを編集してから保存します。" & vbLf & "保存先" & vbLf & "C\Loupe2015\MyData\Print", "通知", MessageBoxButtons.OKCancel) = Windows.Forms.DialogResult.OK Then
             FilesP = InputBox("保存ファイル名を入力してください。" & vbLf & "保存先" & vbLf & FilesPath & FilesP, "保存", "内部環境・外部環境")
-            RichTextBox1.SaveFile(パス変換("C:\Loupe2015\MyData\Print\" & FilesP & ".rtf"), RichTextBoxStreamType.RichText)
+            RTF保存(RichTextBox1, パス変換("C:\Loupe2015\MyData\Print\" & FilesP & ".rtf"))
             System.IO.File.Delete(FilesN)
             '終了音
             Call Beep()

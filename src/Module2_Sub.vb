@@ -94,6 +94,31 @@ Public Module Module2_Sub
     End Function
 
     ''' <summary>
+    ''' Writes the text of a RichTextBox as RTF: each non-ASCII character as \uN? (N its signed
+    ''' 16-bit code), a line break as \par, a tab as \tab, and \, { and } escaped. Mono's
+    ''' RichTextBox.SaveFile writes a non-ASCII character as \' and four hex digits, which no RTF
+    ''' reader takes.
+    ''' </summary>
+    Public Sub RTF保存(ByVal 文書 As RichTextBox, ByVal path As String)
+        Dim b As New StringBuilder("{\rtf1\ansi ")
+        For Each c As Char In 文書.Text
+            Dim n As Integer = AscW(c)
+            If c = "\"c OrElse c = "{"c OrElse c = "}"c Then
+                b.Append("\" & c)
+            ElseIf c = vbLf Then
+                b.Append("\par" & vbCrLf)
+            ElseIf c = vbTab Then
+                b.Append("\tab ")
+            ElseIf n > 127 Then
+                b.Append("\u" & If(n > 32767, n - 65536, n) & "?")
+            ElseIf c <> vbCr Then
+                b.Append(c)
+            End If
+        Next
+        File.WriteAllText(path, b.Append("}").ToString(), Encoding.ASCII)
+    End Sub
+
+    ''' <summary>
     ''' Prints one page through 描画, the view's own page routine, drawn on a white bitmap of the
     ''' page at 200 dpi with the same bounds and settings, and then the bitmap onto the paper.
     ''' Mono's libgdiplus draws text on a printer page as if one unit were a point, while the page

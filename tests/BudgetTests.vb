@@ -40,8 +40,8 @@ Public Class BudgetTests
         Return UI.Forms.Form20_損益.DataGridView1
     End Function
 
-    ''' <summary>A timer that accepts the file dialogs Form21 shows, once started.</summary>
-    Private Shared Function AcceptDialogs() As Timer
+    ''' <summary>A timer that accepts the dialogs Form21 and Form19 show, once started.</summary>
+    Friend Shared Function AcceptDialogs() As Timer
         Dim accept As New Timer With {.Interval = 100}
         AddHandler accept.Tick, Sub()
                                     For Each d In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.AcceptButton IsNot Nothing).ToList()

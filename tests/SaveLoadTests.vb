@@ -107,6 +107,27 @@ Public Class SaveLoadTests
     End Sub
 
     <Fact>
+    Public Sub SavedReportReadsBackAsItsJapaneseText()
+        何の為にst = "地域の{子ども}のため" : ミッションst = "学び\場" : ビジョンst = "誰もが" & vbLf & "学べる町" : 感想stF4 = "よい"
+        Directory.CreateDirectory(work)
+        Dim accept = BudgetTests.AcceptDialogs()
+        Dim shown As String = Nothing, loaded As New RichTextBox
+        UI.Run(Sub()
+                   Dim f = UI.Forms.Form19_表示
+                   f.Show()
+                   f.Button1.PerformClick()
+                   shown = f.RichTextBox1.Text
+                   accept.Start()
+                   f.Button7.PerformClick()
+                   accept.Stop()
+                   loaded.LoadFile(Path.Combine(home, "Loupe2015", "MyData", "Print", "何の為に.rtf"), RichTextBoxStreamType.RichText)
+               End Sub)
+        accept.Dispose()
+        Assert.Contains("学べる町", shown)
+        Assert.Equal(shown.Replace(vbCr, "").TrimEnd(), loaded.Text.TrimEnd())
+    End Sub
+
+    <Fact>
     Public Sub DocumentButtonsReachWordStandIn()
         FileIO.FileSystem.CopyDirectory(Path.Combine(repo, "LoupeData"), Path.Combine(home, "Loupe2015", "LoupeData"))
         Environment.SetEnvironmentVariable("PATH", Path.Combine(repo, "stubs") & ":" & oldPath)
