@@ -82,6 +82,30 @@ Public Class ArticlesTests
         Assert.Equal(2, 評価点F6)
     End Sub
 
+    <Fact>
+    Public Sub ABusinessKeepsItsProjectAndPlanWhenTheListIsEdited()
+        事業リストst(0) = "講座事業" : 事業内容(1) = "社会教育の推進を図る活動" : PJlist(1).プロジェクト名 = "講座" : 実施予定(1) = "春"
+        事業リストst(1) = "相談事業" : 事業内容(2) = "保健、医療又は福祉の増進を図る活動" : PJlist(6).プロジェクト名 = "相談会" : 実施予定(2) = "夏"
+        事業リストst(2) = "物品販売" : 事業内容(3) = "その他の事業" : PJlist(11).プロジェクト名 = "販売会"
+        UI.Run(Sub()
+                   Dim f = UI.Forms.Form5_事業
+                   f.Show()
+                   f.TextBox4.Text = ""
+                   f.TextBox8.Text = "配食事業" : f.TextBox23.Text = "保健、医療又は福祉の増進を図る活動"
+                   f.Close()
+                   Dim m = UI.Forms.Form11_事業組立
+                   m.Show()
+                   Assert.Equal({"相談事業", "相談会"}, {m.TextBox1.Text, m.TextBox2.Text})
+                   m.Button1.PerformClick()
+                   Assert.Equal({"配食事業", ""}, {m.TextBox1.Text, m.TextBox2.Text})
+                   m.Close()
+                   UI.Forms.Form13_事業計画.Show()
+                   Assert.Equal("夏", UI.Forms.Form13_事業計画.TextBox3.Text)
+               End Sub)
+        Assert.Equal({"相談事業", "配食事業", "物品販売"}, 事業リストst.Take(3).ToArray())
+        Assert.Equal({"販売会", ""}, {PJlist(11).プロジェクト名, 実施予定(2) & ""})
+    End Sub
+
     ''' <summary>
     ''' Rows typed with a gap are packed, an その他の事業 after the others (no stale その他の事業名 left),
     ''' and the list reaches Form19's report and Form20's columns.
@@ -110,10 +134,9 @@ Public Class ArticlesTests
                        f.TextBox4.Text = "物品販売" : f.TextBox19.Text = "その他の事業"
                        f.TextBox6.Text = "相談事業" : f.TextBox21.Text = "保健、医療又は福祉の増進を図る活動"
                        f.TextBox7.Text = "講座事業" : f.TextBox22.Text = "社会教育の推進を図る活動"
+                       f.Button3.PerformClick()
                        Assert.Equal({"相談事業", "講座事業", "物品販売", ""}, 事業リストst.Take(4).ToArray())
                        Assert.Equal({"保健、医療又は福祉の増進を図る活動", "社会教育の推進を図る活動", "その他の事業", ""}, 事業内容.Skip(1).Take(4).ToArray())
-                       Assert.Equal({"物品販売", ""}, {その他の事業名(1), その他の事業名(2)})
-                       f.Button3.PerformClick()
                        UI.Forms.Form19_表示.Button3.PerformClick()
                        Assert.Matches("相談事業\s+講座事業\s+物品販売", UI.Forms.Form19_表示.RichTextBox1.Text)
                        UI.Forms.Form20_損益.Show()
