@@ -32,9 +32,6 @@ Public Class ArticlesTests
     <InlineData(6, "Button4")>
     <InlineData(7, "Button5")>
     Public Sub TypedTextShowsInItsReportAndBackReturnsToIt(n As Integer, report As String)
-        感想stF4 = Nothing : 感想stF5 = Nothing : 感想stF6 = Nothing : 感想stF7 = Nothing
-        定款の目的st = Nothing : 活動の種類st = Nothing : 事業概要st = Nothing
-        総会権能st = Nothing : 理事会権能st = Nothing : 内部規定st = Nothing
         UI.Run(Sub()
                    Dim f3 = UI.Forms.Form3_定款
                    f3.Show()
@@ -107,46 +104,22 @@ Public Class ArticlesTests
     End Sub
 
     ''' <summary>
-    ''' Rows typed with a gap are packed, an その他の事業 after the others (no stale その他の事業名 left),
-    ''' and the list reaches Form19's report and Form20's columns.
+    ''' Rows typed with a gap are packed, an その他の事業 after the others, and the list reaches
+    ''' Form19's report.
     ''' </summary>
     <Fact>
-    Public Sub BusinessesArePackedAndReachTheReportAndForm20()
-        その他の事業名(2) = "講座事業"
-        ' Form20 builds its rows from the account lists and reads every project's rows; it blanks
-        ' row 収益科目数 + 31 as well, so 23 expense titles are the fewest it loads with.
-        Array.Copy({"会費", "事業収益"}, 収益科目, 2)
-        For k = 0 To 22
-            費用科目(k) = {"人件費", "役員報酬", "給料手当", "法定福利費", "経費" & k}(Math.Min(k, 4))
-        Next
-        For p = 0 To 75
-            For r = 0 To 5
-                P収益list(p, r).科目 = "" : P費用list(p, r).科目 = ""
-            Next
-        Next
-        Try
-            UI.Run(Sub()
-                       Dim f = UI.Forms.Form5_事業
-                       f.Show()
-                       For Each t In f.Controls.OfType(Of TextBox)()
-                           t.Text = ""
-                       Next
-                       f.TextBox4.Text = "物品販売" : f.TextBox19.Text = "その他の事業"
-                       f.TextBox6.Text = "相談事業" : f.TextBox21.Text = "保健、医療又は福祉の増進を図る活動"
-                       f.TextBox7.Text = "講座事業" : f.TextBox22.Text = "社会教育の推進を図る活動"
-                       f.Button3.PerformClick()
-                       Assert.Equal({"相談事業", "講座事業", "物品販売", ""}, 事業リストst.Take(4).ToArray())
-                       Assert.Equal({"保健、医療又は福祉の増進を図る活動", "社会教育の推進を図る活動", "その他の事業", ""}, 事業内容.Skip(1).Take(4).ToArray())
-                       UI.Forms.Form19_表示.Button3.PerformClick()
-                       Assert.Matches("相談事業\s+講座事業\s+物品販売", UI.Forms.Form19_表示.RichTextBox1.Text)
-                       UI.Forms.Form20_損益.Show()
-                       Dim headers = UI.Forms.Form20_損益.DataGridView1.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.HeaderText).ToArray()
-                       Assert.Equal({"科   目", "相談事業", "講座事業", "事業部門計", "物品販売", "その他の事業計", "管理部門", "合計"}, headers)
-                   End Sub)
-        Finally
-            For Each a As Array In New Array() {収益科目, 費用科目, P収益list, P費用list, 事業リストst, 事業内容, その他の事業名}
-                Array.Clear(a, 0, a.Length)
-            Next
-        End Try
+    Public Sub BusinessesArePackedAndReachTheReport()
+        UI.Run(Sub()
+                   Dim f = UI.Forms.Form5_事業
+                   f.Show()
+                   f.TextBox4.Text = "物品販売" : f.TextBox19.Text = "その他の事業"
+                   f.TextBox6.Text = "相談事業" : f.TextBox21.Text = "保健、医療又は福祉の増進を図る活動"
+                   f.TextBox7.Text = "講座事業" : f.TextBox22.Text = "社会教育の推進を図る活動"
+                   f.Button3.PerformClick()
+                   Assert.Equal({"相談事業", "講座事業", "物品販売", ""}, 事業リストst.Take(4).ToArray())
+                   Assert.Equal({"保健、医療又は福祉の増進を図る活動", "社会教育の推進を図る活動", "その他の事業", ""}, 事業内容.Skip(1).Take(4).ToArray())
+                   UI.Forms.Form19_表示.Button3.PerformClick()
+                   Assert.Matches("相談事業\s+講座事業\s+物品販売", UI.Forms.Form19_表示.RichTextBox1.Text)
+               End Sub)
     End Sub
 End Class

@@ -123,10 +123,6 @@ Public Class BusinessTests
 
     <Fact>
     Public Sub PlanSumsFollowCostsAndRevenuesOfForm12()
-        Array.Clear(P費用list, 0, P費用list.Length)
-        Array.Clear(P収益list, 0, P収益list.Length)
-        Array.Clear(費用合計, 0, 費用合計.Length)
-        Array.Clear(収益合計, 0, 収益合計.Length)
         UI.Run(Sub()
                    Dim m = UI.Forms.Form12_資源流通工夫
                    m.Show()

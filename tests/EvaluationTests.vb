@@ -95,7 +95,6 @@ Public Class EvaluationTests
                    Assert.Equal({"50", "0", "60", "20", "40", "80"},
                                 {f.TextBox1.Text, f.TextBox2.Text, f.TextBox3.Text, f.TextBox4.Text, f.TextBox5.Text, f.TextBox6.Text})
                End Sub)
-        評価点F8 = 0 : 感想stF8 = "" : 評価点F15 = 0 : 組織評価点 = 0 : NOP法人評価点 = 0
     End Sub
 
     <Fact>

@@ -2,7 +2,10 @@ Imports System.Threading
 Imports Loupe2015.Module1
 Imports Loupe2015.Module2_Sub
 
-''' <summary>Issue 4: データ保存 and データ読込, the shipped LoupeData and the Word stand-in.</summary>
+''' <summary>
+''' Issues 3 and 4: データ保存 and データ読込 under the home folder, the shipped LoupeData, Form19's
+''' saved reports and the Word stand-in.
+''' </summary>
 Public Class SaveLoadTests
     Implements IDisposable
     Private ReadOnly oldHome As String = Environment.GetEnvironmentVariable("HOME")
@@ -57,6 +60,7 @@ Public Class SaveLoadTests
                    Assert.Equal("佐藤", f.TextBox1.Text)
                End Sub)
         Assert.Equal("ルーペ会", 法人名)
+        Assert.StartsWith("保存データ_", 復帰ファイル)
     End Sub
 
     <Fact>
@@ -95,6 +99,7 @@ Public Class SaveLoadTests
                End Sub)
         Assert.Equal("前の作業", 法人名)
         Assert.False(復帰モード)
+        Assert.StartsWith("作業データ_", 復帰ファイル)
     End Sub
 
     <Fact>

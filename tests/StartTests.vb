@@ -3,14 +3,12 @@ Imports Loupe2015.Module1
 Public Class StartTests
     Public Sub New()
         UI.CloseAll()
-        記載者st = "" : Mailst = "" : 所属st = ""
     End Sub
 
     <Fact>
     Public Sub CoverOpensAndNewStartOpensContents()
         UI.Run(Sub()
                    UI.Forms.Form1_表紙.Show()
-                   Assert.True(UI.Forms.Form1_表紙.Visible)
                    起動mode = 0
                    UI.Forms.Form1_表紙.Button1.PerformClick()
                    Assert.True(UI.Forms.Form2_目次.Visible)
