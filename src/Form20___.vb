@@ -70,8 +70,8 @@ Public Class Form20_損益
         Next
 
         その他事業数 = 0
-        ' その他の事業名 is filled from index 1 in list order. The loops below look names up in its
-        ' entries 1 to 5.
+        ' その他の事業名 is filled from index 1 in list order and emptied after the last one. The loops
+        ' below look names up in its entries 1 to 5.
         Dim j As Integer = 1
         For k = 1 To 事業数
             If 事業内容(k).Contains("その他の事業") = True Then
@@ -80,6 +80,9 @@ Public Class Form20_損益
                 事業Fg = True
                 その他事業数 += 1
             End If
+        Next
+        For k = j To 5
+            その他の事業名(k) = ""
         Next
 
         If 事業Fg = True Then

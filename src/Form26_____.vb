@@ -256,6 +256,7 @@ Public Class Form26_評価印刷
                 x1 = 155
                 y1 = y1 + 15
                 g.DrawString("問．スタッフの役割と責任が明確か？　チームマネジメントリーダーは居るか？", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                s = ""
                 If ボタン(6) = True Then
                     s = "良い（問題点はない）"
                 ElseIf ボタン(7) = True Then
@@ -287,6 +288,7 @@ Public Class Form26_評価印刷
                 y1 = y1 + 15
                 g.DrawString("問．「我々は何々のために、何々をする」" + vbNewLine +
                              "     (ミッション)が共有され明確な目的とビジョン達成の目標を立てているか？", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                s = ""
                 If ボタン(11) = True Then
                     s = "良い（問題点はない）"
                 ElseIf ボタン(12) = True Then
@@ -367,6 +369,7 @@ Public Class Form26_評価印刷
                 y1 = y1 + 15
                 g.DrawString("問．ミッション・ビジョンを全員が共有しているか？" + vbNewLine +
                              "    日常それらが語られ話題となるか？", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                s = ""
                 If ボタン(21) = True Then
                     s = "良い（問題点はない）"
                 ElseIf ボタン(22) = True Then
@@ -397,6 +400,7 @@ Public Class Form26_評価印刷
                 y1 = y1 + 15
                 g.DrawString("問．強みを活かした人事で、活き活きしているか？　役割と責任の人事か？" + vbNewLine +
                              "    コミットする人材は居るか？", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                s = ""
                 If ボタン(26) = True Then
                     s = "良い（問題点はない）"
                 ElseIf ボタン(27) = True Then
@@ -433,6 +437,7 @@ Public Class Form26_評価印刷
                 y1 = y1 + 15
                 g.DrawString("問．活動成果の満足度・ビジョンの達成度などが" + vbNewLine +
                              "    外部評価から成果が評価されているか？", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                s = ""
                 If ボタン(31) = True Then
                     s = "良い（問題点はない）"
                 ElseIf ボタン(32) = True Then
@@ -523,6 +528,7 @@ Public Class Form26_評価印刷
                 y1 = y1 + 15
                 g.DrawString("問．積極的に顧客からの情報を収集しているか？" + vbNewLine +
                              "　　提供するサービスの見直しをしているか？", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                s = ""
                 If ボタン(41) = True Then
                     s = "良い（問題点はない）"
                 ElseIf ボタン(42) = True Then
@@ -558,6 +564,7 @@ Public Class Form26_評価印刷
                 y1 = y1 + 15
                 g.DrawString("問．単独な活動でなく他とのパートナーシップをもち、社会的な役割をもっているか？" + vbNewLine +
                              "　　個人からの情報も収集しその強みを活かす支援をしているか？", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                s = ""
                 If ボタン(46) = True Then
                     s = "良い（問題点はない）"
                 ElseIf ボタン(47) = True Then
@@ -592,6 +599,7 @@ Public Class Form26_評価印刷
                 y1 = y1 + 15
                 g.DrawString("問．組織の役割と責任はなにか？" + vbNewLine +
                              "　　組織は社会のどの位置にいるのか？", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                s = ""
                 If ボタン(51) = True Then
                     s = "良い（問題点はない）"
                 ElseIf ボタン(52) = True Then
@@ -671,6 +679,7 @@ Public Class Form26_評価印刷
                 y1 = y1 + 15
                 g.DrawString("問．顧客及び支援者とにコミュニケーションの機会をつくり" + vbNewLine +
                              "    連携と共助の輪ができているか？", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                s = ""
                 If ボタン(61) = True Then
                     s = "良い（問題点はない）"
                 ElseIf ボタン(62) = True Then
@@ -704,6 +713,7 @@ Public Class Form26_評価印刷
                 x1 = 155
                 y1 = y1 + 15
                 g.DrawString("問．受益者・資源提供者・スタッフは、満足しているか？", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                s = ""
                 If ボタン(66) = True Then
                     s = "良い（問題点はない）"
                 ElseIf ボタン(67) = True Then

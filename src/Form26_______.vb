@@ -285,6 +285,7 @@ Public Class Form26_フォーム評価
         x1 = 30 + 横空
         y1 = y1 + 30
         Ｇ.DrawString(str, Font1, Brushes.Black, x1, y1)
+        ss = ""
         For ii As Integer = 6 To 10
             If ボタン(ii) = True Then ss = 評価表示(ii)
         Next
@@ -316,6 +317,7 @@ Public Class Form26_フォーム評価
         x1 = 30 + 横空
         y1 = y1 + 30
         Ｇ.DrawString(str, Font1, Brushes.Black, x1, y1)
+        ss = ""
         For ii As Integer = 11 To 15
             If ボタン(ii) = True Then ss = 評価表示(ii)
         Next
@@ -350,6 +352,7 @@ Public Class Form26_フォーム評価
         x1 = 30 + 横空
         y1 = y1 + 30
         Ｇ.DrawString(str, Font1, Brushes.Black, x1, y1)
+        ss = ""
         For ii As Integer = 16 To 20
             If ボタン(ii) = True Then ss = 評価表示(ii)
         Next
@@ -455,6 +458,7 @@ Public Class Form26_フォーム評価
         x1 = 30 + 横空
         y1 = y1 + 30
         Ｇ.DrawString(str, Font1, Brushes.Black, x1, y1)
+        ss = ""
         For ii = 26 To 30
             If ボタン(ii) = True Then ss = 評価表示(ii)
         Next
@@ -489,6 +493,7 @@ Public Class Form26_フォーム評価
         x1 = 30 + 横空
         y1 = y1 + 30
         Ｇ.DrawString(str, Font1, Brushes.Black, x1, y1)
+        ss = ""
         For ii = 31 To 35
             If ボタン(ii) = True Then ss = 評価表示(ii)
         Next
@@ -597,6 +602,7 @@ Public Class Form26_フォーム評価
         x1 = 30 + 横空
         y1 = y1 + 30
         Ｇ.DrawString(str, Font1, Brushes.Black, x1, y1)
+        ss = ""
         For ii = 41 To 45
             If ボタン(ii) = True Then ss = 評価表示(ii)
         Next
@@ -631,6 +637,7 @@ Public Class Form26_フォーム評価
         x1 = 30 + 横空
         y1 = y1 + 30
         Ｇ.DrawString(str, Font1, Brushes.Black, x1, y1)
+        ss = ""
         For ii = 46 To 50
             If ボタン(ii) = True Then ss = 評価表示(ii)
         Next
@@ -660,6 +667,7 @@ Public Class Form26_フォーム評価
         x1 = 30 + 横空
         y1 = y1 + 30
         Ｇ.DrawString(str, Font1, Brushes.Black, x1, y1)
+        ss = ""
         For ii = 51 To 55
             If ボタン(ii) = True Then ss = 評価表示(ii)
         Next
@@ -767,6 +775,7 @@ Public Class Form26_フォーム評価
         x1 = 30 + 横空
         y1 = y1 + 30
         Ｇ.DrawString(str, Font1, Brushes.Black, x1, y1)
+        ss = ""
         For ii = 61 To 65
             If ボタン(ii) = True Then ss = 評価表示(ii)
         Next
@@ -802,6 +811,7 @@ Public Class Form26_フォーム評価
         x1 = 30 + 横空
         y1 = y1 + 30
         Ｇ.DrawString(str, Font1, Brushes.Black, x1, y1)
+        ss = ""
         For ii = 66 To 70
             If ボタン(ii) = True Then ss = 評価表示(ii)
         Next

@@ -262,6 +262,7 @@ Public Class Form27_会計業務監査
                              "    出納帳と現金残高を照合しているか？　銀行印の管理は明確か？" _
                              , New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 '２
+                ST = ""
                 If KansaCheck(6) = True Then
                     ST = "良い（問題点はない）"
                 ElseIf KansaCheck(7) = True Then
@@ -296,6 +297,7 @@ Public Class Form27_会計業務監査
                 g.DrawString("問．人件費は規定に基づきしはらわれているか？役員報酬・給与台帳の記録があるか？" + ControlChars.NewLine + _
                              "    管理費と各事業費は、適切に区分整理されているか？" _
                              , New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                ST = ""
                 If KansaCheck(11) = True Then
                     ST = "良い（問題点はない）"
                 ElseIf KansaCheck(12) = True Then
@@ -333,6 +335,7 @@ Public Class Form27_会計業務監査
                               "　  財務諸表の注記に事業別損益の状況の記載があるか？ " + ControlChars.NewLine + _
                               "　　証憑書類は整備されているか？" _
                               , New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                ST = ""
                 If KansaCheck(16) = True Then
                     ST = "良い（問題点はない）"
                 ElseIf KansaCheck(17) = True Then
@@ -408,6 +411,7 @@ Public Class Form27_会計業務監査
                            "    活動計算書の「前期繰り越し正味財産額」と" + ControlChars.NewLine + _
                            "    貸借対照表の前期末の「正味財産の部」の合計額が一致しているか？" _
                            , New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                ST = ""
                 If KansaCheck(26) = True Then
                     ST = "良い（問題点はない）"
                 ElseIf KansaCheck(27) = True Then
@@ -444,6 +448,7 @@ Public Class Form27_会計業務監査
                             "　　貸借対照表の「正味財産の部」の合計額と" + ControlChars.NewLine + _
                             "　　活動計算書の末尾（次期繰越正味財産額）が一致しているか？" _
                             , New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                ST = ""
                 If KansaCheck(31) = True Then
                     ST = "良い（問題点はない）"
                 ElseIf KansaCheck(32) = True Then
@@ -514,6 +519,7 @@ Public Class Form27_会計業務監査
                 g.DrawString("問．事業報告書は、事業年度終了後３ヶ月以内に所轄庁へ提出されているか？" + ControlChars.NewLine + _
                             "    代表権をもつ理事の登記及び「資産の総額」は登記されているか？" _
                             , New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                ST = ""
                 If KansaCheck(61) = True Then
                     ST = "良い（問題点はない）"
                 ElseIf KansaCheck(62) = True Then
@@ -545,6 +551,7 @@ Public Class Form27_会計業務監査
                 y1 = y1 + 25
                 g.DrawString("問．法人住民税の申告もしくは、減免申請手続きが期日までに行われているか？" _
                             , New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                ST = ""
                 If KansaCheck(56) = True Then
                     ST = "良い（問題点はない）"
                 ElseIf KansaCheck(57) = True Then
@@ -578,6 +585,7 @@ Public Class Form27_会計業務監査
                             "    行われているか？" + ControlChars.NewLine + _
                             "    講演料・顧問料・原稿料等の報酬は、源泉所得税を徴収・納付しているか？" _
                             , New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                ST = ""
                 If KansaCheck(51) = True Then
                     ST = "良い（問題点はない）"
                 ElseIf KansaCheck(52) = True Then
@@ -650,6 +658,7 @@ Public Class Form27_会計業務監査
                              "    入会金・会費の入金管理及び未納者の管理は適切か？" _
                         , New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
+                ST = ""
                 If KansaCheck(41) = True Then
                     ST = "良い（問題点はない）"
                 ElseIf KansaCheck(42) = True Then
@@ -683,6 +692,7 @@ Public Class Form27_会計業務監査
                              "　　内部評価の説明があるか。適切な内容で広報がされているか。" _
                         , New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
+                ST = ""
                 If KansaCheck(36) = True Then
                     ST = "良い（問題点はない）"
                 ElseIf KansaCheck(37) = True Then
@@ -717,6 +727,7 @@ Public Class Form27_会計業務監査
                              "    強みを活かした人事がされているか？" _
                         , New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
+                ST = ""
                 If KansaCheck(71) = True Then
                     ST = "良い（問題点はない）"
                 ElseIf KansaCheck(72) = True Then

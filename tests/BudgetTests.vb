@@ -230,4 +230,29 @@ Public Class BudgetTests
                    Assert.Equal({"300", "200", "1,100"}, {g(4, Row(g, "当期経常増減額")).Value, g(5, Row(g, "当期経常増減額")).Value, g(8, Row(g, "当期経常増減額")).Value})
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ABusinessNoLongerOtherMovesToTheBusinessColumns()
+        事業リストst(2) = "事業C" : 事業内容(3) = "その他の事業（物販）"
+        事業リストst(3) = "事業D" : 事業内容(4) = "その他の事業（飲食）"
+        UI.Run(Sub()
+                   Dim f = Open12()
+                   f.Button1.PerformClick()
+                   For Each revenue In {"400", "300"}
+                       f.Button1.PerformClick()
+                       Type(f.TextBox54, "1", f.TextBox53) : Type(f.TextBox53, revenue, f.TextBox54)
+                       f.ListBox2.SelectedItem = "事業収益"
+                       Raise(f.TextBox67, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
+                   Next
+                   Open20(f).FindForm().Close()
+                   Dim m = UI.Forms.Form5_事業
+                   m.Show()
+                   m.TextBox22.Text = "社会教育の推進を図る活動"
+                   m.Close()
+                   Dim g = Open20(Open12())
+                   Assert.Equal({"事業D", "事業部門計", "事業C", "その他の事業計"}, {g.Columns(3).HeaderText, g.Columns(4).HeaderText, g.Columns(5).HeaderText, g.Columns(6).HeaderText})
+                   Dim r = Row(g, "4.事業収益")
+                   Assert.Equal({"300", "300", "400", "400", "700"}, {CStr(g(3, r).Value), g(4, r).Value, CStr(g(5, r).Value), g(6, r).Value, g(8, r).Value})
+               End Sub)
+    End Sub
 End Class

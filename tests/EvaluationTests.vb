@@ -114,4 +114,34 @@ Public Class EvaluationTests
                End Sub)
         Assert.Empty(UI.Boxes)
     End Sub
+
+    ''' <summary>
+    ''' Question 2 left open shows no answer, not question 1's, in the evaluation view, its print
+    ''' view and the audit view.
+    ''' </summary>
+    <Fact>
+    Public Sub AnUnansweredQuestionShowsNoAnswer()
+        Dim pages As New List(Of Byte())
+        UI.Run(Sub()
+                   For Each answered In {False, True}
+                       ボタン(2) = True : ボタン(7) = answered : KansaCheck(2) = True : KansaCheck(7) = answered
+                       UI.Forms.Form2_目次.Show()
+                       UI.Forms.Form2_目次.Button10.PerformClick()
+                       UI.Forms.Form14_内外評価.Button4.PerformClick()
+                       pages.Add(ChecklistTests.Page(UI.Forms.Form26_フォーム評価.PictureBox1))
+                       UI.Forms.Form26_フォーム評価.Close()
+                       For Each n In {3, 4}
+                           UI.Forms.Form2_目次.Show()
+                           UI.Forms.Form2_目次.Button9.PerformClick()
+                           CType(UI.Forms.Form23_印刷.Controls("Button" & n), Button).PerformClick()
+                           Dim v = Application.OpenForms.Cast(Of Form).Single(Function(x) x.Visible)
+                           pages.Add(ChecklistTests.Page(CType(v.Controls.Find("PictureBox1", True)(0), PictureBox)))
+                           v.Close()
+                       Next
+                   Next
+               End Sub)
+        For i = 0 To 2
+            Assert.NotEqual(pages(i), pages(i + 3))
+        Next
+    End Sub
 End Class
