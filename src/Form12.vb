@@ -270,6 +270,8 @@ Partial Public Class Form12_資源流通工夫
     End Sub
 
     Private Sub TextBox23_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox23.MouseUp
+        ' A click with no item picked leaves the name as it is.
+        If ListBox1.SelectedIndex = -1 Then Exit Sub
         ' Inserts the item picked in ListBox1, followed by two spaces, ahead of the existing text.
         TextBox23.Text = ListBox1.SelectedItem & Space(2) & TextBox23.Text
         ' Clearing the selection stops the same item from being inserted again on the next click.
@@ -282,6 +284,7 @@ Partial Public Class Form12_資源流通工夫
     End Sub
 
     Private Sub TextBox27_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox27.MouseUp
+        If ListBox1.SelectedIndex = -1 Then Exit Sub
         TextBox27.Text = ListBox1.SelectedItem & Space(2) & TextBox27.Text
         ListBox1.ClearSelected()
     End Sub
@@ -291,6 +294,7 @@ Partial Public Class Form12_資源流通工夫
     End Sub
 
     Private Sub TextBox31_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox31.MouseUp
+        If ListBox1.SelectedIndex = -1 Then Exit Sub
         TextBox31.Text = ListBox1.SelectedItem & Space(2) & TextBox31.Text
         ListBox1.ClearSelected()
     End Sub
@@ -300,6 +304,7 @@ Partial Public Class Form12_資源流通工夫
     End Sub
 
     Private Sub TextBox35_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox35.MouseUp
+        If ListBox1.SelectedIndex = -1 Then Exit Sub
         TextBox35.Text = ListBox1.SelectedItem & Space(2) & TextBox35.Text
         ListBox1.ClearSelected()
     End Sub
@@ -322,7 +327,7 @@ Partial Public Class Form12_資源流通工夫
         ReDim 費用計(5)
         For i = 1 To 5
             ' A row is recalculated only when both its count and unit price are non-empty. A row
-            ' with either one empty keeps whatever 費用 it already holds.
+            ' with either one empty has no 費用.
             If P費用list(ProJ(事業No, ButtonNo), i).回数 <> "" And P費用list(ProJ(事業No, ButtonNo), i).単価 <> "" Then
                 回数計(i) = CDbl(P費用list(ProJ(事業No, ButtonNo), i).回数)
                 単価計(i) = CDbl(P費用list(ProJ(事業No, ButtonNo), i).単価)
@@ -333,6 +338,8 @@ Partial Public Class Form12_資源流通工夫
                     費用計(i) = 回数計(i) * 単価計(i)
                     P費用list(ProJ(事業No, ButtonNo), i).費用 = 費用計(i).ToString
                 End If
+            Else
+                P費用list(ProJ(事業No, ButtonNo), i).費用 = ""
             End If
 
         Next
@@ -423,7 +430,7 @@ Partial Public Class Form12_資源流通工夫
         P費用list(ProJ(事業No, ButtonNo), 1).単価 = TextBox18.Text
         If TextBox18.Text = "" Then Exit Sub
         ' Redisplays the price with thousands separators.
-        TextBox18.Text = Format(CDbl(P費用list(ProJ(事業No, ButtonNo), 1).単価), "###,###")
+        TextBox18.Text = Format(CDbl(P費用list(ProJ(事業No, ButtonNo), 1).単価), "###,##0")
         データ表示()
     End Sub
     Private Sub TextBox22_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox22.KeyPress

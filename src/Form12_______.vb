@@ -90,8 +90,8 @@ Partial Public Class Form12_資源流通工夫
     End Sub
     ''' <summary>
     ''' Recomputes each revenue line, the project's revenue total and the project's profit. A line
-    ''' is recomputed only when both count and price are filled. Otherwise its stored 収益 keeps
-    ''' whatever it held before.
+    ''' is recomputed only when both count and price are filled. Otherwise its stored 収益 is
+    ''' emptied.
     ''' </summary>
     Private Sub 収益合計計算()
         Dim i As Integer
@@ -109,6 +109,8 @@ Partial Public Class Form12_資源流通工夫
                     syuueki(i) = kaisuu(i) * tanka(i)
                     P収益list(ProJ(事業No, ButtonNo), i).収益 = syuueki(i).ToString
                 End If
+            Else
+                P収益list(ProJ(事業No, ButtonNo), i).収益 = ""
             End If
         Next
         ' bb starts at zero so that a line with an empty 収益 adds nothing to the total.

@@ -264,8 +264,10 @@ Public Class Form20_損益
                         ' Matching is by substring, so a subject name that is part of another
                         ' sheet subject also collects that subject's amounts.
                         If (P収益list(ProJ(k1, Kami1), k3).科目 & "").Contains(kaku7) Then
-                            kaku = Double.Parse(P収益list(ProJ(k1, Kami1), k3).収益)
-                            dat = kaku + dat
+                            If P収益list(ProJ(k1, Kami1), k3).収益 <> Nothing Then
+                                kaku = Double.Parse(P収益list(ProJ(k1, Kami1), k3).収益)
+                                dat = kaku + dat
+                            End If
                         End If
                     Next
                     Kami1 += 1
@@ -334,6 +336,7 @@ Public Class Form20_損益
             gokei_sonota = Double.Parse(DataGridView1.Item(NPO事業数 + その他事業数 + 2, k).Value)
             goukei = gokei2 + gokei3 + gokei_sonota
             DataGridView1.Item(NPO事業数 + その他事業数 + 4, k).Value = Format(goukei, "###,##0")
+            gokei3 = 0
         Next
 
         Dim gokei6 As Double = 0.0
@@ -474,6 +477,7 @@ Public Class Form20_損益
             gokei = gokei1 + kaku1 + kaku2
             DataGridView1.Item(NPO事業数 + その他事業数 + 4, k1).Value = Format(gokei, "###,##0")
             gokei = 0.0
+            gokei1 = 0.0 : kaku1 = 0.0 : kaku2 = 0.0
         Next
 
         Dim k5 As Integer
@@ -617,6 +621,7 @@ Public Class Form20_損益
             gokei_sonota = gokei2 + gokei4 + gokei5
             DataGridView1.Item(NPO事業数 + その他事業数 + 4, k1).Value = Format(gokei_sonota, "###,##0")
             gokei_sonota = 0.0
+            gokei4 = 0.0 : gokei5 = 0.0
         Next
 
         Dim gokei7 As Double = 0.0
@@ -795,7 +800,7 @@ Public Class Form20_損益
             ' Starts at the (1)人件費 heading row, which the revenue scan also visited, and ends at
             ' row Kamoku1 + Kamoku2 + 8, the last grid row.
             For y = Kamoku1 + 3 To Kamoku1 + 3 + Kamoku2 + 5
-                kouji1 = DataGridView1.Item(0, y).Value
+                kouji1 = DataGridView1.Item(0, y).Value & ""
                 For x = 0 To Kamoku2 - 1
                     If kouji1.Contains(費用科目(x)) Then
                         If 管理部門(y2).金額 = "0" Then
@@ -843,8 +848,10 @@ Public Class Form20_損益
                 Do
                     For k1 = 1 To 5
                         If (P収益list(ProJ(k2, k3), k1).科目 & "").Contains(kaku7) Then
-                            kaku = Double.Parse(P収益list(ProJ(k2, k3), k1).収益)
-                            dat = kaku + dat
+                            If P収益list(ProJ(k2, k3), k1).収益 <> Nothing Then
+                                kaku = Double.Parse(P収益list(ProJ(k2, k3), k1).収益)
+                                dat = kaku + dat
+                            End If
                         End If
                     Next
                     k3 += 1
@@ -1061,6 +1068,7 @@ Public Class Form20_損益
         '小計行の入力
         For k = Kamoku1 + 10 To Kamoku1 + Kamoku2 + 5
             If DataGridView1.Item(NPO事業数 + 1, k).Value <> Nothing Then
+                gokei2 = Double.Parse(DataGridView1.Item(NPO事業数 + 1, k).Value)
                 If DataGridView1.Item(NPO事業数 + 2, k).Value <> Nothing Then
                     gokei2 = Double.Parse(DataGridView1.Item(NPO事業数 + 1, k).Value) + Double.Parse(DataGridView1.Item(NPO事業数 + 2, k).Value)
                 End If
@@ -1212,6 +1220,9 @@ Public Class Form20_損益
         PageSetupDialog1.PageSettings = New System.Drawing.Printing.PageSettings
         Dim ret As DialogResult = PageSetupDialog1.ShowDialog()
         If ret = Windows.Forms.DialogResult.OK Then
+            ' The PageSettings set above leaves the dialog apart from the document, so the choices
+            ' are handed to the document here.
+            PrintDocument1.DefaultPageSettings = PageSetupDialog1.PageSettings
             PrintPreviewDialog1.ShowDialog()
             ' Print runs after the preview window closes, whatever was done in the preview.
             ' Under Mono the preview leaves its own controller on the document, so the print is sent

@@ -107,7 +107,7 @@ Public Class Form21_管理部門
     Private Sub 合計計算()
         Try
             Dim i As Integer
-            For i = 0 To 総行数 - 1
+            For i = 0 To DataGridView1.RowCount - 1
                 ' Nothing and "" compare equal here, so rows with no formula are skipped.
                 If DataGridView1(5, i).Value <> String.Empty Then
                     計算(i)

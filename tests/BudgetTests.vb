@@ -70,9 +70,30 @@ Public Class BudgetTests
                    f.RadioButton6.Checked = True
                    Type(f.TextBox17, "", f.TextBox18)
                    Type(f.TextBox18, "3000", f.TextBox17)
-                   Assert.Equal({"", "3,000", "3,000"}, {f.TextBox17.Text, f.TextBox19.Text, f.TextBox56.Text})
+                   Assert.Equal({"", "", "0"}, {f.TextBox17.Text, f.TextBox19.Text, f.TextBox56.Text})
                    f.Button1.PerformClick()
                    Assert.Equal({"2", "事業B", "0"}, {f.Label1.Text, f.TextBox1.Text, f.TextBox59.Text})
+               End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' A revenue line whose count is cleared adds nothing, here or in 事業別予算書, though its title
+    ''' is picked; a click into a cost name with no title picked leaves the name as typed.
+    ''' </summary>
+    <Fact>
+    Public Sub ClearedRevenueLineAddsNothingAndAPlainClickKeepsTheName()
+        UI.Run(Sub()
+                   Dim f = Open12()
+                   Type(f.TextBox54, "1", f.TextBox53) : Type(f.TextBox53, "700", f.TextBox54)
+                   f.ListBox2.SelectedItem = "受取会費"
+                   Raise(f.TextBox67, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
+                   Type(f.TextBox54, "", f.TextBox53) : Type(f.TextBox53, "800", f.TextBox54)
+                   Assert.Equal({"", "0", "0"}, {f.TextBox52.Text, f.TextBox57.Text, f.TextBox58.Text})
+                   f.TextBox23.Text = "会場費"
+                   Raise(f.TextBox23, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
+                   Assert.Equal("会場費", f.TextBox23.Text)
+                   Dim g = Open20(f)
+                   Assert.Equal("0", g(5, Row(g, "経常収益計")).Value)
                End Sub)
     End Sub
 
