@@ -25,6 +25,7 @@ Public Class Form19_表示
         FileName = "何の為に"
         Dim FilesN As String = ""
         FilesN = FilesPath & FileName & ".txt"
+        Dim sw As System.IO.StreamWriter = Nothing
         Try
             ' The old file is deleted first because the writer opens in append mode. Without the
             ' delete, each build would add a second copy.
@@ -33,7 +34,7 @@ Public Class Form19_表示
                 System.IO.File.Delete(FilesN)
             End If
             'テキストファイルに書き込む
-            Dim sw As New System.IO.StreamWriter(FilesN, True, System.Text.Encoding.UTF8)
+            sw = New System.IO.StreamWriter(FilesN, True, System.Text.Encoding.UTF8)
             ' WriteLine adds its own line break after vbCrLf, so every heading is followed by one
             ' blank line.
             sw.WriteLine("" & vbCrLf)
@@ -56,8 +57,9 @@ Public Class Form19_表示
             RichTextBox1.LoadFile(FilesN, RichTextBoxStreamType.PlainText)
 
         Catch ex As Exception
-            ' If a source string is Nothing, Replace throws and ends up here. Exit Sub then leaves
-            ' the save buttons as they were.
+            ' If a source string is Nothing, Replace throws and ends up here. The writer is closed,
+            ' and Exit Sub then leaves the save buttons as they were.
+            If sw IsNot Nothing Then sw.Close()
             MessageBox.Show("データの読み込みに失敗しました。", "Err")
             Exit Sub
         End Try
@@ -88,14 +90,17 @@ Public Class Form19_表示
             ' The suggested file name is the report name. The user's answer becomes the RTF file
             ' name without its extension.
             FilesP = InputBox("保存ファイル名を入力してください。" & vbLf & "保存先" & vbLf & FilesPath & FilesP, "保存", "何の為に")
+            ' A cancelled prompt, or a name that is no plain file name, saves nothing and keeps the
+            ' work file and the save button.
+            If FilesP = "" OrElse FilesP.IndexOfAny("\/:*?""<>|".ToCharArray()) >= 0 Then Exit Sub
             RTF保存(RichTextBox1, パス変換("C:\Loupe2015\MyData\Print\" & FilesP & ".rtf"))
             ' The work file is deleted only after an OK. After Cancel it stays until the next
             ' build deletes it.
             System.IO.File.Delete(FilesN)
             '終了音
             Call Beep()
+            Button7.Visible = False     '保存
         End If
-        Button7.Visible = False     '保存
         ' The list is refreshed so the new RTF file shows up for opening.
         Call ファイルリスト()
     End Sub
@@ -149,13 +154,14 @@ Public Class Form19_表示
         FileName = "定款規定の事業"
         Dim FilesN As String = ""
         FilesN = FilesPath & FileName & ".txt"
+        Dim sw As System.IO.StreamWriter = Nothing
         Try
             If System.IO.File.Exists(FilesN) = True Then
                 '削除
                 System.IO.File.Delete(FilesN)
             End If
             'テキストファイルに書き込む
-            Dim sw As New System.IO.StreamWriter(FilesN, True, System.Text.Encoding.UTF8)
+            sw = New System.IO.StreamWriter(FilesN, True, System.Text.Encoding.UTF8)
             sw.WriteLine("" & vbCrLf)
             sw.WriteLine("●法人が定款に規定した目的" & vbCrLf)
             sw.WriteLine(vbTab & 定款の目的st.Replace(vbLf, vbLf & vbTab).Trim & vbCrLf & vbCrLf)
@@ -187,6 +193,7 @@ Public Class Form19_表示
             RichTextBox1.Text = Nothing
             RichTextBox1.LoadFile(FilesN, RichTextBoxStreamType.PlainText)
         Catch ex As Exception
+            If sw IsNot Nothing Then sw.Close()
             MessageBox.Show("データの読み込みに失敗しました。", "Err")
             Exit Sub
         End Try
@@ -204,13 +211,13 @@ Public Class Form19_表示
         FilesN = FilesPath & FileName & ".txt"
         If MessageBox.Show("「定款規定の事業」のファイルを編集してから保存します。" & vbLf & "保存先" & vbLf & "C\Loupe2015\MyData\Print", "通知", MessageBoxButtons.OKCancel) = Windows.Forms.DialogResult.OK Then
             FilesP = InputBox("保存ファイル名を入力してください。" & vbLf & "保存先" & vbLf & FilesPath & FilesP, "保存", "定款規定の事業")
+            If FilesP = "" OrElse FilesP.IndexOfAny("\/:*?""<>|".ToCharArray()) >= 0 Then Exit Sub
             RTF保存(RichTextBox1, パス変換("C:\Loupe2015\MyData\Print\" & FilesP & ".rtf"))
             System.IO.File.Delete(FilesN)
             '終了音
             Call Beep()
+            Button8.Visible = False     '保存
         End If
-
-        Button8.Visible = False     '保存
         Call ファイルリスト()
 
     End Sub
@@ -220,13 +227,14 @@ Public Class Form19_表示
         FileName = "社員総会・理事会"
         Dim FilesN As String = ""
         FilesN = FilesPath & FileName & ".txt"
+        Dim sw As System.IO.StreamWriter = Nothing
         Try
             If System.IO.File.Exists(FilesN) = True Then
                 '削除
                 System.IO.File.Delete(FilesN)
             End If
             'テキストファイルに書き込む
-            Dim sw As New System.IO.StreamWriter(FilesN, True, System.Text.Encoding.UTF8)
+            sw = New System.IO.StreamWriter(FilesN, True, System.Text.Encoding.UTF8)
             sw.WriteLine("" & vbCrLf)
             sw.WriteLine("法人の意思決定機関" & vbCrLf)
             sw.WriteLine("●社員総会の権能  最高意思決定機関" & vbCrLf)
@@ -243,6 +251,7 @@ Public Class Form19_表示
             RichTextBox1.Text = Nothing
             RichTextBox1.LoadFile(FilesN, RichTextBoxStreamType.PlainText)
         Catch ex As Exception
+            If sw IsNot Nothing Then sw.Close()
             MessageBox.Show("データの読み込みに失敗しました。", "Err")
             Exit Sub
         End Try
@@ -260,12 +269,13 @@ Public Class Form19_表示
         FilesN = FilesPath & FileName & ".txt"
         If MessageBox.Show("「社員総会・理事会」のファイルを編集してから保存します。" & vbLf & "保存先" & vbLf & "C\Loupe2015\MyData\Print", "通知", MessageBoxButtons.OKCancel) = Windows.Forms.DialogResult.OK Then
             FilesP = InputBox("保存ファイル名を入力してください。" & vbLf & "保存先" & vbLf & FilesPath & FilesP, "保存", "社員総会・理事会")
+            If FilesP = "" OrElse FilesP.IndexOfAny("\/:*?""<>|".ToCharArray()) >= 0 Then Exit Sub
             RTF保存(RichTextBox1, パス変換("C:\Loupe2015\MyData\Print\" & FilesP & ".rtf"))
             System.IO.File.Delete(FilesN)
             '終了音
             Call Beep()
+            Button9.Visible = False
         End If
-        Button9.Visible = False
         Call ファイルリスト()
     End Sub
 
@@ -273,13 +283,14 @@ Public Class Form19_表示
         FileName = "諸規定"
         Dim FilesN As String = ""
         FilesN = FilesPath & FileName & ".txt"
+        Dim sw As System.IO.StreamWriter = Nothing
         Try
             If System.IO.File.Exists(FilesN) = True Then
                 '削除
                 System.IO.File.Delete(FilesN)
             End If
             'テキストファイルに書き込む
-            Dim sw As New System.IO.StreamWriter(FilesN, True, System.Text.Encoding.UTF8)
+            sw = New System.IO.StreamWriter(FilesN, True, System.Text.Encoding.UTF8)
             sw.WriteLine("" & vbCrLf)
             sw.WriteLine("法人が定める定款以外の諸規定" & vbCrLf)
             sw.WriteLine("●諸規定" & vbCrLf)
@@ -294,6 +305,7 @@ Public Class Form19_表示
             RichTextBox1.Text = Nothing
             RichTextBox1.LoadFile(FilesN, RichTextBoxStreamType.PlainText)
         Catch ex As Exception
+            If sw IsNot Nothing Then sw.Close()
             MessageBox.Show("データの読み込みに失敗しました。", "Err")
             Exit Sub
         End Try
@@ -311,12 +323,13 @@ Public Class Form19_表示
         FilesN = FilesPath & FileName & ".txt"
         If MessageBox.Show("「諸規定」のファイルを編集してから保存します。" & vbLf & "保存先" & vbLf & "C\Loupe2015\MyData\Print", "通知", MessageBoxButtons.OKCancel) = Windows.Forms.DialogResult.OK Then
             FilesP = InputBox("保存ファイル名を入力してください。" & vbLf & "保存先" & vbLf & FilesPath & FilesP, "保存", "諸規定")
+            If FilesP = "" OrElse FilesP.IndexOfAny("\/:*?""<>|".ToCharArray()) >= 0 Then Exit Sub
             RTF保存(RichTextBox1, パス変換("C:\Loupe2015\MyData\Print\" & FilesP & ".rtf"))
             System.IO.File.Delete(FilesN)
             '終了音
             Call Beep()
+            Button10.Visible = False
         End If
-        Button10.Visible = False
         Call ファイルリスト()
     End Sub
 
@@ -324,13 +337,14 @@ Public Class Form19_表示
         FileName = "内部環境・外部環境"
         Dim FilesN As String = ""
         FilesN = FilesPath & FileName & ".txt"
+        Dim sw As System.IO.StreamWriter = Nothing
         Try
             If System.IO.File.Exists(FilesN) = True Then
                 '削除
                 System.IO.File.Delete(FilesN)
             End If
             'テキストファイルに書き込む
-            Dim sw As New System.IO.StreamWriter(FilesN, True, System.Text.Encoding.UTF8)
+            sw = New System.IO.StreamWriter(FilesN, True, System.Text.Encoding.UTF8)
             sw.WriteLine("" & vbCrLf)
             sw.WriteLine("法人の内部外部の環境   資源と強み" & vbCrLf)
             sw.WriteLine("●スタッフ強み" & vbCrLf)
@@ -369,6 +383,7 @@ Public Class Form19_表示
             RichTextBox1.Text = Nothing
             RichTextBox1.LoadFile(FilesN, RichTextBoxStreamType.PlainText)
         Catch ex As Exception
+            If sw IsNot Nothing Then sw.Close()
             MessageBox.Show("データの読み込みに失敗しました。", "Err")
             Exit Sub
         End Try
@@ -385,12 +400,13 @@ Public Class Form19_表示
         FilesN = FilesPath & FileName & ".txt"
         If MessageBox.Show("「内部環境・外部環境」のファイルを編集してから保存します。" & vbLf & "保存先" & vbLf & "C\Loupe2015\MyData\Print", "通知", MessageBoxButtons.OKCancel) = Windows.Forms.DialogResult.OK Then
             FilesP = InputBox("保存ファイル名を入力してください。" & vbLf & "保存先" & vbLf & FilesPath & FilesP, "保存", "内部環境・外部環境")
+            If FilesP = "" OrElse FilesP.IndexOfAny("\/:*?""<>|".ToCharArray()) >= 0 Then Exit Sub
             RTF保存(RichTextBox1, パス変換("C:\Loupe2015\MyData\Print\" & FilesP & ".rtf"))
             System.IO.File.Delete(FilesN)
             '終了音
             Call Beep()
+            Button11.Visible = False
         End If
-        Button11.Visible = False
         Call ファイルリスト()
     End Sub
 

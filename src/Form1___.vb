@@ -198,7 +198,7 @@ Public Class Form1_表紙
 
         If Result = Windows.Forms.DialogResult.OK Then
             ListView1.Items.Clear()
-            System.IO.Directory.Delete(保存場所, True)
+            If System.IO.Directory.Exists(保存場所) Then System.IO.Directory.Delete(保存場所, True)
             Beep()
         End If
 

@@ -67,6 +67,7 @@ Public Class Form2_目次
             ' only when MailInChck accepts the text.
             TextBox1.Text = ""
             TextBox2.Text = ""
+            TextBox3.Text = ""
             記載者st = ""
             Mailst = ""
             所属st = ""
@@ -102,7 +103,6 @@ Public Class Form2_目次
                 Ffg = False
             Else
                 TextBox2.Text = Mailst
-                Ffg = True
             End If
 
             所属st = LRegKeyLoad("所属")  '記憶情報の読み込み
@@ -116,7 +116,6 @@ Public Class Form2_目次
                 Ffg = False
             Else
                 TextBox3.Text = 所属st
-                Ffg = True
             End If
 
             ' A missing stored field sends the user back to the cover form.

@@ -103,6 +103,19 @@ Public Class SaveLoadTests
     End Sub
 
     <Fact>
+    Public Sub DeletingTheBackupsTwiceIsHarmless()
+        UI.Run(Sub()
+                   Dim f = UI.Forms.Form1_表紙
+                   f.Show()
+                   起動mode = 0
+                   f.Button16.PerformClick()
+                   f.Button5.PerformClick()
+                   f.Button5.PerformClick()
+               End Sub)
+        Assert.False(Directory.Exists(Path.Combine(work, "BackUp", "Lost")))
+    End Sub
+
+    <Fact>
     Public Sub MissingFileLeavesStateWithNotice()
         法人名 = "そのまま" : 読込Fg = True : 復帰ファイル = "ない.txt"
         UI.Run(Sub() データ読込())
@@ -130,6 +143,38 @@ Public Class SaveLoadTests
         accept.Dispose()
         Assert.Contains("学べる町", shown)
         Assert.Equal(shown.Replace(vbCr, "").TrimEnd(), loaded.Text.TrimEnd())
+    End Sub
+
+''' <summary>
+    ''' Cancel at the notice, then at the name prompt: no file is saved, and the report's work
+    ''' file and its save button stay.
+    ''' </summary>
+    <Fact>
+    Public Sub CancelledReportSaveKeepsTheWorkAndTheSaveButton()
+        何の為にst = "目的" : ミッションst = "" : ビジョンst = "" : 感想stF4 = ""
+        Directory.CreateDirectory(work)
+        Dim cancel As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler cancel.Tick, Sub()
+                                    For Each d In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.GetType().Name <> "MessageBoxForm" AndAlso x.CancelButton IsNot Nothing).ToList()
+                                        d.CancelButton.PerformClick()
+                                    Next
+                                End Sub
+        UI.Run(Sub()
+                   Dim f = UI.Forms.Form19_表示
+                   f.Show()
+                   f.Button1.PerformClick()
+                   UI.Answer = DialogResult.Cancel
+                   f.Button7.PerformClick()
+                   Assert.True(f.Button7.Visible)
+                   UI.Answer = DialogResult.OK
+                   cancel.Start()
+                   f.Button7.PerformClick()
+                   cancel.Stop()
+                   Assert.True(f.Button7.Visible)
+               End Sub)
+        cancel.Dispose()
+        Assert.Empty(Directory.GetFiles(Path.Combine(home, "Loupe2015", "MyData", "Print")))
+        Assert.True(File.Exists(Path.Combine(work, "何の為に.txt")))
     End Sub
 
     <Fact>

@@ -7,14 +7,17 @@ Public Class StartTests
 
     <Fact>
     Public Sub CoverOpensAndNewStartOpensContents()
+        所属st = "前の所属"
         UI.Run(Sub()
                    UI.Forms.Form1_表紙.Show()
                    起動mode = 0
                    UI.Forms.Form1_表紙.Button1.PerformClick()
                    Assert.True(UI.Forms.Form2_目次.Visible)
                    Assert.True(UI.Forms.Form2_目次.Button13.Visible)
+                   Assert.Equal("", UI.Forms.Form2_目次.TextBox3.Text)
                End Sub)
         Assert.Contains(UI.Boxes, Function(b) b.Contains("記入してください"))
+        Assert.Equal("", 所属st)
     End Sub
 
     <Fact>
