@@ -76,12 +76,12 @@ Public Class Form24_Form印刷保存
     ''' <summary>
     ''' Prints page by page. Each Print() is a separate job that raises PrintPage once, since
     ''' HasMorePages is never set. 表示頁 must be set before each call because PrintPage draws whatever
-    ''' page is current. 表示頁 is left at 7 after the loop.
+    ''' page is current. The page shown before the loop is shown again after it.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' The A4 portrait hint shows while the dialog is open and is hidden after printing; if the
-        ' dialog is cancelled it stays visible. In PrintPage the Graphics measures in hundredths
-        ' of an inch by default. The lowest frame, at 1030, therefore sits about 10.3 inches down:
+        ' The A4 portrait hint shows while the dialog is open and is hidden when it closes. In
+        ' PrintPage the Graphics measures in hundredths of an inch by default. The lowest frame,
+        ' at 1030, therefore sits about 10.3 inches down:
         ' inside the 11.69-inch height of portrait A4, but beyond the 8.27 inches of landscape.
         Label1.Visible = True
         PageSetupDialog1.Document = PrintDocument1
@@ -91,13 +91,18 @@ Public Class Form24_Form印刷保存
         PageSetupDialog1.AllowMargins = False
         'ページ設定ダイアログを開く
         If PageSetupDialog1.ShowDialog() = DialogResult.OK Then
+            ' The PageSettings set above leaves the dialog apart from the document, so the choices
+            ' are handed to the document here.
+            PrintDocument1.DefaultPageSettings = PageSetupDialog1.PageSettings
+            Dim 頁 As Integer = 表示頁
             Dim i As Integer = 1
             For i = 1 To 7
                 表示頁 = i
                 PrintDocument1.Print()
             Next                    'ページ数分印刷実行
-            Label1.Visible = False
+            表示頁 = 頁
         End If
+        Label1.Visible = False
     End Sub
     '*********************************************************************
     '画面を描く
@@ -1052,12 +1057,13 @@ Public Class Form24_Form印刷保存
     End Sub
     ''' <summary>
     ''' Saves all seven pages as image files, numbered 1 to 7 after the base name, in the folder
-    ''' shown in Button5's message. Saving throws if that folder does not exist, and nothing here
-    ''' catches it.
+    ''' shown in Button5's message. If that folder does not exist, the error is shown and the
+    ''' saving stops.
     ''' </summary>
     Private Sub 画像保存()
         '****PictureBoxの大きさのビットマップを作成
         PictureBox1.BackColor = Color.White
+        Dim 頁 As Integer = 表示頁
         '＊＊ｊｐｇに保存
         For i = 1 To 7
             '表示頁更新
@@ -1082,14 +1088,21 @@ Public Class Form24_Form印刷保存
             '前景を描画
             MyBase.InvokePaint(PictureBox1, pevent)
             '画像ファイルに保存する
-            canvas.Save(パス変換("C:\Loupe2015\MyData\Print\組織" & i.ToString & ".jpg"))
-            'リソースを解放する
-            g.Dispose()
-            ' Each page's bitmap and Graphics are released inside the loop, so at most one page's
-            ' bitmap is held at a time.
-            canvas.Dispose()
+            Try
+                canvas.Save(パス変換("C:\Loupe2015\MyData\Print\組織" & i.ToString & ".jpg"), Imaging.ImageFormat.Jpeg)
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+                Exit For
+            Finally
+                'リソースを解放する
+                g.Dispose()
+                ' Each page's bitmap and Graphics are released inside the loop, so at most one page's
+                ' bitmap is held at a time.
+                canvas.Dispose()
+            End Try
         Next
-        ' Back to the yellow set in the designer. 表示頁 is left at 7 here, as after printing.
+        ' Back to the yellow set in the designer, and to the page shown before.
+        表示頁 = 頁
         PictureBox1.BackColor = Color.Yellow
     End Sub
 End Class

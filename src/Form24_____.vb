@@ -30,7 +30,8 @@ Public Class Form24_フォーム
     ''' </summary>
     Dim Painte As System.Windows.Forms.PaintEventArgs
     ''' <summary>
-    ''' Horizontal offset added to every x coordinate: 0 on screen, and set to 100 before printing.
+    ''' Horizontal offset added to every x coordinate: 0 on screen, set to 100 before printing and
+    ''' back to 0 after it.
     ''' </summary>
     Dim 横空 As Integer = 0
 
@@ -67,21 +68,23 @@ Public Class Form24_フォーム
             ' The preview renders all seven pages by raising PrintPage itself, and each of those
             ' calls advances curPageNumber just as a real print does.
             PrintPreviewDialog1.ShowDialog()
-            ' The preview leaves curPageNumber at 8, so it must go back to 1 before the real
-            ' print. Without this, the printer would get one empty page: 8 matches no branch in
-            ' the PrintPage handler, and HasMorePages keeps its default of False.
+            ' The real print starts at page 1 again; a count of 8 would match no branch in the
+            ' PrintPage handler and give one empty page.
             Me.curPageNumber = 1
-            ' Print runs as soon as ShowDialog returns, however the preview window was closed, so
-            ' every click of this button ends in a print job of seven pages.
-            ' Under Mono the preview leaves its own controller on the document, so the print is sent
-            ' to the printer through a printing controller again.
-            Me.PrintDocument1.PrintController = New PrintControllerWithStatusDialog(New Printing.StandardPrintController())
-            Me.PrintDocument1.Print()
+            ' The print dialog follows the preview: OK prints the seven pages, Cancel prints
+            ' nothing.
+            If PrintDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+                ' Under Mono the preview leaves its own controller on the document, so the print is sent
+                ' to the printer through a printing controller again.
+                Me.PrintDocument1.PrintController = New PrintControllerWithStatusDialog(New Printing.StandardPrintController())
+                Me.PrintDocument1.Print()
+            End If
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
         印刷起動 = False    '印刷起動のフラグをfalseに戻す必要あり
+        横空 = 0
 
     End Sub
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
@@ -124,8 +127,10 @@ Public Class Form24_フォーム
                 e.HasMorePages = False
             End If
             ' The counter advances only when the page routine returned without throwing. Any value
-            ' above 7 matches no branch and yields an empty page.
+            ' above 7 matches no branch and yields an empty page, so after the last page the next
+            ' run, such as a print from the preview window, starts again at page 1.
             Me.curPageNumber += 1
+            If e.HasMorePages = False Then Me.curPageNumber = 1
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -1845,19 +1850,18 @@ Public Class Form24_フォーム
             ' The folder is fixed. If it does not exist, Save throws, and the Catch shows the
             ' message.
             f = パス変換("C:\Loupe2015\MyData\Print\" & nn & ".bmp")
-            Dim bmp As New System.Drawing.Bitmap(sz1, sz2)  ' ビットマップ作成する
-            ' DrawToBitmap makes the PictureBox paint itself, so the Paint handler draws the
-            ' current page into bmp. The size taken from PictureBox1 is the height last set by a
-            ' page routine.
-            PictureBox1.DrawToBitmap(bmp, New System.Drawing.Rectangle(0, 0, sz1, sz2))
-            bmp.Save(f)
-            bmp.Dispose()
-
-            ' Back to the gold screen background once the file is written.
-            PictureBox1.BackColor = System.Drawing.Color.Gold  ' 背景色を金色に変更する
+            Using bmp As New System.Drawing.Bitmap(sz1, sz2)  ' ビットマップ作成する
+                ' DrawToBitmap makes the PictureBox paint itself, so the Paint handler draws the
+                ' current page into bmp. The size taken from PictureBox1 is the height last set by a
+                ' page routine.
+                PictureBox1.DrawToBitmap(bmp, New System.Drawing.Rectangle(0, 0, sz1, sz2))
+                bmp.Save(f, System.Drawing.Imaging.ImageFormat.Bmp)
+            End Using
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
+        ' Back to the gold screen background once the file is written, or the save has failed.
+        PictureBox1.BackColor = System.Drawing.Color.Gold  ' 背景色を金色に変更する
     End Sub
 End Class

@@ -12,7 +12,7 @@ Public Class Form25_NPO印刷
     Private g As Drawing.Graphics
     ''' <summary>
     ''' 表示頁 is the current page number (1 to 7). Printing and saving overwrite it while they loop
-    ''' through the pages.
+    ''' through the pages, and set it back afterwards.
     ''' </summary>
     Dim 表示頁 As Integer = 1
     Dim 画像保存Fg As Boolean = False
@@ -63,8 +63,9 @@ Public Class Form25_NPO印刷
         ' The background is white while the pages are captured, so the saved images are not
         ' tinted. Afterwards it is set to yellow, not back to the designer's green.
         PictureBox1.BackColor = Color.White
+        Dim 頁 As Integer = 表示頁
         ' Files are written to C:\Loupe2015\MyData\Print as 特定非営利活動法人1.jpg to 特定非営利活動法人7.jpg.
-        ' Nothing here creates that folder, so it must already exist.
+        ' Nothing here creates that folder; if it is missing, the error is shown and saving stops.
         For i As Integer = 1 To 7
 
             表示頁 = i
@@ -90,11 +91,18 @@ Public Class Form25_NPO印刷
             '前景を描画する
             Me.InvokePaint(PictureBox1, pea)
             '後始末
-            bmp.Save(パス変換("C:\Loupe2015\MyData\Print\特定非営利活動法人" + i.ToString + ".jpg"))
-            ' The Graphics draws on bmp, so it is released before the bitmap it wraps.
-            g.Dispose()
-            bmp.Dispose()
+            Try
+                bmp.Save(パス変換("C:\Loupe2015\MyData\Print\特定非営利活動法人" + i.ToString + ".jpg"), Imaging.ImageFormat.Jpeg)
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+                Exit For
+            Finally
+                ' The Graphics draws on bmp, so it is released before the bitmap it wraps.
+                g.Dispose()
+                bmp.Dispose()
+            End Try
         Next i
+        表示頁 = 頁
         PictureBox1.BackColor = Color.Yellow
 
     End Sub
@@ -131,7 +139,8 @@ Public Class Form25_NPO印刷
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
 
-        ' The A4 portrait reminder stays on screen while the page setup dialog is open.
+        ' The A4 portrait reminder stays on screen while the page setup dialog is open, and is
+        ' hidden when it closes.
         Label1.Visible = True
 
         '次に、ページ設定
@@ -147,6 +156,10 @@ Public Class Form25_NPO印刷
         Dim i As Integer = 1
 
         If result = Windows.Forms.DialogResult.OK Then
+            ' The PageSettings set above leaves the dialog apart from the document, so the choices
+            ' are handed to the document here.
+            PrintDocument1.DefaultPageSettings = PageSetupDialog1.PageSettings
+            Dim 頁 As Integer = 表示頁
             '印刷処理
             For i = 1 To 7
                 表示頁 = i
@@ -155,11 +168,9 @@ Public Class Form25_NPO印刷
                 PrintDocument1.Print()
 
             Next i
-
-            Label1.Visible = False
-
-
+            表示頁 = 頁
         End If
+        Label1.Visible = False
     End Sub
     Private Sub PrintDocument1_PrintPage(sender As System.Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         画像経由印刷(sender, e, AddressOf 頁描画)

@@ -27,7 +27,7 @@ Public Class Form25_フォームNPO
     Dim Painte As PaintEventArgs
     ''' <summary>
     ''' Horizontal offset added to every X coordinate. It starts at 0 for the screen, and Button3
-    ''' sets it to 100 for the printed pages.
+    ''' sets it to 100 for the printed pages and back to 0 after them.
     ''' </summary>
     Dim 横空 As Integer = 0
 
@@ -107,18 +107,18 @@ Public Class Form25_フォームNPO
 
             ' プレビューを表示する
             curPageNumber = 1
-            ' The preview renders all seven pages through PrintPage, which leaves curPageNumber at
-            ' 8.
+            ' The preview renders all seven pages through PrintPage.
             PrintPreviewDialog1.ShowDialog()
-            ' Without this second reset, Print would start past page 7 and produce a single blank
-            ' page.
+            ' Past page 7, Print would produce a single blank page.
             curPageNumber = 1
-            ' Sends the same seven pages to the printer using PrintDocument1's printer settings;
-            ' PrintDialog1 is not shown here.
-            ' Under Mono the preview leaves its own controller on the document, so the print is sent
-            ' to the printer through a printing controller again.
-            PrintDocument1.PrintController = New PrintControllerWithStatusDialog(New Printing.StandardPrintController())
-            PrintDocument1.Print()
+            ' PrintDialog1 follows the preview: OK sends the same seven pages to the printer it
+            ' names, Cancel prints nothing.
+            If PrintDialog1.ShowDialog() = DialogResult.OK Then
+                ' Under Mono the preview leaves its own controller on the document, so the print is sent
+                ' to the printer through a printing controller again.
+                PrintDocument1.PrintController = New PrintControllerWithStatusDialog(New Printing.StandardPrintController())
+                PrintDocument1.Print()
+            End If
 
         Catch ex As Exception
             ' Because the Catch does not rethrow, 印刷起動 is still cleared below after an error.
@@ -126,6 +126,7 @@ Public Class Form25_フォームNPO
         End Try
 
         印刷起動 = False
+        横空 = 0
     End Sub
 
     ''' <summary>
@@ -177,6 +178,8 @@ Public Class Form25_フォームNPO
             ' The counter advances only when the page routine returns normally. If the routine
             ' throws, the Catch shows the message and the counter stays on that page.
             curPageNumber = curPageNumber + 1
+            ' After page 7 the next run, such as a print from the preview window, starts at page 1.
+            If e.HasMorePages = False Then curPageNumber = 1
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -1891,20 +1894,20 @@ Public Class Form25_フォームNPO
             Dim Filepath = (パス変換("C:\Loupe2015\MyData\Print\" + filename.ToString + ".bmp"))
 
             ' PictureBox1からスクリーンショットを取得
-            Dim scr As New Bitmap(w, h)
-            ' DrawToBitmap raises PictureBox1's Paint event, so the page for 表示頁 is drawn into the
-            ' bitmap. 印刷起動 must be False at this point, or the capture contains only the
-            ' background.
-            PictureBox1.DrawToBitmap(scr, New Rectangle(0, 0, w, h))
+            Using scr As New Bitmap(w, h)
+                ' DrawToBitmap raises PictureBox1's Paint event, so the page for 表示頁 is drawn into the
+                ' bitmap. 印刷起動 must be False at this point, or the capture contains only the
+                ' background.
+                PictureBox1.DrawToBitmap(scr, New Rectangle(0, 0, w, h))
 
-            ' 画像を保存
-            scr.Save(Filepath)
-            ' 後始末
-            scr.Dispose()
-            PictureBox1.BackColor = Color.LightGreen
+                ' 画像を保存
+                scr.Save(Filepath, Imaging.ImageFormat.Bmp)
+                ' 後始末
+            End Using
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
+        PictureBox1.BackColor = Color.LightGreen
     End Sub
 End Class

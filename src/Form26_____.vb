@@ -75,9 +75,10 @@ Public Class Form26_評価印刷
     End Sub
 
     Private Sub 画像保存()
-        ' White while saving, so the images do not carry the pink screen background. Pink is
-        ' restored after all four pages.
+        ' White while saving, so the images do not carry the pink screen background. Pink and the
+        ' page shown before are restored after all four pages, or after a failed save.
         PictureBox1.BackColor = Color.White
+        Dim 頁 As Integer = 表示頁
         For i As Integer = 1 To 4
             表示頁 = i
             PictureBox1.Refresh()
@@ -96,12 +97,20 @@ Public Class Form26_評価印刷
             '前景を描画する
             Call Me.InvokePaint(PictureBox1, e)
             ' Page i is written as 外部評価内部評価i.jpg; for example, page 3 becomes 外部評価内部評価3.jpg. The
-            ' folder must already exist, because nothing here creates it.
-            bmp.Save(パス変換("C:\Loupe2015\MyData\Print\外部評価内部評価" + i.ToString + ".jpg"))
-            'リソースを解放する
-            g.Dispose()
-            bmp.Dispose()
+            ' folder must already exist, because nothing here creates it; if it is missing, the
+            ' error is shown and saving stops.
+            Try
+                bmp.Save(パス変換("C:\Loupe2015\MyData\Print\外部評価内部評価" + i.ToString + ".jpg"), Imaging.ImageFormat.Jpeg)
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+                Exit For
+            Finally
+                'リソースを解放する
+                g.Dispose()
+                bmp.Dispose()
+            End Try
         Next
+        表示頁 = 頁
         PictureBox1.BackColor = Color.Pink
     End Sub
 
@@ -135,6 +144,10 @@ Public Class Form26_評価印刷
         Dim r As DialogResult = PageSetupDialog1.ShowDialog()
         Dim i As Integer = 1
         If r = Windows.Forms.DialogResult.OK Then
+            ' The PageSettings set above leaves the dialog apart from the document, so the choices
+            ' are handed to the document here.
+            PrintDocument1.DefaultPageSettings = PageSetupDialog1.PageSettings
+            Dim 頁 As Integer = 表示頁
             For i = 1 To 4
                 表示頁 = i
                 ' Each call is a separate print job. HasMorePages is never set, so PrintPage runs
@@ -142,6 +155,7 @@ Public Class Form26_評価印刷
                 ' jobs.
                 PrintDocument1.Print()
             Next
+            表示頁 = 頁
         End If
     End Sub
 
@@ -761,9 +775,9 @@ Public Class Form26_評価印刷
 
                 x1 = 155
                 y1 = y1 + 25
-                ' With the "##" pattern, a numeric value of 0 prints as an empty string and
-                ' fractions are rounded; for example, 41.6 gives "42".
-                g.DrawString("内部評価点　[ " + Format(内部評価, "##") + " ]　　外部評価点　[ " + Format(外部評価, "##") + " ]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                ' With the "##0" pattern, a numeric value of 0 prints as 0 and fractions are
+                ' rounded; for example, 41.6 gives "42".
+                g.DrawString("内部評価点　[ " + Format(内部評価, "##0") + " ]　　外部評価点　[ " + Format(外部評価, "##0") + " ]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 = 155
                 y1 = y1 + 25
                 g.DrawString("記入者感想 ", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)

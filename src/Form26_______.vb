@@ -86,20 +86,23 @@ Public Class Form26_フォーム評価
             横空 = 100
             PrintPreviewDialog1.Width = 300
             PrintPreviewDialog1.Height = 450
-            ' The preview renders the whole document and advances curPageNumber to 6. It is set
-            ' back to 1 here and again after the dialog closes so that both the preview and the
-            ' real print start at page one.
+            ' curPageNumber is set to 1 here and again after the dialog closes so that both the
+            ' preview and the real print start at page one.
             curPageNumber = 1
             PrintPreviewDialog1.ShowDialog()
             curPageNumber = 1
-            ' Under Mono the preview leaves its own controller on the document, so the print is sent
-            ' to the printer through a printing controller again.
-            PrintDocument1.PrintController = New PrintControllerWithStatusDialog(New Printing.StandardPrintController())
-            PrintDocument1.Print()
+            ' The print dialog follows the preview: OK prints the five pages, Cancel prints nothing.
+            If PrintDialog1.ShowDialog() = DialogResult.OK Then
+                ' Under Mono the preview leaves its own controller on the document, so the print is sent
+                ' to the printer through a printing controller again.
+                PrintDocument1.PrintController = New PrintControllerWithStatusDialog(New Printing.StandardPrintController())
+                PrintDocument1.Print()
+            End If
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
         印刷起動 = False
+        横空 = 0
     End Sub
 
     Private Sub PrintDocument1_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
@@ -133,6 +136,8 @@ Public Class Form26_フォーム評価
                 e.HasMorePages = False
             End If
             curPageNumber += 1
+            ' After page 5 the next run, such as a print from the preview window, starts at page 1.
+            If e.HasMorePages = False Then curPageNumber = 1
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -874,6 +879,7 @@ Public Class Form26_フォーム評価
 
         ' Here 5 is the best rating and 1 means unknown, which is the reverse of the order within
         ' each five-index group used by 評価表示. Only 1 to 5 produce rating text.
+        str = ""
         If 評価点F14 = 5 Then
             str = "良い（問題がなく良い）"
         ElseIf 評価点F14 = 4 Then
@@ -890,13 +896,13 @@ Public Class Form26_フォーム評価
         y1 = y1 + 30
         Ｇ.DrawString("自己評価点　[ " + str + " ]", Font1, Brushes.Black, x1, y1)
 
-        ' With the "##" pattern a numeric zero prints no digits, so a score of 0 shows only 点.
-        str = "内部評価点 　[ " + Format(内部評価, "##") + "点 ]"
+        ' With the "##0" pattern a numeric zero prints as 0, so a score of 0 shows 0点.
+        str = "内部評価点 　[ " + Format(内部評価, "##0") + "点 ]"
         x1 = 30 + 横空
         y1 = y1 + 30
         Ｇ.DrawString(str, Font1, Brushes.Black, x1, y1)
 
-        str = "外部評価点 　[ " + Format(外部評価, "##") + "点 ]"
+        str = "外部評価点 　[ " + Format(外部評価, "##0") + "点 ]"
         x1 = 230 + 横空
         y1 = y1
         Ｇ.DrawString(str, Font1, Brushes.Black, x1, y1)
@@ -934,17 +940,17 @@ Public Class Form26_フォーム評価
             PictureBox1.BackColor = Color.White
             Dim fname As String = パス変換("C:\Loupe2015\MyData\Print\" + filename + ".bmp")
             ' Create a Bitmap.
-            Dim bmp As Bitmap = New Bitmap(w, h)
-            ' Draw the PictureBox on the Bitmap.
-            PictureBox1.DrawToBitmap(bmp, New Rectangle(0, 0, w, h))
-            ' Save the Bitmap.
-            bmp.Save(fname)
+            Using bmp As Bitmap = New Bitmap(w, h)
+                ' Draw the PictureBox on the Bitmap.
+                PictureBox1.DrawToBitmap(bmp, New Rectangle(0, 0, w, h))
+                ' Save the Bitmap.
+                bmp.Save(fname, Imaging.ImageFormat.Bmp)
 
-            ' Close the Bitmap.
-            bmp.Dispose()
-            PictureBox1.BackColor = Color.Aquamarine
+                ' Close the Bitmap.
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
+        PictureBox1.BackColor = Color.Aquamarine
     End Sub
 End Class

@@ -120,9 +120,10 @@ Public Class Form27_会計業務監査
     ''' otherwise PictureBox1_Paint returns early and every bitmap stays blank.
     ''' </summary>
     Private Sub 画像保存()
-        ' The white background applies to the saved images only; SpringGreen is restored after the
-        ' loop.
+        ' The white background applies to the saved images only; SpringGreen and the page shown
+        ' before are restored after the loop.
         PictureBox1.BackColor = Color.White
+        Dim 頁 As Integer = 表示頁
         For i = 1 To 5
             表示頁 = i
             ' Refresh paints synchronously, and データ処理 sets PictureBox1.Height for page i during
@@ -138,14 +139,22 @@ Public Class Form27_会計業務監査
             ' of the screen.
             Me.InvokePaintBackground(PictureBox1, pe)
             Me.InvokePaint(PictureBox1, pe)
-            ' The folder must already exist, because Bitmap.Save does not create it. Files are
-            ' named 監査1.jpg to 監査5.jpg and replace earlier files of the same name.
-            bmp.Save(パス変換("C:\Loupe2015\MyData\Print\監査" + i.ToString + ".jpg"))
-            ' The Graphics is disposed before the Bitmap it draws on.
-            g.Dispose()
-            bmp.Dispose()
+            ' The folder must already exist, because Bitmap.Save does not create it; if it is
+            ' missing, the error is shown and saving stops. Files are named 監査1.jpg to 監査5.jpg
+            ' and replace earlier files of the same name.
+            Try
+                bmp.Save(パス変換("C:\Loupe2015\MyData\Print\監査" + i.ToString + ".jpg"), Imaging.ImageFormat.Jpeg)
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+                Exit For
+            Finally
+                ' The Graphics is disposed before the Bitmap it draws on.
+                g.Dispose()
+                bmp.Dispose()
+            End Try
 
         Next
+        表示頁 = 頁
         PictureBox1.BackColor = Color.SpringGreen
     End Sub
 
@@ -160,12 +169,17 @@ Public Class Form27_会計業務監査
         Dim i As Integer = 1
         ' Cancel on page setup prints nothing.
         If result1 = Windows.Forms.DialogResult.OK Then
+            ' The PageSettings set above leaves the dialog apart from the document, so the choices
+            ' are handed to the document here.
+            PrintDocument1.DefaultPageSettings = PageSetupDialog1.PageSettings
+            Dim 頁 As Integer = 表示頁
             ' 表示頁 is set before each Print because PrintPage reads it. HasMorePages is never set,
             ' so every Print call is its own one-page job, five jobs in all.
             For i = 1 To 5
                 表示頁 = i
                 PrintDocument1.Print()
             Next
+            表示頁 = 頁
         End If
     End Sub
     ''' <summary>
@@ -818,12 +832,11 @@ Public Class Form27_会計業務監査
                 Dim GYOUMU As Double = Format(GyoumuCheck / 45 * 100, "##0")
                 x1 = 135
                 y1 = y1 + 25
-                ' The pattern "###" has no required digit, so a score of 0 prints as empty
-                ' brackets.
-                g.DrawString("会計監査　評価点　【　" + Format(KAIkei, "###") + "　】", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                ' The pattern "##0" keeps one digit, so a score of 0 prints as 0.
+                g.DrawString("会計監査　評価点　【　" + Format(KAIkei, "##0") + "　】", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 = 350
                 y1 = y1
-                g.DrawString("業務監査　評価点　【　" + Format(GYOUMU, "###") + "　】", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("業務監査　評価点　【　" + Format(GYOUMU, "##0") + "　】", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 '感想印刷
                 x1 = 135
                 y1 = y1 + 25

@@ -94,17 +94,20 @@ Public Class Form27_フォーム監査
             横空 = 100
             PrintPreviewDialog1.Width = 300
             PrintPreviewDialog1.Height = 450
-            ' ShowDialog renders all five pages through PrintPage for the preview, and Print then
-            ' renders them again.
+            ' ShowDialog renders all five pages through PrintPage for the preview. The print dialog
+            ' follows: OK renders them again for the printer, Cancel prints nothing.
             PrintPreviewDialog1.ShowDialog()
-            ' Under Mono the preview leaves its own controller on the document, so the print is sent
-            ' to the printer through a printing controller again.
-            PrintDocument1.PrintController = New PrintControllerWithStatusDialog(New Printing.StandardPrintController())
-            PrintDocument1.Print()
+            If PrintDialog1.ShowDialog() = DialogResult.OK Then
+                ' Under Mono the preview leaves its own controller on the document, so the print is sent
+                ' to the printer through a printing controller again.
+                PrintDocument1.PrintController = New PrintControllerWithStatusDialog(New Printing.StandardPrintController())
+                PrintDocument1.Print()
+            End If
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
         印刷起動 = False
+        横空 = 0
         Exit Sub
     End Sub
     ''' <summary>
@@ -1060,13 +1063,13 @@ Public Class Form27_フォーム監査
         x = 30 + 横空
         g.DrawString(txt, mj, Brushes.Black, x, y)
 
-        ' With the "##" format a score of 0 prints as empty brackets.
-        txt = "会計監査　点数．[ " + Format(会計監査値, "##") + " ]"
+        ' With the "##0" format a score of 0 prints as 0.
+        txt = "会計監査　点数．[ " + Format(会計監査値, "##0") + " ]"
         x = 30 + 横空
         y += 20
         g.DrawString(txt, mj, Brushes.Black, x, y)
 
-        txt = "業務監査　点数．[ " + Format(業務監査値, "##") + " ]"
+        txt = "業務監査　点数．[ " + Format(業務監査値, "##0") + " ]"
         ' This uses the same y as the accounting score so both scores sit on one line, with the
         ' second starting at x = 300.
         x = 300 + 横空
@@ -1091,15 +1094,15 @@ Public Class Form27_フォーム監査
             ' after saving, so the image has a white page instead of the screen colour.
             PictureBox1.BackColor = Color.White
             Dim s As String = パス変換("C:\Loupe2015\MyData\Print\" + 画像名 + ".bmp")
-            Dim b As New Bitmap(w, h)
-            PictureBox1.DrawToBitmap(b, New Rectangle(0, 0, w, h))
-            b.Save(s)
-            b.Dispose()
-            PictureBox1.BackColor = Color.Plum
+            Using b As New Bitmap(w, h)
+                PictureBox1.DrawToBitmap(b, New Rectangle(0, 0, w, h))
+                b.Save(s, Imaging.ImageFormat.Bmp)
+            End Using
         Catch ex As Exception
             ' A missing folder makes Save throw, and the message is shown here.
             MessageBox.Show(ex.Message)
         End Try
+        PictureBox1.BackColor = Color.Plum
     End Sub
 
 

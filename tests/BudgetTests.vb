@@ -97,6 +97,33 @@ Public Class BudgetTests
                End Sub)
     End Sub
 
+''' <summary>The orientation picked in 事業別予算書's page setup reaches the preview and the print.</summary>
+    <Fact>
+    Public Sub BudgetPrintTakesThePageSetupChoice()
+        Dim landscape As New List(Of Boolean)
+        Dim pick = ChecklistTests.Dialogs(Sub(d)
+                                              If TypeOf d Is PrintPreviewDialog Then d.Close()
+                                              Dim r = d.Controls.Find("radio_landscape", True)
+                                              If r.Length = 0 Then Return
+                                              CType(r(0), RadioButton).Checked = True
+                                              d.AcceptButton.PerformClick()
+                                          End Sub)
+        UI.Run(Sub()
+                   Open20(Open12())
+                   Dim f = UI.Forms.Form20_損益
+                   AddHandler f.PrintDocument1.PrintPage, Sub(s, e) landscape.Add(e.PageSettings.Landscape)
+                   pick.Start()
+                   f.Button3.PerformClick()
+                   pick.Stop()
+               End Sub)
+        pick.Dispose()
+        Assert.Equal({True, True}, landscape)
+        For i = 1 To 300    ' the printer stand-in has taken the page before the next test prints
+            If ChecklistTests.Command("lpstat", "-o").Trim() = "" Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+    End Sub
+
     <Fact>
     Public Sub NewCostTitleReachesListAndBudget()
         UI.Run(Sub()

@@ -76,6 +76,39 @@ Public Class ChecklistTests
         Assert.NotEqual(before, after)
     End Sub
 
+''' <summary>
+    ''' In the four result views 印刷 shows the preview, then the print dialog, whose Cancel prints
+    ''' nothing; the screen page is drawn as before.
+    ''' </summary>
+    <Fact>
+    Public Sub PrintCancelledAfterThePreviewPrintsNothingAndTheScreenPageStays()
+        Dim printed As New List(Of Boolean)
+        Dim cancel = Dialogs(Sub(d) If TypeOf d Is PrintPreviewDialog Then d.Close() Else d.CancelButton.PerformClick())
+        印刷mode = "組織"
+        UI.Run(Sub()
+                   Dim f24 = UI.Forms.Form24_フォーム, f25 = UI.Forms.Form25_フォームNPO, f26 = UI.Forms.Form26_フォーム評価, f27 = UI.Forms.Form27_フォーム監査
+                   Dim views As Form() = {f24, f25, f26, f27}
+                   Dim pictures = {f24.PictureBox1, f25.PictureBox1, f26.PictureBox1, f27.PictureBox1}
+                   Dim docs = {f24.PrintDocument1, f25.PrintDocument1, f26.PrintDocument1, f27.PrintDocument1}
+                   Dim buttons = {f24.Button3, f25.Button3, f26.Button4, f27.Button4}
+                   For i = 0 To 3
+                       views(i).Show()
+                       pictures(i).Refresh()
+                       Dim before = Page(pictures(i))
+                       Dim doc = docs(i)
+                       AddHandler doc.PrintPage, Sub(s, e) printed.Add(doc.PrintController.IsPreview)
+                       cancel.Start()
+                       buttons(i).PerformClick()
+                       cancel.Stop()
+                       pictures(i).Refresh()
+                       Assert.Equal(before, Page(pictures(i)))
+                   Next
+               End Sub)
+        cancel.Dispose()
+        Assert.Equal(7 + 7 + 5 + 5, printed.Count)
+        Assert.All(printed, Sub(p) Assert.True(p))
+    End Sub
+
     Friend Shared Function Page(p As PictureBox) As Byte()
         Using b As New Bitmap(p.Width, p.Height), ms As New MemoryStream()
             p.DrawToBitmap(b, New Rectangle(0, 0, p.Width, p.Height))
@@ -84,8 +117,19 @@ Public Class ChecklistTests
         End Using
     End Function
 
+    ''' <summary>A timer that hands each open modal dialog, print preview included, to handle.</summary>
+    Friend Shared Function Dialogs(handle As Action(Of Form)) As Timer
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each d In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.GetType().Name <> "MessageBoxForm").ToList()
+                                   handle(d)
+                               Next
+                           End Sub
+        Return t
+    End Function
+
     ''' <summary>Runs a command of this machine and returns what it printed.</summary>
-    Private Shared Function Command(name As String, args As String) As String
+    Friend Shared Function Command(name As String, args As String) As String
         Using p = Process.Start(New ProcessStartInfo(name, args) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
             Dim output = p.StandardOutput.ReadToEnd()
             p.WaitForExit()
@@ -99,12 +143,7 @@ Public Class ChecklistTests
         Dim pdfs = Path.Combine(File.ReadLines("/etc/passwd").First(Function(l) l.StartsWith(Environment.UserName & ":")).Split(":"c)(5), "PDF")
         Dim before = If(Directory.Exists(pdfs), Directory.GetFiles(pdfs), {})
         Dim printed As New List(Of Boolean)
-        Dim closer As New Timer With {.Interval = 200}
-        AddHandler closer.Tick, Sub()
-                                    For Each d In Application.OpenForms.OfType(Of PrintPreviewDialog).ToList()
-                                        d.Close()
-                                    Next
-                                End Sub
+        Dim closer = Dialogs(Sub(d) If TypeOf d Is PrintPreviewDialog Then d.Close() Else d.AcceptButton.PerformClick())
         印刷mode = "組織"
         UI.Run(Sub()
                    Dim v = UI.Forms.Form24_フォーム

@@ -116,6 +116,60 @@ Public Class EvaluationTests
     End Sub
 
     ''' <summary>
+    ''' 画像保存 in the four print views: without the Print folder the error is shown and the screen
+    ''' gets its colour back; with it, every page is saved.
+    ''' </summary>
+    <Fact>
+    Public Sub PrintViewsSaveTheirPagesOrShowWhyNot()
+        Dim print = パス変換("C:\Loupe2015\MyData\Print")
+        UI.Run(Sub()
+                   For Each folder In {False, True}
+                       If folder Then Directory.CreateDirectory(print)
+                       For n = 1 To 4
+                           UI.Forms.Form2_目次.Show()
+                           UI.Forms.Form2_目次.Button9.PerformClick()
+                           CType(UI.Forms.Form23_印刷.Controls("Button" & n), Button).PerformClick()
+                           Dim v = Application.OpenForms.Cast(Of Form).Single(Function(x) x.Visible)
+                           Dim p = v.Controls.Find("PictureBox1", True)(0)
+                           CType(v.Controls(If(n = 1, "Button5", "Button4")), Button).PerformClick()
+                           Assert.NotEqual(Drawing.Color.White, p.BackColor)
+                           v.Close()
+                       Next
+                   Next
+               End Sub)
+        Assert.Equal(4, UI.Boxes.Where(Function(b) Not b.StartsWith("通知:")).Count())
+        Assert.Equal(7 + 7 + 4 + 5, Directory.GetFiles(print, "*.jpg").Length)
+    End Sub
+
+    ''' <summary>The orientation picked in the print views' page setup reaches every printed page.</summary>
+    <Fact>
+    Public Sub PageSetupChoiceReachesThePrintedPages()
+        Dim landscape As New List(Of Boolean)
+        Dim pick = ChecklistTests.Dialogs(Sub(d)
+                                              CType(d.Controls.Find("radio_landscape", True)(0), RadioButton).Checked = True
+                                              d.AcceptButton.PerformClick()
+                                          End Sub)
+        UI.Run(Sub()
+                   Dim f24 = UI.Forms.Form24_Form印刷保存, f25 = UI.Forms.Form25_NPO印刷, f26 = UI.Forms.Form26_評価印刷, f27 = UI.Forms.Form27_会計業務監査
+                   Dim views As Form() = {f24, f25, f26, f27}
+                   Dim docs = {f24.PrintDocument1, f25.PrintDocument1, f26.PrintDocument1, f27.PrintDocument1}
+                   Dim buttons = {f24.Button1, f25.Button5, f26.Button5, f27.Button5}
+                   For i = 0 To 3
+                       views(i).Show()
+                       Application.DoEvents()
+                       docs(i).PrintController = New Drawing.Printing.PreviewPrintController()
+                       AddHandler docs(i).PrintPage, Sub(s, e) landscape.Add(e.PageSettings.Landscape)
+                       pick.Start()
+                       buttons(i).PerformClick()
+                       pick.Stop()
+                   Next
+               End Sub)
+        pick.Dispose()
+        Assert.Equal(7 + 7 + 4 + 5, landscape.Count)
+        Assert.All(landscape, Sub(l) Assert.True(l))
+    End Sub
+
+    ''' <summary>
     ''' Question 2 left open shows no answer, not question 1's, in the evaluation view, its print
     ''' view and the audit view.
     ''' </summary>
