@@ -1224,11 +1224,15 @@ Public Class Form20_損益
             ' are handed to the document here.
             PrintDocument1.DefaultPageSettings = PageSetupDialog1.PageSettings
             PrintPreviewDialog1.ShowDialog()
-            ' Print runs after the preview window closes, whatever was done in the preview.
-            ' Under Mono the preview leaves its own controller on the document, so the print is sent
-            ' to the printer through a printing controller again.
-            PrintDocument1.PrintController = New PrintControllerWithStatusDialog(New Printing.StandardPrintController())
-            PrintDocument1.Print()
+            ' A print dialog follows the preview: OK prints, Cancel prints nothing.
+            Using 印刷 As New PrintDialog With {.Document = PrintDocument1}
+                If 印刷.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                    ' Under Mono the preview leaves its own controller on the document, so the print is sent
+                    ' to the printer through a printing controller again.
+                    PrintDocument1.PrintController = New PrintControllerWithStatusDialog(New Printing.StandardPrintController())
+                    PrintDocument1.Print()
+                End If
+            End Using
         End If
     End Sub
 

@@ -97,16 +97,18 @@ Public Class BudgetTests
                End Sub)
     End Sub
 
-''' <summary>The orientation picked in 事業別予算書's page setup reaches the preview and the print.</summary>
+    ''' <summary>
+    ''' The orientation picked in 事業別予算書's page setup reaches the preview and, after OK in the
+    ''' print dialog, the print.
+    ''' </summary>
     <Fact>
     Public Sub BudgetPrintTakesThePageSetupChoice()
         Dim landscape As New List(Of Boolean)
         Dim pick = ChecklistTests.Dialogs(Sub(d)
                                               If TypeOf d Is PrintPreviewDialog Then d.Close()
                                               Dim r = d.Controls.Find("radio_landscape", True)
-                                              If r.Length = 0 Then Return
-                                              CType(r(0), RadioButton).Checked = True
-                                              d.AcceptButton.PerformClick()
+                                              If r.Length > 0 Then CType(r(0), RadioButton).Checked = True
+                                              d.AcceptButton?.PerformClick()
                                           End Sub)
         UI.Run(Sub()
                    Open20(Open12())

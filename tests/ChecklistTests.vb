@@ -76,7 +76,7 @@ Public Class ChecklistTests
         Assert.NotEqual(before, after)
     End Sub
 
-''' <summary>
+    ''' <summary>
     ''' In the four result views 印刷 shows the preview, then the print dialog, whose Cancel prints
     ''' nothing; the screen page is drawn as before.
     ''' </summary>

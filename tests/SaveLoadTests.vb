@@ -145,7 +145,7 @@ Public Class SaveLoadTests
         Assert.Equal(shown.Replace(vbCr, "").TrimEnd(), loaded.Text.TrimEnd())
     End Sub
 
-''' <summary>
+    ''' <summary>
     ''' Cancel at the notice, then at the name prompt: no file is saved, and the report's work
     ''' file and its save button stay.
     ''' </summary>
