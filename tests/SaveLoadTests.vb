@@ -153,12 +153,7 @@ Public Class SaveLoadTests
     Public Sub CancelledReportSaveKeepsTheWorkAndTheSaveButton()
         何の為にst = "目的" : ミッションst = "" : ビジョンst = "" : 感想stF4 = ""
         Directory.CreateDirectory(work)
-        Dim cancel As New Windows.Forms.Timer With {.Interval = 100}
-        AddHandler cancel.Tick, Sub()
-                                    For Each d In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.GetType().Name <> "MessageBoxForm" AndAlso x.CancelButton IsNot Nothing).ToList()
-                                        d.CancelButton.PerformClick()
-                                    Next
-                                End Sub
+        Dim cancel = ChecklistTests.Dialogs(Sub(d) d.CancelButton?.PerformClick())
         UI.Run(Sub()
                    Dim f = UI.Forms.Form19_表示
                    f.Show()
