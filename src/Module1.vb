@@ -213,8 +213,7 @@ Module Module1_RegKey
         Dim ResLt As String = "No"
         Dim pattern As String = "^[A-Z0-9._%+-]+@[A-Z0-9.-]+\.[A-Z]{2,4}$"
         If Regex.IsMatch(TM, pattern, RegexOptions.IgnoreCase) Then
-            Dim Ok As String = "Ok"
-            Return Ok
+            Return "Ok"
         End If
         Return ResLt
     End Function
