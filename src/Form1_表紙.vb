@@ -51,8 +51,6 @@ Public Class Form1_表紙
     '==========================================================================
     Private Sub Form1_MouseClick(sender As Object, e As MouseEventArgs) Handles Me.MouseClick
 
-        Dim Ftitle As String = ""
-
         ' The value 55 suppresses the start prompt. The same check guards Button1 and Button4.
         If 起動mode <> 55 Then
             Dim result As DialogResult = MessageBox.Show("継続起動しますか？", _
@@ -172,10 +170,10 @@ Public Class Form1_表紙
             End If
             Dim di As New DirectoryInfo(保存場所) ' ← フォルダパス を指定
             ' Only files directly in the folder are listed, not those in subfolders.
-            Dim smallFiles As FileInfo() = di.GetFiles     ' ファイル検索
+            Dim files As FileInfo() = di.GetFiles     ' ファイル検索
             Dim fi As FileInfo
 
-            For Each fi In smallFiles
+            For Each fi In files
                 'リストに項目を追加
                 Dim lvi As New ListViewItem(fi.Name)
                 lvi.SubItems.Add(fi.Length.ToString())
