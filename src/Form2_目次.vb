@@ -48,16 +48,16 @@ Public Class Form2_目次
         TextBox1.Text = 記載者st
         TextBox2.Text = Mailst
         TextBox3.Text = 所属st
-        Dim Ffg As Boolean = True
+        Dim 登録済Fg As Boolean = True
 
         Dim Dpath As String = パス変換("C:\Loupe2015\MyData")
-        Dim Dpath2 As String = パス変換("C:\Loupe2015\Work")
+        Dim Wpath As String = パス変換("C:\Loupe2015\Work")
         ' Both working folders are created here so later saves and loads find them in place.
         If Not System.IO.Directory.Exists(Dpath) Then
             System.IO.Directory.CreateDirectory(Dpath)
         End If
-        If Not System.IO.Directory.Exists(Dpath2) Then
-            System.IO.Directory.CreateDirectory(Dpath2)
+        If Not System.IO.Directory.Exists(Wpath) Then
+            System.IO.Directory.CreateDirectory(Wpath)
         End If
 
         ' 起動mode picks the start path: 1 asks for a new registration, 2 reloads the stored
@@ -83,11 +83,11 @@ Public Class Form2_目次
             If 記載者st = "" Then
                 MessageBox.Show("記載者氏名が登録されていません。", "通知")
                 起動mode = 1
-                Ffg = False
+                登録済Fg = False
             ElseIf 記載者st = "Nothing" Then
                 MessageBox.Show("記載者氏名が登録されていません。", "通知")
                 起動mode = 1
-                Ffg = False
+                登録済Fg = False
             Else
                 TextBox1.Text = 記載者st
             End If
@@ -96,11 +96,11 @@ Public Class Form2_目次
             If Mailst = "" Then
                 MessageBox.Show("記載者メールアドレスが登録されていません。", "通知")
                 起動mode = 1
-                Ffg = False
+                登録済Fg = False
             ElseIf Mailst = "Nothing" Then
                 MessageBox.Show("記載者メールアドレスが登録されていません。", "通知")
                 起動mode = 1
-                Ffg = False
+                登録済Fg = False
             Else
                 TextBox2.Text = Mailst
             End If
@@ -109,17 +109,17 @@ Public Class Form2_目次
             If 所属st = "" Then
                 MessageBox.Show("所属先が登録されていません。", "通知")
                 起動mode = 1
-                Ffg = False
+                登録済Fg = False
             ElseIf 所属st = "Nothing" Then
                 MessageBox.Show("所属先が登録されていません。", "通知")
                 起動mode = 1
-                Ffg = False
+                登録済Fg = False
             Else
                 TextBox3.Text = 所属st
             End If
 
             ' A missing stored field sends the user back to the cover form.
-            If Not Ffg Then
+            If Not 登録済Fg Then
                 Form1_表紙.Show()
                 Close()
                 Exit Sub
