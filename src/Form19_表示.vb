@@ -172,7 +172,7 @@ Public Class Form19_表示
             sw.WriteLine("●ビジョンを達成させる為の法人事業" & vbCrLf)
             ' Reads entries 0 through 15. Empty entries are skipped, so they leave no blank
             ' indented lines.
-            For i = 0 To 15
+            For i = 0 To UBound(事業リストst)
                 If 事業リストst(i) <> "" Then
                     sw.WriteLine(vbTab & 事業リストst(i).Replace(vbLf, vbLf & vbTab).Trim & vbCrLf)
                 End If
@@ -415,9 +415,9 @@ Public Class Form19_表示
     ''' below goes to the Word prompt.
     ''' </summary>
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
-        Dim errorM As Boolean = False   'ワードのエラーメッセージ処理　アドレス
+        Dim ファイル起動Fg As Boolean = False   'ワードのエラーメッセージ処理　アドレス
         Dim FilesN As String = ""
-        Dim mojiPOS As Boolean    '当てはまるかを返す
+        Dim 起動Fg As Boolean    '起動できたかを返す
 
         ' Nothing selected means there is nothing to open.
         If ListBox1.SelectedItem = Nothing Then
@@ -440,8 +440,8 @@ Public Class Form19_表示
                 ' Process1 is reused, so StartInfo is overwritten on each call. The path is
                 ' wrapped in quotes so that spaces stay inside one argument. Start returns False
                 ' when no new process is started.
-                mojiPOS = Process1.Start
-                If mojiPOS = False Then MessageBox.Show("[ペイント]が見つかりません。", "通知") : Exit Sub
+                起動Fg = Process1.Start
+                If 起動Fg = False Then MessageBox.Show("[ペイント]が見つかりません。", "通知") : Exit Sub
                 Exit Sub
             End If
         End If
@@ -452,8 +452,8 @@ Public Class Form19_表示
                 Process1.StartInfo.Arguments = """" & FilesN & """"
                 'アプリケーション名指定
                 Process1.StartInfo.FileName = "MSPAINT.EXE"
-                mojiPOS = Process1.Start
-                If mojiPOS = False Then MessageBox.Show("[ペイント]が見つかりません。", "通知") : Exit Sub
+                起動Fg = Process1.Start
+                If 起動Fg = False Then MessageBox.Show("[ペイント]が見つかりません。", "通知") : Exit Sub
                 Exit Sub
             End If
         End If
@@ -464,8 +464,8 @@ Public Class Form19_表示
                 Process1.StartInfo.Arguments = """" & FilesN & """"
                 'アプリケーション名指定
                 Process1.StartInfo.FileName = "AcroRd32.exe"
-                mojiPOS = Process1.Start
-                If mojiPOS = False Then MessageBox.Show("[ペイント]が見つかりません。", "通知") : Exit Sub
+                起動Fg = Process1.Start
+                If 起動Fg = False Then MessageBox.Show("[ペイント]が見つかりません。", "通知") : Exit Sub
                 Exit Sub
             End If
         End If
@@ -476,22 +476,22 @@ Public Class Form19_表示
                 Process1.StartInfo.Arguments = """" & FilesN & """"
                 'アプリケーション名指定
                 Process1.StartInfo.FileName = "EXCEL.EXE"
-                mojiPOS = Process1.Start
-                If mojiPOS = False Then MessageBox.Show("[エクセル]が見つかりません。", "通知") : Exit Sub
+                起動Fg = Process1.Start
+                If 起動Fg = False Then MessageBox.Show("[エクセル]が見つかりません。", "通知") : Exit Sub
                 Exit Sub
             End If
         End If
 
         If MessageBox.Show("ファイルをＷｏｒｄで開きます。" & vbCrLf & FilesN & vbCrLf & "ファイルを開きますか？", "通知", MessageBoxButtons.OKCancel) = Windows.Forms.DialogResult.OK Then
             ' winword.exe is started only when ファイル起動 returns False.
-            errorM = Module2_Sub.ファイル起動(FilesN)
+            ファイル起動Fg = Module2_Sub.ファイル起動(FilesN)
             '開きたいファイル指定
-            If errorM = False Then
+            If ファイル起動Fg = False Then
                 Process1.StartInfo.Arguments = """" & FilesN & """"
                 'アプリケーション名指定
                 Process1.StartInfo.FileName = "winword.exe"
-                mojiPOS = Process1.Start
-                If mojiPOS = False Then MessageBox.Show("Wordが見つかりません。", "通知") : Exit Sub
+                起動Fg = Process1.Start
+                If 起動Fg = False Then MessageBox.Show("Wordが見つかりません。", "通知") : Exit Sub
             End If
         End If
 
@@ -501,7 +501,6 @@ Public Class Form19_表示
     ''' Lists the files in the Print folder, creating the folder first if it is missing.
     ''' </summary>
     Private Sub ファイルリスト()
-        Dim AA As String
         Dim New_Dir As String = パス変換("C:\Loupe2015\MyData\Print")
         If Not System.IO.Directory.Exists(New_Dir) Then
             MessageBox.Show(New_Dir & vbLf & "フォルダが見つかりません。" & vbLf & "フォルダーを作成します。", "通知")
@@ -515,8 +514,7 @@ Public Class Form19_表示
         Files = System.IO.Directory.GetFiles(New_Dir)          'サブディレクトリを含まない
 
         For i As Integer = 0 To Files.Length - 1 'ファイル一覧を表示する。
-            AA = "" & Files(i)
-            ListBox1.Items.Add(AA)
+            ListBox1.Items.Add(Files(i))
         Next i
     End Sub
 
