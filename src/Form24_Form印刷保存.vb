@@ -972,7 +972,7 @@ Public Class Form24_Form印刷保存
                 x1 += 250
                 y1 += 10
                 ' "##0" always shows at least one digit, so 0 prints as "0".
-                g.DrawString("評価点　[ " & Format(得点, "##0").ToString & " ]", New Font("MS Pゴシック", 20), Brushes.Black, x1, y1)
+                g.DrawString("評価点　[ " & Format(得点, "##0") & " ]", New Font("MS Pゴシック", 20), Brushes.Black, x1, y1)
                 x1 -= 250
                 y1 += 30
                 g.DrawString("[ 記入者感想 ]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)

@@ -1787,7 +1787,7 @@ Public Class Form24_フォーム
             Dim font2 As New System.Drawing.Font("MS ゴシック", 30)
             ' 90 maps a 組織評価点 of 90 to 100, and the result is not rounded. For example, 45 gives
             ' 50 and 50 gives 55.5555555555556, printed in full.
-            Dim 得点 As Double = CDbl(組織評価点 / 90) * 100
+            Dim 得点 As Double = 組織評価点 / 90 * 100
             g.DrawString(得点.ToString, font2, System.Drawing.Brushes.Black, CSng(x3), CSng(y3))
 
             str = "記入者　感想"

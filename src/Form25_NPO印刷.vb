@@ -204,11 +204,9 @@ Public Class Form25_NPO印刷
             ' The preview graphics is taken first in both modes. For printing it is then replaced
             ' by the print page graphics, so every DrawString below goes to whichever surface
             ' raised the event.
-            Dim Gpプレビューイベント As System.Windows.Forms.PaintEventArgs = Gdisp
-            g = Gpプレビューイベント.Graphics
+            g = Gdisp.Graphics
             If Om = "印刷" Then
-                Dim Gp印刷イベント As System.Drawing.Printing.PrintPageEventArgs = Gprint
-                g = Gp印刷イベント.Graphics
+                g = Gprint.Graphics
             End If
             If 表示頁 = 1 Then
                 x1 = 135 : y1 = 20
@@ -851,7 +849,7 @@ Public Class Form25_NPO印刷
                 y1 += 20
                 g.DrawString("最高自己評価点　[ 5 ]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 Dim 点数 As Integer = 0
-                点数 = CInt(NOP法人評価点 / 90 * 100)
+                点数 = NOP法人評価点 / 90 * 100
                 ' 点数 is already an integer here, so this only replaces negative results with 0.
                 If 点数 < 1 Then
                     点数 = 0
@@ -859,7 +857,7 @@ Public Class Form25_NPO印刷
                 x1 += 250 : y1 += 10
                 ' The format "##0" always keeps one digit, so a score of 0 prints as 0 rather than
                 ' an empty string.
-                g.DrawString("評価点　[ " + Format(点数, "##0").ToString + " ]", New Font("MS Pゴシック", 20), Brushes.Black, x1, y1)
+                g.DrawString("評価点　[ " + Format(点数, "##0") + " ]", New Font("MS Pゴシック", 20), Brushes.Black, x1, y1)
                 x1 -= 250 : y1 += 30
                 g.DrawString("[ 記入者感想 ]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 150

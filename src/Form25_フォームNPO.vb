@@ -1891,7 +1891,7 @@ Public Class Form25_フォームNPO
             PictureBox1.BackColor = Color.White
 
             ' Fixed folder. If it does not exist, Save throws and the Catch shows the message.
-            Dim Filepath = (パス変換("C:\Loupe2015\MyData\Print\" + filename.ToString + ".bmp"))
+            Dim Filepath = パス変換("C:\Loupe2015\MyData\Print\" + filename + ".bmp")
 
             ' PictureBox1からスクリーンショットを取得
             Using scr As New Bitmap(w, h)
