@@ -111,7 +111,7 @@ Public Class Form24_Form印刷保存
         ' x, y, w and h describe each commentary box. x1 and y1 are the running text cursor, kept
         ' as class fields; every page branch sets them before use.
         Dim x, y, w, h As Single '（ｘ座標、ｙ座標、幅、高さ）
-        Dim W1 As String = ""
+        Dim 回答 As String = ""
         Try
             ' Order matters: the screen Graphics is taken first and replaced only for "印刷". Any
             ' other Om value, including "表示", draws to the screen.
@@ -135,16 +135,16 @@ Public Class Form24_Form印刷保存
                 g.DrawString("問１　　" & Form8_組織.CheckBox1.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40
                 y1 += 15
-                ' W1 is not cleared between questions. It is set only when CheckItem(n) compares
+                ' 回答 is not cleared between questions. It is set only when CheckItem(n) compares
                 ' equal to True or False; otherwise the previous question's answer is shown.
                 If CheckItem(1) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(1) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
                 ' The model answer in 答[...] is fixed text per question, separate from the user's
                 ' answer. Changing a question's expected answer means editing this string.
-                g.DrawString("回答[" & W1 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -164,11 +164,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(2) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(2) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -184,11 +184,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(3) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(3) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -204,11 +204,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(4) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(4) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -224,11 +224,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(5) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(5) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -246,11 +246,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(6) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(6) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -278,11 +278,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(7) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(7) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -305,11 +305,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(22) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(22) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -330,11 +330,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(23) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(23) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -352,11 +352,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(24) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(24) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -374,11 +374,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(25) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(25) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -395,11 +395,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(36) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(36) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -419,11 +419,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(8) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(8) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -443,11 +443,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(9) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(9) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -467,11 +467,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(10) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(10) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -487,11 +487,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(11) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(11) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -507,11 +507,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(12) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(12) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -530,11 +530,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(13) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(13) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -554,11 +554,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(14) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(14) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -578,11 +578,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(27) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(27) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -599,11 +599,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(28) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(28) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -619,11 +619,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(29) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(29) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -639,11 +639,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(30) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(30) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -659,11 +659,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(35) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(35) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -683,11 +683,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(15) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(15) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -708,11 +708,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(16) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(16) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -728,11 +728,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(17) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(17) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -748,11 +748,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(18) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(18) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -768,11 +768,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(19) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(19) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -788,11 +788,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(20) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(20) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -815,11 +815,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(21) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(21) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -841,11 +841,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(26) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(26) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -862,11 +862,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(31) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(31) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -886,11 +886,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(32) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(32) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -908,11 +908,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(33) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(33) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -932,11 +932,11 @@ Public Class Form24_Form印刷保存
                 x1 += 40
                 y1 += 15
                 If CheckItem(34) = True Then
-                    W1 = "Yes"
+                    回答 = "Yes"
                 ElseIf CheckItem(34) = False Then
-                    W1 = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" & W1 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" & 回答 & "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
 
                 x = 135
                 y = y1 + 25
@@ -1045,10 +1045,10 @@ Public Class Form24_Form印刷保存
     ''' </summary>
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         画像保存Fg = True
-        Dim R1 As DialogResult
-        R1 = MessageBox.Show("頁データを画像として保存する。" & vbCrLf &
+        Dim result As DialogResult
+        result = MessageBox.Show("頁データを画像として保存する。" & vbCrLf &
                           "保存ホルダー：　C:\Loupe2015\MyData\Print\組織", "通知", MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
-        If R1 = DialogResult.Cancel Then
+        If result = DialogResult.Cancel Then
             画像保存Fg = False
             Exit Sub
         End If

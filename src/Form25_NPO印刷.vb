@@ -199,7 +199,7 @@ Public Class Form25_NPO印刷
             Dim y As Single
             Dim w As Single
             Dim h As Single
-            Dim data As String = ""
+            Dim 回答 As String = ""
 
             ' The preview graphics is taken first in both modes. For printing it is then replaced
             ' by the print page graphics, so every DrawString below goes to whichever surface
@@ -219,17 +219,17 @@ Public Class Form25_NPO印刷
                 x1 = 135 : y1 += 30
                 g.DrawString("問１　　" + Form9_NPO法人.CheckBox1.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
-                ' The If and ElseIf between them cover both Boolean values, so data is always Yes
+                ' The If and ElseIf between them cover both Boolean values, so 回答 is always Yes
                 ' or No before it is drawn.
                 If NPOCheckItem(1) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(1) Then
-                    data = "No"
+                    回答 = "No"
                 End If
                 ' The expected answer is fixed inside this string. NPOCheckItem only supplies the
                 ' trainee's Yes or No, so changing a correct answer means editing the literal
                 ' here.
-                g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 75
                 Dim myPen As New System.Drawing.Pen(Color.Black)
                 g.DrawRectangle(myPen, x, y - 5, w, h)
@@ -246,11 +246,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問２　　" + Form9_NPO法人.CheckBox2.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(2) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(2) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 75
                 g.DrawRectangle(myPen, x, y - 5, w, h)
                 rectf = New RectangleF(x, y, w, h)
@@ -260,11 +260,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問３　　" + Form9_NPO法人.CheckBox3.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(3) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(3) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 75
                 g.DrawRectangle(myPen, x, y - 5, w, h)
                 rectf = New RectangleF(x, y, w, h)
@@ -274,11 +274,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問４　　" + Form9_NPO法人.CheckBox4.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(4) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(4) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 75
                 g.DrawRectangle(myPen, x, y - 5, w, h)
                 rectf = New RectangleF(x, y, w, h)
@@ -288,11 +288,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問５　　" + Form9_NPO法人.CheckBox5.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(5) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(5) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 110
                 g.DrawRectangle(myPen, x, y - 5, w, h)
                 rectf = New RectangleF(x, y, w, h)
@@ -304,11 +304,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問６　　" + Form9_NPO法人.CheckBox6.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(6) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(6) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 125
                 g.DrawRectangle(myPen, x, y - 5, w, h)
                 rectf = New RectangleF(x, y, w, h)
@@ -327,11 +327,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問７　　" + Form9_NPO法人.CheckBox7.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(7) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(7) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 110
                 Dim myPen As New System.Drawing.Pen(Color.Black)
                 g.DrawRectangle(myPen, x, y - 5, w, h)
@@ -345,11 +345,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問８　　" + Form9_NPO法人.CheckBox8.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(8) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(8) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 105
                 g.DrawRectangle(myPen, x, y - 5, w, h)
                 rectf = New RectangleF(x, y, w, h)
@@ -362,11 +362,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問９　　" + Form9_NPO法人.CheckBox9.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(9) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(9) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 105
                 g.DrawRectangle(myPen, x, y - 5, w, h)
                 rectf = New RectangleF(x, y, w, h)
@@ -379,11 +379,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問１０　　" + Form9_NPO法人.CheckBox10.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(10) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(10) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 90
                 g.DrawRectangle(myPen, x, y - 5, w, h)
                 rectf = New RectangleF(x, y, w, h)
@@ -396,11 +396,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問１１　　" + Form9_NPO法人.CheckBox11.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(11) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(11) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 75
                 g.DrawRectangle(myPen, x, y - 5, w, h)
                 rectf = New RectangleF(x, y, w, h)
@@ -417,11 +417,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問１２　　" + Form9_NPO法人.CheckBox36.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(36) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(36) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 75
                 g.DrawRectangle(myPen, x, y - 5, w, h)
                 rectf = New RectangleF(x, y, w, h)
@@ -438,11 +438,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問１３　　" + Form9_NPO法人.CheckBox12.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(12) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(12) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 110
                 Dim myPen1 As New System.Drawing.Pen(Color.Black)
                 g.DrawRectangle(myPen1, x, y - 5, w, h)
@@ -456,11 +456,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問１４　　" + Form9_NPO法人.CheckBox13.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(13) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(13) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 75
                 g.DrawRectangle(myPen1, x, y - 5, w, h)
                 rectf = New RectangleF(x, y, w, h)
@@ -472,11 +472,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問１５　　" + Form9_NPO法人.CheckBox14.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(14) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(14) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 75
                 g.DrawRectangle(myPen1, x, y - 5, w, h)
                 rectf = New RectangleF(x, y, w, h)
@@ -488,11 +488,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問１６　　" + Form9_NPO法人.CheckBox15.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(15) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(15) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 75
                 g.DrawRectangle(myPen1, x, y - 5, w, h)
                 rectf = New RectangleF(x, y, w, h)
@@ -503,11 +503,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問１７　　" + Form9_NPO法人.CheckBox16.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(16) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(16) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 90
                 g.DrawRectangle(myPen1, x, y - 5, w, h)
                 rectf = New RectangleF(x, y, w, h)
@@ -520,11 +520,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問１８　　" + Form9_NPO法人.CheckBox17.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(17) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(17) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 75
                 g.DrawRectangle(myPen1, x, y - 5, w, h)
                 rectf = New RectangleF(x, y, w, h)
@@ -538,11 +538,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問１９　　" + Form9_NPO法人.CheckBox18.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(18) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(18) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 90
                 Dim myPen2 As New System.Drawing.Pen(Color.Black)
                 g.DrawRectangle(myPen2, x, y - 5, w, h)
@@ -559,11 +559,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問２０　　" + Form9_NPO法人.CheckBox19.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(19) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(19) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 110
                 g.DrawRectangle(myPen2, x, y - 5, w, h)
                 rectf = New RectangleF(x, y, w, h)
@@ -576,11 +576,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問２１　　" + Form9_NPO法人.CheckBox20.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(20) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(20) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 110
                 g.DrawRectangle(myPen2, x, y - 5, w, h)
                 rectf = New RectangleF(x, y, w, h)
@@ -593,11 +593,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問２２　　" + Form9_NPO法人.CheckBox21.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(21) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(21) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 75
                 g.DrawRectangle(myPen2, x, y - 5, w, h)
                 rectf = New RectangleF(x, y, w, h)
@@ -610,11 +610,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問２３　　" + Form9_NPO法人.CheckBox22.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(22) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(22) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 75
                 g.DrawRectangle(myPen2, x, y - 5, w, h)
                 rectf = New RectangleF(x, y, w, h)
@@ -627,11 +627,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問２４　　" + Form9_NPO法人.CheckBox35.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(35) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(35) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 75
                 g.DrawRectangle(myPen2, x, y - 5, w, h)
                 rectf = New RectangleF(x, y, w, h)
@@ -647,11 +647,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問２５　　" + Form9_NPO法人.CheckBox23.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(23) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(23) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 75
                 Dim myPen2 As New System.Drawing.Pen(Color.Black)
                 g.DrawRectangle(myPen2, x, y - 5, w, h)
@@ -664,11 +664,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問２６　　" + Form9_NPO法人.CheckBox24.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(24) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(24) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 75
                 g.DrawRectangle(myPen2, x, y - 5, w, h)
                 rectf = New RectangleF(x, y, w, h)
@@ -679,11 +679,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問２７　　" + Form9_NPO法人.CheckBox25.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(25) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(25) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 75
                 g.DrawRectangle(myPen2, x, y - 5, w, h)
                 rectf = New RectangleF(x, y, w, h)
@@ -694,11 +694,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問２８　　" + Form9_NPO法人.CheckBox26.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(26) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(26) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 75
                 g.DrawRectangle(myPen2, x, y - 5, w, h)
                 rectf = New RectangleF(x, y, w, h)
@@ -709,11 +709,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問２９　　" + Form9_NPO法人.CheckBox27.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(27) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(27) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 75
                 g.DrawRectangle(myPen2, x, y - 5, w, h)
                 rectf = New RectangleF(x, y, w, h)
@@ -724,11 +724,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問３０　　" + Form9_NPO法人.CheckBox28.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(28) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(28) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 75
                 g.DrawRectangle(myPen2, x, y - 5, w, h)
                 rectf = New RectangleF(x, y, w, h)
@@ -743,11 +743,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問３１　　" + Form9_NPO法人.CheckBox29.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(29) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(29) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 110
                 Dim myPen2 As New System.Drawing.Pen(Color.Black)
                 g.DrawRectangle(myPen2, x, y - 5, w, h)
@@ -762,11 +762,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問３２　　" + Form9_NPO法人.CheckBox30.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(30) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(30) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 75
                 g.DrawRectangle(myPen2, x, y - 5, w, h)
                 rectf = New RectangleF(x, y, w, h)
@@ -777,11 +777,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問３３　　" + Form9_NPO法人.CheckBox31.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(31) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(31) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 75
                 g.DrawRectangle(myPen2, x, y - 5, w, h)
                 rectf = New RectangleF(x, y, w, h)
@@ -792,11 +792,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問３４　　" + Form9_NPO法人.CheckBox32.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(32) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(32) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[Yes]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 75
                 g.DrawRectangle(myPen2, x, y - 5, w, h)
                 rectf = New RectangleF(x, y, w, h)
@@ -808,11 +808,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問３５　　" + Form9_NPO法人.CheckBox33.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(33) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(33) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 75
                 g.DrawRectangle(myPen2, x, y - 5, w, h)
                 rectf = New RectangleF(x, y, w, h)
@@ -825,11 +825,11 @@ Public Class Form25_NPO印刷
                 g.DrawString("問３６　　" + Form9_NPO法人.CheckBox34.Text, New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 += 40 : y1 += 15
                 If NPOCheckItem(34) Then
-                    data = "Yes"
+                    回答 = "Yes"
                 ElseIf Not NPOCheckItem(34) Then
-                    data = "No"
+                    回答 = "No"
                 End If
-                g.DrawString("回答[" + data + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("回答[" + 回答 + "]   答[No]", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x = 135 : y = y1 + 25 : w = 450 : h = 110
                 g.DrawRectangle(myPen2, x, y - 5, w, h)
                 rectf = New RectangleF(x, y, w, h)
