@@ -1835,12 +1835,12 @@ Public Class Form24_フォーム
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
         '画像保存
 
-        Dim f As String
+        Dim 保存先 As String
         ' The file name carries the page shown. Page 3, for example, is saved as 組織3.bmp, and
         ' saving the same page again replaces the earlier file.
-        Dim nn As String = "組織" & 表示頁.ToString
-        Dim sz1 As Integer = PictureBox1.Size.Width
-        Dim sz2 As Integer = PictureBox1.Size.Height
+        Dim ファイル名 As String = "組織" & 表示頁.ToString
+        Dim 幅 As Integer = PictureBox1.Size.Width
+        Dim 高さ As Integer = PictureBox1.Size.Height
 
         Try
 
@@ -1849,13 +1849,13 @@ Public Class Form24_フォーム
             PictureBox1.BackColor = System.Drawing.Color.White  ' 背景色を白に変更する
             ' The folder is fixed. If it does not exist, Save throws, and the Catch shows the
             ' message.
-            f = パス変換("C:\Loupe2015\MyData\Print\" & nn & ".bmp")
-            Using bmp As New System.Drawing.Bitmap(sz1, sz2)  ' ビットマップ作成する
+            保存先 = パス変換("C:\Loupe2015\MyData\Print\" & ファイル名 & ".bmp")
+            Using bmp As New System.Drawing.Bitmap(幅, 高さ)  ' ビットマップ作成する
                 ' DrawToBitmap makes the PictureBox paint itself, so the Paint handler draws the
                 ' current page into bmp. The size taken from PictureBox1 is the height last set by a
                 ' page routine.
-                PictureBox1.DrawToBitmap(bmp, New System.Drawing.Rectangle(0, 0, sz1, sz2))
-                bmp.Save(f, System.Drawing.Imaging.ImageFormat.Bmp)
+                PictureBox1.DrawToBitmap(bmp, New System.Drawing.Rectangle(0, 0, 幅, 高さ))
+                bmp.Save(保存先, System.Drawing.Imaging.ImageFormat.Bmp)
             End Using
 
         Catch ex As Exception

@@ -1818,10 +1818,10 @@ Public Class Form25_フォームNPO
         XX = 300 + 横空
         ' The percentage is drawn in a 30-point font at X 300, level with the self-score line.
         drawfont30 = New Font("MS ゴシック", 30)
-        ' NOP法人評価点 as a percentage of 90: 45 gives 50 and 90 gives 100. k is a Double printed with
+        ' NOP法人評価点 as a percentage of 90: 45 gives 50 and 90 gives 100. 得点 is a Double printed with
         ' default formatting, so 40 prints as 44.4444444444444.
-        Dim k As Double = NOP法人評価点 / 90 * 100
-        g.DrawString(k.ToString, drawfont30, Brushes.Black, XX, YY)
+        Dim 得点 As Double = NOP法人評価点 / 90 * 100
+        g.DrawString(得点.ToString, drawfont30, Brushes.Black, XX, YY)
 
         mozi = "記入者　感想"
         XX = 20 + 横空 : YY = YY + 50
