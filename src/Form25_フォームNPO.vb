@@ -1818,10 +1818,10 @@ Public Class Form25_フォームNPO
         XX = 300 + 横空
         ' The percentage is drawn in a 30-point font at X 300, level with the self-score line.
         drawfont30 = New Font("MS ゴシック", 30)
-        ' NOP法人評価点 as a percentage of 90: 45 gives 50 and 90 gives 100. k is a Double printed with
+        ' NOP法人評価点 as a percentage of 90: 45 gives 50 and 90 gives 100. 得点 is a Double printed with
         ' default formatting, so 40 prints as 44.4444444444444.
-        Dim k As Double = NOP法人評価点 / 90 * 100
-        g.DrawString(k.ToString, drawfont30, Brushes.Black, XX, YY)
+        Dim 得点 As Double = NOP法人評価点 / 90 * 100
+        g.DrawString(得点.ToString, drawfont30, Brushes.Black, XX, YY)
 
         mozi = "記入者　感想"
         XX = 20 + 横空 : YY = YY + 50
@@ -1891,7 +1891,7 @@ Public Class Form25_フォームNPO
             PictureBox1.BackColor = Color.White
 
             ' Fixed folder. If it does not exist, Save throws and the Catch shows the message.
-            Dim Filepath = (パス変換("C:\Loupe2015\MyData\Print\" + filename.ToString + ".bmp"))
+            Dim Filepath = パス変換("C:\Loupe2015\MyData\Print\" + filename + ".bmp")
 
             ' PictureBox1からスクリーンショットを取得
             Using scr As New Bitmap(w, h)
