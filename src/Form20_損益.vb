@@ -20,15 +20,15 @@ Public Class Form20_損益
 
 
     Private Sub Form20_損益_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim 月 As Integer = 1
-        For k1 = 1 To 15
-            For k2 = 1 To 5
-                ' Gives each business five consecutive slots of the 75 budget sheets: ProJ(k1, k2)
-                ' = (k1 - 1) * 5 + k2, so business 3, row 2 maps to sheet 12. The exit only fires
+        Dim シート番号 As Integer = 1
+        For 事業番号 = 1 To 15
+            For 行番号 = 1 To 5
+                ' Gives each business five consecutive slots of the 75 budget sheets: ProJ(事業番号, 行番号)
+                ' = (事業番号 - 1) * 5 + 行番号, so business 3, row 2 maps to sheet 12. The exit only fires
                 ' after the 75th value, when both loops end anyway.
-                ProJ(k1, k2) = 月
-                月 += 1
-                If 月 > 75 Then
+                ProJ(事業番号, 行番号) = シート番号
+                シート番号 += 1
+                If シート番号 > 75 Then
                     Exit For
                 End If
             Next
@@ -236,7 +236,7 @@ Public Class Form20_損益
     Private Sub 収益その他の事業有()
         Dim goukei As Double
         Dim gokei_sonota As Double
-        Dim flag As String = ""
+        Dim 事業名 As String = ""
         Dim dat As Double
         Dim kaku As Double
         Dim kaku7 As String = ""
@@ -246,11 +246,11 @@ Public Class Form20_損益
 
         '集計
         dat = 0
-        Dim k1 As Integer
+        Dim 事業番号 As Integer
         Dim Kami1 As Integer = 1
-        For k1 = 1 To 事業数
-            flag = 事業リストst(k1 - 1)
-            If flag = "" Then
+        For 事業番号 = 1 To 事業数
+            事業名 = 事業リストst(事業番号 - 1)
+            If 事業名 = "" Then
                 Exit For
             End If
             For k = 0 To Kamoku1
@@ -263,9 +263,9 @@ Public Class Form20_損益
                     For k3 = 1 To 5
                         ' Matching is by substring, so a subject name that is part of another
                         ' sheet subject also collects that subject's amounts.
-                        If (P収益list(ProJ(k1, Kami1), k3).科目 & "").Contains(kaku7) Then
-                            If P収益list(ProJ(k1, Kami1), k3).収益 <> Nothing Then
-                                kaku = Double.Parse(P収益list(ProJ(k1, Kami1), k3).収益)
+                        If (P収益list(ProJ(事業番号, Kami1), k3).科目 & "").Contains(kaku7) Then
+                            If P収益list(ProJ(事業番号, Kami1), k3).収益 <> Nothing Then
+                                kaku = Double.Parse(P収益list(ProJ(事業番号, Kami1), k3).収益)
                                 dat = kaku + dat
                             End If
                         End If
@@ -276,15 +276,14 @@ Public Class Form20_損益
                     End If
                 Loop
                 '事業別収益計表示
-                Dim k6 As Integer = 0
-                Dim flag6 As String = 事業リストst(k1 - 1)
-                ' Business k1 of the list, when it is an その他 business, has column k1 + 1.
+                Dim 列ずれ As Integer = 0
+                ' Business 事業番号 of the list, when it is an その他 business, has column 事業番号 + 1.
                 For k7 = 1 To 5
-                    If flag6 = その他の事業名(k7) Then
-                        k6 = 1
+                    If 事業名 = その他の事業名(k7) Then
+                        列ずれ = 1
                     End If
                 Next
-                DataGridView1.Item(k1 + k6, k + 1).Value = dat
+                DataGridView1.Item(事業番号 + 列ずれ, k + 1).Value = dat
                 dat = 0
                 kaku = 0
             Next
@@ -358,7 +357,7 @@ Public Class Form20_損益
     Private Sub 費用その他の事業有()
         Dim k1 As Integer
         Dim gokei_sonota As Double
-        Dim flag As String = ""
+        Dim 事業名 As String = ""
         Dim dat As Double
         Dim Junin As String = ""
 
@@ -373,8 +372,8 @@ Public Class Form20_損益
         Dim k2 As Integer = 1
         Dim Kami1 As Integer = 1
         For k2 = 1 To 事業数
-            flag = 事業リストst(k2 - 1)
-            If flag = "" Then
+            事業名 = 事業リストst(k2 - 1)
+            If 事業名 = "" Then
                 Exit For
             End If
             For w = 1 To 4
@@ -498,15 +497,15 @@ Public Class Form20_損益
             kaku5 = 0
         Next
 
-        Dim k3 As Integer
-        For k3 = 1 To 事業数
-            flag = 事業リストst(k3 - 1)
-            If flag = "" Then
+        Dim 事業番号 As Integer
+        For 事業番号 = 1 To 事業数
+            事業名 = 事業リストst(事業番号 - 1)
+            If 事業名 = "" Then
                 Exit For
             End If
             Dim Sonota1 As Boolean = False
             For k4 = 1 To 5
-                If その他の事業名(k4) = flag Then
+                If その他の事業名(k4) = 事業名 Then
                     Sonota1 = True
                 End If
             Next
@@ -528,9 +527,9 @@ Public Class Form20_損益
                         Do
                             '横5列
                             For k8 = 1 To 5
-                                If (P費用list(ProJ(k3, Kami1), k8).科目 & "").Contains(Junin) = True Then
-                                    If P費用list(ProJ(k3, Kami1), k8).費用 <> Nothing Then
-                                        dat = Double.Parse(P費用list(ProJ(k3, Kami1), k8).費用) + dat
+                                If (P費用list(ProJ(事業番号, Kami1), k8).科目 & "").Contains(Junin) = True Then
+                                    If P費用list(ProJ(事業番号, Kami1), k8).費用 <> Nothing Then
+                                        dat = Double.Parse(P費用list(ProJ(事業番号, Kami1), k8).費用) + dat
                                     End If
                                 End If
                             Next
@@ -539,7 +538,7 @@ Public Class Form20_損益
                                 Exit Do
                             End If
                         Loop
-                        DataGridView1.Item(k3 + 1, Kamoku1 + k4 + 6).Value = Format(dat, "###,##0")
+                        DataGridView1.Item(事業番号 + 1, Kamoku1 + k4 + 6).Value = Format(dat, "###,##0")
                         dat = 0
                     End If
                 Next
@@ -559,9 +558,9 @@ Public Class Form20_損益
                         Do
                             '横5列
                             For k8 = 1 To 5
-                                If (P費用list(ProJ(k3, Kami1), k8).科目 & "").Contains(Junin) = True Then
-                                    If P費用list(ProJ(k3, Kami1), k8).費用 <> Nothing Then
-                                        dat = Double.Parse(P費用list(ProJ(k3, Kami1), k8).費用) + dat
+                                If (P費用list(ProJ(事業番号, Kami1), k8).科目 & "").Contains(Junin) = True Then
+                                    If P費用list(ProJ(事業番号, Kami1), k8).費用 <> Nothing Then
+                                        dat = Double.Parse(P費用list(ProJ(事業番号, Kami1), k8).費用) + dat
                                     End If
                                 End If
                             Next
@@ -570,7 +569,7 @@ Public Class Form20_損益
                                 Exit Do
                             End If
                         Loop
-                        DataGridView1.Item(k3, Kamoku1 + k4 + 6).Value = Format(dat, "###,##0")
+                        DataGridView1.Item(事業番号, Kamoku1 + k4 + 6).Value = Format(dat, "###,##0")
                         dat = 0
                     End If
                 Next
@@ -768,7 +767,7 @@ Public Class Form20_損益
     ''' scans share y2, so the list holds the revenue entries first and then the expense entries.
     ''' </summary>
     Private Sub 管理部門DataDisp()
-        Dim kouji1 As String
+        Dim 科目名 As String
         Dim y1 As Integer = 1
         Dim y2 As Integer = 1
         If 事業Fg = False Then
@@ -780,9 +779,9 @@ Public Class Form20_損益
         ' runs, with y2 where this one stopped.
         Try
             For y = 0 To Kamoku1 + 3
-                kouji1 = DataGridView1.Item(0, y).Value
+                科目名 = DataGridView1.Item(0, y).Value
                 For x = 0 To Kamoku1 - 1
-                    If kouji1.Contains(収益科目(x)) Then
+                    If 科目名.Contains(収益科目(x)) Then
                         If 管理部門(y2).金額 = "0" Then
                             DataGridView1.Item(y1, y).Value = "0"
                         Else
@@ -800,9 +799,9 @@ Public Class Form20_損益
             ' Starts at the (1)人件費 heading row, which the revenue scan also visited, and ends at
             ' row Kamoku1 + Kamoku2 + 8, the last grid row.
             For y = Kamoku1 + 3 To Kamoku1 + 3 + Kamoku2 + 5
-                kouji1 = DataGridView1.Item(0, y).Value & ""
+                科目名 = DataGridView1.Item(0, y).Value & ""
                 For x = 0 To Kamoku2 - 1
-                    If kouji1.Contains(費用科目(x)) Then
+                    If 科目名.Contains(費用科目(x)) Then
                         If 管理部門(y2).金額 = "0" Then
                             DataGridView1.Item(y1, y).Value = "0"
                         Else
@@ -821,7 +820,7 @@ Public Class Form20_損益
 
     Private Sub 収益科目仕訳()
         Dim gokei As Double
-        Dim flag As String = ""
+        Dim 事業名 As String = ""
         Dim dat As Double
         Dim kaku As Double
         Dim kaku7 As String = ""
@@ -835,8 +834,8 @@ Public Class Form20_損益
         k2 = 1
         k3 = 1
         For k2 = 1 To 事業数
-            flag = 事業リストst(k2 - 1)
-            If flag = "" Then
+            事業名 = 事業リストst(k2 - 1)
+            If 事業名 = "" Then
                 Exit For
             End If
             For k = 0 To Kamoku1
@@ -923,7 +922,7 @@ Public Class Form20_損益
 
 
     Private Sub 費用科目仕訳()
-        Dim flag As String = ""
+        Dim 事業名 As String = ""
         Dim dat As Double
         Dim Junin As String = ""
         Dim Gokei_Kaku8 As Double = 0.0
@@ -936,8 +935,8 @@ Public Class Form20_損益
         Dim Kami1 As Integer = 1
 
         For k2 = 1 To 事業数
-            flag = 事業リストst(k2 - 1)
-            If flag = "" Then
+            事業名 = 事業リストst(k2 - 1)
+            If 事業名 = "" Then
                 Exit For
             End If
             For k1 = 1 To 4
@@ -1018,9 +1017,9 @@ Public Class Form20_損益
         Next
 
         For k2 = 1 To 事業数
-            flag = 事業リストst(k2 - 1)
+            事業名 = 事業リストst(k2 - 1)
             '   NPO事業
-            If flag = "" Then
+            If 事業名 = "" Then
                 Exit For
             End If
             For k1 = 1 To Kamoku2
@@ -1114,9 +1113,9 @@ Public Class Form20_損益
     ''' </summary>
     Private Sub pd_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         'プリントイベント
-        Dim Hansuu As Integer = 0
-        Dim Haba As String
-        Dim MgSpn As Integer = 0
+        Dim NPO件数 As Integer = 0
+        Dim 見出し As String
+        Dim その他件数 As Integer = 0
         Dim index As Integer
         事業数 = 0
         For index = 1 To 15
@@ -1126,9 +1125,9 @@ Public Class Form20_損益
         Next
         For index = 1 To 事業数
             If 事業内容(index).Contains("その他の事業") Then
-                MgSpn += 1
+                その他件数 += 1
             Else
-                Hansuu += 1
+                NPO件数 += 1
             End If
         Next
 
@@ -1143,40 +1142,40 @@ Public Class Form20_損益
 
         '最初の列のヘッダー位置を計算し、描画する
         y = CInt(r.Top - DataGridView1.Rows(0).Height * 2.5)
-        x = CInt(DataGridView1.Columns(0).Width)
+        x = DataGridView1.Columns(0).Width
         g.DrawString("事業別予算書 収益・費用  " + "", New Font("ＭＳ Ｐゴシック", 9), _
                   Brushes.Black, x, y)
 
-        y = CInt(r.Top - DataGridView1.Rows(0).Height)
-        x = CInt(r.Left)
+        y = r.Top - DataGridView1.Rows(0).Height
+        x = r.Left
         Dim i, j As Integer
         Dim k As Integer = 0
-        If MgSpn > 0 Then
+        If その他件数 > 0 Then
             w = 事業数 + 5
         Else
             w = 事業数 + 4
         End If
 
         For i = 0 To w - 1
-            Haba = DataGridView1.Columns(i).HeaderText.Trim
-            j = Haba.Length
+            見出し = DataGridView1.Columns(i).HeaderText.Trim
+            j = 見出し.Length
             ' Headers longer than 7 characters print on two lines: the first 6 characters, then
             ' the rest. A 10-character header splits 6 + 4; a 7-character one stays on one line.
             If j > 7 Then
-                Dim Moji As String = Haba.Substring(0, 6)
+                Dim Moji As String = 見出し.Substring(0, 6)
                 y = CInt(r.Top - DataGridView1.Rows(0).Height * 1.5)
                 g.DrawString(Moji, New Font("ＭＳ Ｐゴシック", 9), _
                   Brushes.Black, x, y)
-                Moji = Haba.Substring(6, j - 6)
-                y = CInt(r.Top - DataGridView1.Rows(0).Height)
+                Moji = 見出し.Substring(6, j - 6)
+                y = r.Top - DataGridView1.Rows(0).Height
                 g.DrawString(Moji, New Font("ＭＳ Ｐゴシック", 9), _
                   Brushes.Black, x, y)
             Else
-                y = CInt(r.Top - DataGridView1.Rows(0).Height)
-                g.DrawString(Haba, New Font("ＭＳ Ｐゴシック", 9), _
+                y = r.Top - DataGridView1.Rows(0).Height
+                g.DrawString(見出し, New Font("ＭＳ Ｐゴシック", 9), _
                   Brushes.Black, x, y)
             End If
-            x += CInt(DataGridView1.Columns(i).Width)
+            x += DataGridView1.Columns(i).Width
         Next
 
         Dim t As String
@@ -1192,9 +1191,9 @@ Public Class Form20_損益
                 End If
 
                 g.DrawString(t, New Font("ＭＳ Ｐゴシック", 9), Brushes.Black, x, y)
-                x += CInt(DataGridView1.Columns(k).Width)
+                x += DataGridView1.Columns(k).Width
             Next
-            y += CInt(DataGridView1.Rows(j).Height)
+            y += DataGridView1.Rows(j).Height
         Next
 
         '印刷ページのあり
@@ -1269,7 +1268,7 @@ Public Class Form20_損益
         ' SetCurrentDirectory below changes the working directory for the whole process and throws
         ' if this folder does not exist.
         Dim path As String = パス変換("C:\Loupe2015\MyData\Print")
-        Dim Lineid As String
+        Dim ファイル名 As String
         Dim itemData(1) As String
         'ファイル取得先フォルダ初期値を設定
         System.IO.Directory.SetCurrentDirectory(path)
@@ -1279,7 +1278,7 @@ Public Class Form20_損益
         'ダイアログ表示（DefaultExtプロパティを設定しない場合はファイル名に拡張子を指定しないと反映されません)
         OpenFileDialog1.DefaultExt = "txt"
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Lineid = OpenFileDialog1.FileName
+            ファイル名 = OpenFileDialog1.FileName
         Else
             Exit Sub
         End If
@@ -1287,7 +1286,7 @@ Public Class Form20_損益
         '選択したファイルを読み込みして表示
         Dim sr As StreamReader
         Try
-            sr = New StreamReader(Lineid)
+            sr = New StreamReader(ファイル名)
         Catch ex As Exception
             MessageBox.Show("ファイルオープンエラー：" & ex.Message)
             Exit Sub
@@ -1301,7 +1300,7 @@ Public Class Form20_損益
         Try
             Dim Moji As String = Nothing
             Dim Suji As String
-            Dim Kusoi As Double
+            Dim 金額 As Double
             Dim Data1 As String
             ' Each line is read as one leading character that is dropped, the label up to "&",
             ' then the amount with every ">" removed. "A売上&1200>" becomes 売上 and "1,200". A line
@@ -1312,12 +1311,12 @@ Public Class Form20_損益
                 index = Data1.IndexOf("&", 0)
                 Moji = Data1.Substring(1, index - 1)
                 itemData(0) = Moji
-                Suji = Data1.Substring(index + 1).Clone()
+                Suji = Data1.Substring(index + 1)
                 Suji = Suji.Replace(">", "")
                 If Suji <> "" Then
-                    Kusoi = Double.Parse(Suji)
+                    金額 = Double.Parse(Suji)
                     ' "{0:###,###}" prints nothing for 0, so a zero amount shows as an empty cell.
-                    Suji = String.Format("{0:###,###}", Kusoi)
+                    Suji = String.Format("{0:###,###}", 金額)
                     itemData(1) = Suji
                 End If
                 DataGridView1.Rows.Add(itemData)
