@@ -65,9 +65,7 @@ Public Class Form21_管理部門
         If 計算mode = True Then
             ' In formula mode a click appends the clicked cell's address instead of showing its
             ' contents. The caret goes to the end so keys continue the formula.
-            Dim tempstr As String = 計算式
-            計算式 = ""
-            計算式 = tempstr & "[" & 列表示 & 現在の行.ToString & "]"
+            計算式 = 計算式 & "[" & 列表示 & 現在の行.ToString & "]"
             TextBox2.Text = 計算式
             TextBox2.Focus()
             TextBox2.SelectionStart = TextBox2.TextLength
@@ -379,7 +377,6 @@ sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellMous
         Dim stFilePath As String
         Dim stSubSourcePath As String
         Dim stSubDestPath As String
-        Dim ttt As String
         Try
             If System.IO.Directory.Exists(stDestPath) = False Then
                 System.IO.Directory.CreateDirectory(stDestPath)
@@ -470,17 +467,17 @@ sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellMous
             Do While Not sr.EndOfStream                         ' ファイルのデータ件数ループ
                 st = sr.ReadLine()
                 If st.Substring(0, 4) = "[科目]" Then
-                    rowStr(0) = st.Substring(4).Clone()
+                    rowStr(0) = st.Substring(4)
                 ElseIf st.Substring(0, 4) = "[金額]" Then
-                    rowStr(1) = st.Substring(4).Clone()
+                    rowStr(1) = st.Substring(4)
                 ElseIf st.Substring(0, 4) = "[計Ａ]" Then
-                    rowStr(2) = st.Substring(4).Clone()
+                    rowStr(2) = st.Substring(4)
                 ElseIf st.Substring(0, 4) = "[計Ｂ]" Then
-                    rowStr(3) = st.Substring(4).Clone()
+                    rowStr(3) = st.Substring(4)
                 ElseIf st.Substring(0, 4) = "[行色]" Then
-                    rowStr(4) = st.Substring(4).Clone()
+                    rowStr(4) = st.Substring(4)
                 ElseIf st.Substring(0, 4) = "[計算]" Then
-                    rowStr(5) = st.Substring(4).Clone()
+                    rowStr(5) = st.Substring(4)
                     ' The amounts go in as numbers (an empty one stays empty), so that the Integer
                     ' columns' type and "#,0" format apply to them.
                     DataGridView1.Rows.Add(rowStr(0), If(rowStr(1) = "", Nothing, CObj(CInt(rowStr(1)))), If(rowStr(2) = "", Nothing, CObj(CInt(rowStr(2)))), rowStr(3), rowStr(4), rowStr(5))
