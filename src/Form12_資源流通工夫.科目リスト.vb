@@ -31,12 +31,12 @@ Partial Public Class Form12_資源流通工夫
         ListBox2.Items.Clear()
         ' Scans indexes 0 to 25 (26 entries) and skips empty ones, so list positions do not match
         ' array indexes.
-        For I = 0 To 25
+        For I = 0 To UBound(収益科目)
             If 収益科目(I) <> "" Then
                 ListBox2.Items.Add(収益科目(I))
             End If
         Next
-        For I = 0 To 25
+        For I = 0 To UBound(費用科目)
             If 費用科目(I) <> "" Then
                 ListBox1.Items.Add(費用科目(I))
             End If

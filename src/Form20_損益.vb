@@ -34,13 +34,13 @@ Public Class Form20_損益
             Next
         Next
 
-        For k = 0 To 25
+        For k = 0 To UBound(収益科目)
             If 収益科目(k) <> "" Then
                 Kamoku1 += 1
             End If
         Next
 
-        For k = 0 To 25
+        For k = 0 To UBound(費用科目)
             If 費用科目(k) <> "" Then
                 Kamoku2 += 1
             End If
