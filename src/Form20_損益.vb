@@ -239,7 +239,7 @@ Public Class Form20_損益
         Dim 事業名 As String = ""
         Dim dat As Double
         Dim kaku As Double
-        Dim kaku7 As String = ""
+        Dim 科目名 As String = ""
         Dim k As Integer
 
         kaku = 0.0
@@ -254,8 +254,8 @@ Public Class Form20_損益
                 Exit For
             End If
             For k = 0 To Kamoku1
-                kaku7 = 収益科目(k)
-                If kaku7 = "" Then
+                科目名 = 収益科目(k)
+                If 科目名 = "" Then
                     Exit For
                 End If
                 Kami1 = 1
@@ -263,7 +263,7 @@ Public Class Form20_損益
                     For k3 = 1 To 5
                         ' Matching is by substring, so a subject name that is part of another
                         ' sheet subject also collects that subject's amounts.
-                        If (P収益list(ProJ(事業番号, Kami1), k3).科目 & "").Contains(kaku7) Then
+                        If (P収益list(ProJ(事業番号, Kami1), k3).科目 & "").Contains(科目名) Then
                             If P収益list(ProJ(事業番号, Kami1), k3).収益 <> Nothing Then
                                 kaku = Double.Parse(P収益list(ProJ(事業番号, Kami1), k3).収益)
                                 dat = kaku + dat
@@ -359,7 +359,7 @@ Public Class Form20_損益
         Dim gokei_sonota As Double
         Dim 事業名 As String = ""
         Dim dat As Double
-        Dim Junin As String = ""
+        Dim 科目名 As String = ""
 
         Dim kaku5 As Double = 0.0
         Dim Gokei_Sonota7 As Double = 0.0
@@ -378,16 +378,16 @@ Public Class Form20_損益
             End If
             For w = 1 To 4
                 If w = 1 Then
-                    Junin = "人件費"
+                    科目名 = "人件費"
                 ElseIf w = 2 Then
-                    Junin = "役員報酬"
+                    科目名 = "役員報酬"
                 ElseIf w = 3 Then
-                    Junin = "給料手当"
+                    科目名 = "給料手当"
                 ElseIf w = 4 Then
-                    Junin = "法定福利費"
+                    科目名 = "法定福利費"
                 End If
 
-                If Junin = "" Then
+                If 科目名 = "" Then
                     Exit For
                 End If
                 Dim sonoin As Boolean = False
@@ -402,7 +402,7 @@ Public Class Form20_損益
                     Do
                         '横5列
                         For k8 = 1 To 5
-                            If (P費用list(ProJ(k2, Kami1), k8).科目 & "").Contains(Junin) = True Then
+                            If (P費用list(ProJ(k2, Kami1), k8).科目 & "").Contains(科目名) = True Then
                                 If P費用list(ProJ(k2, Kami1), k8).費用 <> Nothing Then
                                     dat = Double.Parse(P費用list(ProJ(k2, Kami1), k8).費用) + dat
                                 End If
@@ -420,7 +420,7 @@ Public Class Form20_損益
                     Do
                         '横5列
                         For k8 = 1 To 5
-                            If (P費用list(ProJ(k2, Kami1), k8).科目 & "").Contains(Junin) = True Then
+                            If (P費用list(ProJ(k2, Kami1), k8).科目 & "").Contains(科目名) = True Then
                                 If P費用list(ProJ(k2, Kami1), k8).費用 <> Nothing Then
                                     dat = Double.Parse(P費用list(ProJ(k2, Kami1), k8).費用) + dat
                                 End If
@@ -514,20 +514,20 @@ Public Class Form20_損益
                 ' only when the four personnel subjects occupy indexes 0 to 3; then k4 = 4 is the
                 ' first その他経費 item, at row Kamoku1 + 10.
                 For k4 = 1 To Kamoku2
-                    Junin = 費用科目(k4)
-                    Select Case Junin
+                    科目名 = 費用科目(k4)
+                    Select Case 科目名
                         Case ""
                             Exit For
                         Case Else
                     End Select
-                    If Junin <> "人件費" And Junin <> "役員報酬" And Junin <> "給料手当" And _
-                           Junin <> "法定福利費" Then
+                    If 科目名 <> "人件費" And 科目名 <> "役員報酬" And 科目名 <> "給料手当" And _
+                           科目名 <> "法定福利費" Then
                         Kami1 = 1
                         '縦5行
                         Do
                             '横5列
                             For k8 = 1 To 5
-                                If (P費用list(ProJ(事業番号, Kami1), k8).科目 & "").Contains(Junin) = True Then
+                                If (P費用list(ProJ(事業番号, Kami1), k8).科目 & "").Contains(科目名) = True Then
                                     If P費用list(ProJ(事業番号, Kami1), k8).費用 <> Nothing Then
                                         dat = Double.Parse(P費用list(ProJ(事業番号, Kami1), k8).費用) + dat
                                     End If
@@ -545,20 +545,20 @@ Public Class Form20_損益
             Else
                 'NPO事業
                 For k4 = 1 To Kamoku2
-                    Junin = 費用科目(k4)
-                    Select Case Junin
+                    科目名 = 費用科目(k4)
+                    Select Case 科目名
                         Case ""
                             Exit For
                         Case Else
                     End Select
-                    If Junin <> "人件費" And Junin <> "役員報酬" And Junin <> "給料手当" And _
-                           Junin <> "法定福利費" Then
+                    If 科目名 <> "人件費" And 科目名 <> "役員報酬" And 科目名 <> "給料手当" And _
+                           科目名 <> "法定福利費" Then
                         Kami1 = 1
                         '縦5行
                         Do
                             '横5列
                             For k8 = 1 To 5
-                                If (P費用list(ProJ(事業番号, Kami1), k8).科目 & "").Contains(Junin) = True Then
+                                If (P費用list(ProJ(事業番号, Kami1), k8).科目 & "").Contains(科目名) = True Then
                                     If P費用list(ProJ(事業番号, Kami1), k8).費用 <> Nothing Then
                                         dat = Double.Parse(P費用list(ProJ(事業番号, Kami1), k8).費用) + dat
                                     End If
@@ -823,7 +823,7 @@ Public Class Form20_損益
         Dim 事業名 As String = ""
         Dim dat As Double
         Dim kaku As Double
-        Dim kaku7 As String = ""
+        Dim 科目名 As String = ""
 
         kaku = 0.0
 
@@ -839,14 +839,14 @@ Public Class Form20_損益
                 Exit For
             End If
             For k = 0 To Kamoku1
-                kaku7 = 収益科目(k)
-                If kaku7 = "" Then
+                科目名 = 収益科目(k)
+                If 科目名 = "" Then
                     Exit For
                 End If
                 k3 = 1
                 Do
                     For k1 = 1 To 5
-                        If (P収益list(ProJ(k2, k3), k1).科目 & "").Contains(kaku7) Then
+                        If (P収益list(ProJ(k2, k3), k1).科目 & "").Contains(科目名) Then
                             If P収益list(ProJ(k2, k3), k1).収益 <> Nothing Then
                                 kaku = Double.Parse(P収益list(ProJ(k2, k3), k1).収益)
                                 dat = kaku + dat
@@ -924,7 +924,7 @@ Public Class Form20_損益
     Private Sub 費用科目仕訳()
         Dim 事業名 As String = ""
         Dim dat As Double
-        Dim Junin As String = ""
+        Dim 科目名 As String = ""
         Dim Gokei_Kaku8 As Double = 0.0
 
 
@@ -941,22 +941,22 @@ Public Class Form20_損益
             End If
             For k1 = 1 To 4
                 If k1 = 1 Then
-                    Junin = "人件費"
+                    科目名 = "人件費"
                 ElseIf k1 = 2 Then
-                    Junin = "役員報酬"
+                    科目名 = "役員報酬"
                 ElseIf k1 = 3 Then
-                    Junin = "給料手当"
+                    科目名 = "給料手当"
                 ElseIf k1 = 4 Then
-                    Junin = "法定福利費"
+                    科目名 = "法定福利費"
                 End If
 
-                If Junin = "" Then
+                If 科目名 = "" Then
                     Exit For
                 End If
                 Kami1 = 1
                 Do
                     For k5 = 1 To 5
-                        If (P費用list(ProJ(k2, Kami1), k5).科目 & "").Contains(Junin) = True Then
+                        If (P費用list(ProJ(k2, Kami1), k5).科目 & "").Contains(科目名) = True Then
                             If P費用list(ProJ(k2, Kami1), k5).費用 <> Nothing Then
                                 dat = Double.Parse(P費用list(ProJ(k2, Kami1), k5).費用) + dat
                             End If
@@ -1023,17 +1023,17 @@ Public Class Form20_損益
                 Exit For
             End If
             For k1 = 1 To Kamoku2
-                Junin = 費用科目(k1)
-                Select Case Junin
+                科目名 = 費用科目(k1)
+                Select Case 科目名
                     Case ""
                         Exit For
                 End Select
-                If Junin <> "人件費" And Junin <> "役員報酬" And Junin <> "給料手当" And _
-                       Junin <> "法定福利費" Then
+                If 科目名 <> "人件費" And 科目名 <> "役員報酬" And 科目名 <> "給料手当" And _
+                       科目名 <> "法定福利費" Then
                     Kami1 = 1
                     Do
                         For j1 = 1 To 5
-                            If (P費用list(ProJ(k2, Kami1), j1).科目 & "").Contains(Junin) = True Then
+                            If (P費用list(ProJ(k2, Kami1), j1).科目 & "").Contains(科目名) = True Then
                                 If P費用list(ProJ(k2, Kami1), j1).費用 <> Nothing Then
                                     dat = Double.Parse(P費用list(ProJ(k2, Kami1), j1).費用) + dat
                                 End If
