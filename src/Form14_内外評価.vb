@@ -30,7 +30,7 @@ Public Class Form14_内外評価
         ElseIf 評価点F14 = 1 Then
             RadioButton5.Checked = True
         End If
-        For i As Integer = 1 To 70
+        For i As Integer = 1 To UBound(ボタン)
             回答(i).Checked = ボタン(i)
         Next
     End Sub
@@ -43,7 +43,7 @@ Public Class Form14_内外評価
     Private Sub 評価計算()
         Dim 内部 As Double = 0
         Dim 外部 As Double = 0
-        For i As Integer = 1 To 70
+        For i As Integer = 1 To UBound(ボタン)
             ボタン(i) = 回答(i).Checked
             If ボタン(i) And i <= 35 Then 内部 = 内部 + 5 - ((i - 1) Mod 5)
             If ボタン(i) And i > 35 Then 外部 = 外部 + 5 - ((i - 1) Mod 5)

@@ -15,7 +15,7 @@ Public Class Form16_評価
         Dim 感想() As String = {感想stF4, 感想stF5, 感想stF6, 感想stF7, 感想stF8, 感想stF9,
                                感想stF10, 感想stF11, 感想stF12, 感想stF13, 感想stF14, 感想stF15}
         DataGridView1.Rows.Clear()
-        For i As Integer = 0 To 11
+        For i As Integer = 0 To UBound(項目)
             DataGridView1.Rows.Add(項目(i), 評語(評価点(i)), 感想(i))
         Next
         ' The checklist scores are shown as the views show them: a percentage of 90, and a result
