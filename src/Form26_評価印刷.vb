@@ -64,9 +64,9 @@ Public Class Form26_評価印刷
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         ' 画像として保存
         画像保存Fg = True
-        Dim t1 As DialogResult = MessageBox.Show("頁データを画像として保存する。" + vbNewLine +
+        Dim result As DialogResult = MessageBox.Show("頁データを画像として保存する。" + vbNewLine +
                                 "保存ホルダー：　C:\Loupe2015\MyData\Print\外部評価内部評価", "通知", MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
-        If t1 = Windows.Forms.DialogResult.Cancel Then
+        If result = Windows.Forms.DialogResult.Cancel Then
             画像保存Fg = False
             Exit Sub
         End If
@@ -187,12 +187,10 @@ Public Class Form26_評価印刷
         Dim w1, w2 As Single
         Try
             ' Gdisp is read even for printing, so a screen paint must have stored it first. If it
-            ' is still Nothing, e.Graphics throws and the Catch below reports it.
-            Dim e As PaintEventArgs = Gdisp
-            g = e.Graphics
+            ' is still Nothing, Gdisp.Graphics throws and the Catch below reports it.
+            g = Gdisp.Graphics
             If Om = "印刷" Then
-                Dim ee As Printing.PrintPageEventArgs = Gprint
-                g = ee.Graphics
+                g = Gprint.Graphics
             End If
 
             ' Pages 1 and 2 hold internal questions 1 to 7 (flags 1 to 35). Pages 3 and 4 hold

@@ -1093,10 +1093,10 @@ Public Class Form27_フォーム監査
             ' The background is white only while the picture is captured, and is set back to Plum
             ' after saving, so the image has a white page instead of the screen colour.
             PictureBox1.BackColor = Color.White
-            Dim s As String = パス変換("C:\Loupe2015\MyData\Print\" + 画像名 + ".bmp")
-            Using b As New Bitmap(w, h)
-                PictureBox1.DrawToBitmap(b, New Rectangle(0, 0, w, h))
-                b.Save(s, Imaging.ImageFormat.Bmp)
+            Dim fname As String = パス変換("C:\Loupe2015\MyData\Print\" + 画像名 + ".bmp")
+            Using bmp As New Bitmap(w, h)
+                PictureBox1.DrawToBitmap(bmp, New Rectangle(0, 0, w, h))
+                bmp.Save(fname, Imaging.ImageFormat.Bmp)
             End Using
         Catch ex As Exception
             ' A missing folder makes Save throw, and the message is shown here.

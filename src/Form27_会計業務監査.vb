@@ -195,11 +195,9 @@ Public Class Form27_会計業務監査
             Dim bottom As Single
             Dim msg As String = ""
 
-            Dim e1 As PaintEventArgs = Gdisp     '表示ページ
-            g = e1.Graphics
+            g = Gdisp.Graphics     '表示ページ
             If Om = "印刷" Then
-                Dim e2 As PrintPageEventArgs = Gprint
-                g = e2.Graphics
+                g = Gprint.Graphics
             End If
 
             If 表示頁 = 1 Then
@@ -828,15 +826,15 @@ Public Class Form27_会計業務監査
                 ' read on pages 1 and 2 (slots 1 to 35) and on pages 3 to 5 (slots 36 to 80). For
                 ' example, KaikeiCheck = 21 gives 21 / 35 * 100 = 60. A value of 10 gives 28.57…,
                 ' which Format rounds to "29" before it is converted back to Double.
-                Dim KAIkei As Double = Format(KaikeiCheck / 35 * 100, "##0")
-                Dim GYOUMU As Double = Format(GyoumuCheck / 45 * 100, "##0")
+                Dim 会計評価点 As Double = Format(KaikeiCheck / 35 * 100, "##0")
+                Dim 業務評価点 As Double = Format(GyoumuCheck / 45 * 100, "##0")
                 x1 = 135
                 y1 = y1 + 25
                 ' The pattern "##0" keeps one digit, so a score of 0 prints as 0.
-                g.DrawString("会計監査　評価点　【　" + Format(KAIkei, "##0") + "　】", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("会計監査　評価点　【　" + Format(会計評価点, "##0") + "　】", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 x1 = 350
                 y1 = y1
-                g.DrawString("業務監査　評価点　【　" + Format(GYOUMU, "##0") + "　】", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
+                g.DrawString("業務監査　評価点　【　" + Format(業務評価点, "##0") + "　】", New Font("MS Pゴシック", 10), Brushes.Black, x1, y1)
                 '感想印刷
                 x1 = 135
                 y1 = y1 + 25
