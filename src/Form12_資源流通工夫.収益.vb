@@ -114,7 +114,7 @@ Partial Public Class Form12_資源流通工夫
             End If
         Next
         ' bb starts at zero so that a line with an empty 収益 adds nothing to the total.
-        Dim bb(5), bb合計 As Double
+        Dim bb(5) As Double
         For i = 1 To 5
             bb(i) = 0
         Next
