@@ -208,7 +208,7 @@ Public Class Form26_フォーム評価
     ''' </summary>
     Private Sub 出力Ａ()
         Dim Font1 As New Font("MS ゴシック", 10)
-        Dim ss, ss1 As String
+        Dim ss As String
         Dim x1, x2 As Double
         Dim y1, y2 As Double
         Dim str As String = ""
@@ -388,7 +388,7 @@ Public Class Form26_フォーム評価
 
     Private Sub 出力Ｂ()
         Dim Font1 As New Font("MS ゴシック", 10)
-        Dim ss, ss1 As String
+        Dim ss As String
         Dim x1, x2 As Double
         Dim y1, y2 As Double
         Dim str As String = ""
@@ -530,7 +530,7 @@ Public Class Form26_フォーム評価
     End Sub
     Private Sub 出力Ｃ()
         Dim Font1 As New Font("MS ゴシック", 10)
-        Dim ss, ss1 As String
+        Dim ss As String
         Dim x1, x2 As Double
         Dim y1, y2 As Double
         Dim str As String = ""
@@ -698,7 +698,7 @@ Public Class Form26_フォーム評価
 
     Private Sub 出力Ｄ()
         Dim Font1 As New Font("MS ゴシック", 10)
-        Dim ss, ss1 As String
+        Dim ss As String
         Dim x1, x2 As Double
         Dim y1, y2 As Double
         Dim str As String = ""
